@@ -1,0 +1,62 @@
+Partial Class fMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PropertiesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PanelInfo As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents PicIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents lblType As System.Windows.Forms.Label
+    Friend WithEvents grDrives As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDriveFree As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblDriveTotal As System.Windows.Forms.Label
+    Friend WithEvents lblDriveFormat As System.Windows.Forms.Label
+    Friend WithEvents lblTot As System.Windows.Forms.Label
+    Friend WithEvents grFolders As System.Windows.Forms.GroupBox
+    Friend WithEvents lblAcesses As System.Windows.Forms.Label
+    Friend WithEvents lblFoldSize As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblCreated As System.Windows.Forms.Label
+    Friend WithEvents bGetinfo As System.Windows.Forms.Button
+    Friend WithEvents lblModifies As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picTest As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents BackgroundSize As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrSize As System.Windows.Forms.Timer
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents bTest As System.Windows.Forms.Button
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ReLabelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefragToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckDiskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AutoplayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrivePasteToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrivePasteAfterToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyProgramsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ItemPropToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lFontsample As System.Windows.Forms.Label
+    Friend WithEvents bClearRecents As System.Windows.Forms.Button
+    Friend WithEvents bClearFavo As System.Windows.Forms.Button
+    Friend WithEvents txtFilterExten As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtFiltFileName As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cmbFileSize As System.Windows.Forms.ComboBox
+    Friend WithEvents bClarFilters As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents bFilterAll As System.Windows.Forms.Button
+    Friend WithEvents bBySize As System.Windows.Forms.Button
+    Friend WithEvents bByEx As System.Windows.Forms.Button
+    Friend WithEvents bByname As System.Windows.Forms.Button
+    Friend WithEvents OpenWithMenus As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageClipboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
