@@ -34,6 +34,7 @@ Public Class fMain
     Private Sub fMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If My.Computer.Clipboard.ContainsFileDropList = True Then
+            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro")
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni") = True Then
                 ' FSWait.sni counts the running instances. Each one adds itself here and removes
                 ' itself in tmrEnd_Tick, and tmrWait_Tick holds back until only one is left.

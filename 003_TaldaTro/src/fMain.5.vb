@@ -9,7 +9,6 @@ Imports System.Security.AccessControl
 Imports System.Runtime.InteropServices
 Imports System.Drawing.Text
 Imports ShellLib
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports Microsoft.Win32
 
 #End Region
@@ -178,7 +177,7 @@ Partial Public Class fMain
         Try
             ' Outside a ClickOnce deployment, Deployment throws, and the error is ignored. On
             ' first run, FSRegX.exe runs and the load waits for it to exit.
-            If My.Application.Deployment.IsFirstRun Then
+            If (Function() My.Application.Deployment.IsFirstRun).Invoke() Then
                 My.Computer.FileSystem.CurrentDirectory = Application.StartupPath
                 Shell(Application.StartupPath & "\FSRegX.exe " & Application.StartupPath, AppWinStyle.NormalFocus, True)
             End If

@@ -1,0 +1,35 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs a part's own start, its My.MyApplication entry point, on an STA thread of the test
+''' process, and hands back its main window once that is shown.
+''' </summary>
+Module Program
+
+    Function Start(ByVal part As Assembly, ByVal ParamArray args As String()) As Form
+        Dim before = Application.OpenForms.Cast(Of Form).ToList()
+        Dim runner As New Thread(Sub() part.EntryPoint.Invoke(Nothing, New Object() {args}))
+        runner.SetApartmentState(ApartmentState.STA)
+        runner.IsBackground = True
+        runner.Start()
+        For i As Integer = 1 To 300
+            Thread.Sleep(100)
+            Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible)
+            If shown IsNot Nothing Then
+                Thread.Sleep(500)
+                Return shown
+            End If
+        Next
+        Throw New TimeoutException("no window was shown")
+    End Function
+
+    ''' <summary>Runs an action on the window's own thread and waits for it.</summary>
+    Sub OnUI(ByVal window As Form, ByVal action As Action)
+        window.Invoke(action)
+    End Sub
+
+    Sub Close(ByVal window As Form)
+        window.Invoke(New Action(AddressOf window.Close))
+    End Sub
+End Module
