@@ -1,20 +1,123 @@
 Imports Xunit
+Imports IO = System.IO
 
 Public Class CopierTests
 
+    Private ReadOnly home As String = Files.NewFolder()
+    Private ReadOnly source As String = Files.NewFolder("a.txt", "b.txt", "fold/c.txt", "fold/inner/d.txt")
+    Private ReadOnly target As String = Files.NewFolder()
+
+    Private Function Items(ByVal ParamArray names As String()) As String()
+        Return names.Select(Function(n) IO.Path.Combine(source, n)).ToArray()
+    End Function
+
+    Private Function Copied(ByVal name As String) As String
+        Return IO.File.ReadAllText(IO.Path.Combine(Me.target, name))
+    End Function
+
+    Private Function WaitFile() As String
+        Return IO.Path.Combine(home, "Alrotro", "FSWait.sni")
+    End Function
+
     <Fact>
-    Public Sub CopyPutsFilesAndFoldersIntoDestination()
-        Dim source = Files.NewFolder(), target = Files.NewFolder()
-        IO.File.WriteAllText(IO.Path.Combine(source, "a.txt"), "a")
-        IO.File.WriteAllText(IO.Path.Combine(source, "b.txt"), "b")
-        IO.Directory.CreateDirectory(IO.Path.Combine(source, "fold"))
-        IO.File.WriteAllText(IO.Path.Combine(source, "fold", "c.txt"), "c")
-
-        Files.RunCopier("/nc " & target, IO.Path.Combine(source, "a.txt"), IO.Path.Combine(source, "b.txt"), IO.Path.Combine(source, "fold"))
-
-        Assert.Equal("a", IO.File.ReadAllText(IO.Path.Combine(target, "a.txt")))
-        Assert.Equal("b", IO.File.ReadAllText(IO.Path.Combine(target, "b.txt")))
-        Assert.Equal("c", IO.File.ReadAllText(IO.Path.Combine(target, "fold", "c.txt")))
+    Public Sub CopyPutsFilesAndFoldersWithTheirContentIntoDestination()
+        Files.RunCopier(home, {}, {"/nc " & target}, Items("a.txt", "b.txt", "fold"))
+        Assert.Equal("a.txt", Copied("a.txt"))
+        Assert.Equal("b.txt", Copied("b.txt"))
+        Assert.Equal("fold/c.txt", Copied("fold/c.txt"))
+        Assert.Equal("fold/inner/d.txt", Copied("fold/inner/d.txt"))
         Assert.True(IO.File.Exists(IO.Path.Combine(source, "a.txt")))
+        Assert.Equal("0", IO.File.ReadAllText(WaitFile()))
+    End Sub
+
+    <Fact>
+    Public Sub MoveTakesFilesAndRemovesSourceFolders()
+        Files.RunCopier(home, {}, {"/nm " & target}, Items("a.txt", "fold"))
+        Assert.Equal("a.txt", Copied("a.txt"))
+        Assert.Equal("fold/inner/d.txt", Copied("fold/inner/d.txt"))
+        Assert.False(IO.File.Exists(IO.Path.Combine(source, "a.txt")))
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(source, "fold")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(source, "b.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub CopyAfterWaitsWhileAnotherTransferIsRegistered()
+        IO.Directory.CreateDirectory(IO.Path.Combine(home, "Alrotro"))
+        IO.File.WriteAllText(WaitFile(), "1")
+        Dim run = Files.StartCopier(home, {}, {"/ac " & target}, Items("a.txt"))
+        Threading.Thread.Sleep(4000)
+        Assert.False(IO.File.Exists(IO.Path.Combine(target, "a.txt")))
+        Assert.Equal("2", IO.File.ReadAllText(WaitFile()).Trim(ChrW(&HFEFF)))
+        IO.File.WriteAllText(WaitFile(), "1")
+        Assert.True(run.WaitForExit(30000))
+        Assert.Equal("a.txt", Copied("a.txt"))
+        Assert.Equal("0", IO.File.ReadAllText(WaitFile()).Trim(ChrW(&HFEFF)))
+    End Sub
+
+    <Theory>
+    <InlineData("fConfirm.bReplace", "a.txt")>
+    <InlineData("fConfirm.bSkip", "old")>
+    <InlineData("fConfirm.close", "old")>
+    Public Sub ExistingItemIsReplacedOnlyWhenTheDialogSaysSo(ByVal answer As String, ByVal expected As String)
+        IO.File.WriteAllText(IO.Path.Combine(target, "a.txt"), "old")
+        Files.RunCopier(home, {answer}, {"/nc " & target}, Items("a.txt", "b.txt"))
+        Assert.Equal(expected, Copied("a.txt"))
+        Assert.Equal("b.txt", Copied("b.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub StopInTheDialogEndsTheProgram()
+        IO.File.WriteAllText(IO.Path.Combine(target, "a.txt"), "old")
+        Files.RunCopier(home, {"fConfirm.bStop"}, {"/nc " & target}, Items("a.txt", "b.txt"))
+        Assert.Equal("old", Copied("a.txt"))
+        Assert.False(IO.File.Exists(IO.Path.Combine(target, "b.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub ReplaceAllAnswersForTheRestWithoutAsking()
+        IO.File.WriteAllText(IO.Path.Combine(target, "a.txt"), "old")
+        IO.File.WriteAllText(IO.Path.Combine(target, "b.txt"), "old")
+        Files.RunCopier(home, {"fConfirm.chkReplace", "fConfirm.bReplace"}, {"/nc " & target}, Items("a.txt", "b.txt"))
+        Assert.Equal("a.txt", Copied("a.txt"))
+        Assert.Equal("b.txt", Copied("b.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub PauseHoldsAndStartGoesOn()
+        Dim many = Files.NewFolder(Enumerable.Range(1, 2000).Select(Function(i) "many/f" & i).ToArray())
+        Dim output = Files.RunCopier(home, {"fMain.bPause", "wait:1500", "?fMain.bStart.Enabled", "fMain.bStart"}, {"/nc " & target}, IO.Path.Combine(many, "many"))
+        Assert.Contains("fMain.bStart.Enabled=True", output)
+        Assert.Equal(2000, IO.Directory.GetFiles(IO.Path.Combine(target, "many")).Length)
+    End Sub
+
+    <Theory>
+    <InlineData("fMain.bStop")>
+    <InlineData("fMain.close")>
+    Public Sub StopAndClosingEndAfterTheCurrentItem(ByVal action As String)
+        Dim many = Files.NewFolder(Enumerable.Range(1, 2000).Select(Function(i) "many/f" & i).ToArray())
+        Files.RunCopier(home, {"~fMain.bStop", action}, {"/nc " & target}, IO.Path.Combine(many, "many"))
+        Assert.InRange(IO.Directory.GetFiles(IO.Path.Combine(target, "many")).Length, 1, 1999)
+    End Sub
+
+    <Fact>
+    Public Sub DetailsStayExpandedForTheNextStartAndColourIsASwatch()
+        IO.Directory.CreateDirectory(IO.Path.Combine(home, "Alrotro"))
+        IO.File.WriteAllText(WaitFile(), "1")
+        Dim first = Files.RunCopier(home, {"wait:1000", "?fMain.Height", "fMain.bExpand", "?fMain.Height", "?fMain.BackColor", "fMain.close"}, {"/ac " & target}, Items("a.txt"))
+        IO.File.WriteAllText(WaitFile(), "1")
+        Dim second = Files.RunCopier(home, {"wait:1000", "?fMain.Height", "fMain.close"}, {"/ac " & target}, Items("a.txt"))
+        Assert.Equal({"fMain.Height=165", "fMain.Height=395"}, first.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Take(2).ToArray())
+        Assert.Contains("fMain.Height=396", second)
+        Dim swatches = New BraviZa.fMain().Controls.Cast(Of Control).Where(Function(c) c.Name Like "bc#*").Select(Function(c) "fMain.BackColor=" & c.BackColor.ToString())
+        Assert.Contains(first.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)(2), swatches)
+    End Sub
+
+    <Fact>
+    Public Sub NothingToDoEndsWithoutTransfer()
+        Files.RunCopier(home, {}, {"/nc " & target})
+        Files.RunCopier(home, {}, {}, Items("a.txt"))
+        Files.RunCopier(home, {}, {"/nc " & source}, Items("a.txt"))
+        Assert.Empty(IO.Directory.GetFileSystemEntries(target))
+        Assert.Equal(3, IO.Directory.GetFileSystemEntries(source).Length)
     End Sub
 End Class

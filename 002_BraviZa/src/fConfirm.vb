@@ -7,7 +7,8 @@ Public Class fConfirm
     End Sub
 
     ''' <summary>
-    ''' Hiding instead of closing skips FormClosing, so the Replace value set here is kept.
+    ''' Hiding instead of closing ends the dialog with the Replace value set here. On Windows
+    ''' FormClosing does not run then; Mono runs it after hiding, and it keeps the value.
     ''' </summary>
     Private Sub bReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bReplace.Click
         My.Settings.Replace = True
@@ -23,7 +24,7 @@ Public Class fConfirm
     ''' Closing the window counts as Skip.
     ''' </summary>
     Private Sub fConfirm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        My.Settings.Replace = False
+        If Visible Then My.Settings.Replace = False
         fMain.tmrStatus.Start()
     End Sub
 

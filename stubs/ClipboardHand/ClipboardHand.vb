@@ -20,7 +20,7 @@ Module ClipboardHand
             Clipboard.Clear()
         End If
         Dim copierArgs As String() = args.Skip(split + 1).ToArray()
-        Dim copier = Reflection.Assembly.LoadFrom(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "Copier.exe"))
+        Dim copier = Reflection.Assembly.LoadFrom(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ClipboardHand).Assembly.Location), "..", "Copier.exe"))
         copier.EntryPoint.Invoke(Nothing, New Object() {copierArgs})
     End Sub
 End Module
