@@ -2,18 +2,75 @@ Imports Xunit
 
 Public Class TaldaTroTests
 
+    Private Shared Function StartTaldaTro(ByVal ParamArray args As String()) As TaldaTro.fMain
+        Return CType(Program.Start(GetType(TaldaTro.fMain).Assembly, args), TaldaTro.fMain)
+    End Function
+
+    Private Shared Function Tiles(ByVal window As TaldaTro.fMain) As String()
+        Dim names As String() = Nothing
+        Program.OnUI(window, Sub() names = window.PanelFolder.Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray())
+        Return names
+    End Function
+
+    ''' <summary>Points the Windows program stand-ins of stubs/bin at a log of this test's own.</summary>
+    Private Shared Function StubLog() As String
+        Dim log = IO.Path.Combine(Files.NewFolder(), "stubs.log")
+        Environment.SetEnvironmentVariable("TALDATRO_STUB_LOG", log)
+        Return log
+    End Function
+
+    Private Shared Function LogLines(ByVal log As String, ByVal count As Integer) As String()
+        For i As Integer = 1 To 100
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), New String() {})
+    End Function
+
     <Fact>
     Public Sub StartOnFolderShowsATileForEachItem()
-        Dim folder = Files.NewFolder()
-        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
-        IO.File.WriteAllText(IO.Path.Combine(folder, "note.txt"), "x")
-        Dim window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
+        Dim folder = Files.NewFolder("note.txt", "sub/inner.txt")
+        Dim window = StartTaldaTro(folder)
         Try
-            Dim tiles As New List(Of String)
-            Program.OnUI(window, Sub() tiles.AddRange(window.PanelFolder.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-            Assert.Equal(New String() {"sub", "note.txt"}, tiles.ToArray())
+            Assert.Equal(New String() {"sub", "note.txt"}, Tiles(window))
         Finally
             Program.Close(window)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ControlShortcutsStartTheirWindowsPrograms()
+        Dim log = StubLog()
+        Dim window = StartTaldaTro(Files.NewFolder())
+        Try
+            Dim names = {"bfg", "Button20", "Button11", "Button18", "Button14", "Button21", "Button12", "Button2", "Button9", "Button13", "Button15", "Button19", "Button22", "Button16", "Button3", "bControlPanel"}
+            Program.OnUI(window, Sub()
+                                     For Each name In names
+                                         Dim button = CType(window.Controls.Find(name, True)(0), Button)
+                                         button.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+                                     Next
+                                 End Sub)
+            Dim lines = LogLines(log, names.Length)
+            Assert.Equal(names.Length, lines.Length)
+            Assert.Contains("rundll32.exe shell32.dll,Control_RunDLL Appwiz.cpl,,0", lines)
+            Assert.Contains("rundll32.exe shell32.dll,Control_RunDLL Main.cpl keyboard", lines)
+            Assert.Contains("dxdiag", lines)
+            Assert.Contains("perfmon", lines)
+            Assert.Contains("winver", lines)
+            Assert.Contains("Control", lines)
+
+            Program.OnUI(window, Sub() window.SaveAsToolStripMenuItem.PerformClick())
+            Assert.Equal("FSRegX.exe " & Application.StartupPath, LogLines(log, names.Length + 1).Last())
+        Finally
+            Program.Close(window)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StartWithWhatIsNoPathHandsItToExplorerAndEnds()
+        Dim log = StubLog()
+        Dim run = Process.Start(New ProcessStartInfo("mono", IO.Path.Combine(Application.StartupPath, "TaldaTro.exe") & " shell:nowhere") With {.UseShellExecute = False})
+        Assert.True(run.WaitForExit(30000))
+        Assert.Equal({"explorer shell:nowhere"}, LogLines(log, 1))
     End Sub
 End Class
