@@ -3,7 +3,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs a part's own start, its My.MyApplication entry point, on an STA thread of the test
-''' process, and hands back its main window once that is shown.
+''' process, and hands back its main window, fMain in each part, once that is shown.
 ''' </summary>
 Module Program
 
@@ -15,7 +15,7 @@ Module Program
         runner.Start()
         For i As Integer = 1 To 300
             Thread.Sleep(100)
-            Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible)
+            Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible AndAlso f.Name = "fMain")
             If shown IsNot Nothing Then
                 Thread.Sleep(500)
                 Return shown
@@ -27,6 +27,11 @@ Module Program
     ''' <summary>Runs an action on the window's own thread and waits for it.</summary>
     Sub OnUI(ByVal window As Form, ByVal action As Action)
         window.Invoke(action)
+    End Sub
+
+    ''' <summary>Clicks a control as a person would, shown or not.</summary>
+    Sub Click(ByVal window As Form, ByVal target As Control)
+        window.Invoke(New Action(Sub() target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})))
     End Sub
 
     Sub Close(ByVal window As Form)

@@ -40,7 +40,9 @@ Friend Class DirectoryTreeView
         ' leaves the node empty.
         tn.Nodes.Clear()
 
-        Dim fullPath As String = tn.FullPath
+        ' A root that ends in a separator, such as "/", is joined to its children by one more; the
+        ' doubled separator is dropped.
+        Dim fullPath As String = tn.FullPath.Replace(Path.DirectorySeparatorChar & PathSeparator, Path.DirectorySeparatorChar)
         Dim dir As New System.IO.DirectoryInfo(fullPath)
 
         Dim dirs() As System.IO.DirectoryInfo

@@ -27,7 +27,7 @@ Partial Public Class fMain
         BForward.Enabled = False
         BBack.Enabled = True
         ListBack.Items.Insert(0, cmbAdd.Tag.ToString)
-        cmbAdd.Tag = tvea.Node.FullPath
+        cmbAdd.Tag = tvea.Node.FullPath.Replace(Path.DirectorySeparatorChar & dtvwDirectory.PathSeparator, Path.DirectorySeparatorChar)
         bFolder_Click("", tvea)
     End Sub
 
