@@ -103,13 +103,14 @@ Public Class CopierTests
     Public Sub DetailsStayExpandedForTheNextStartAndColourIsASwatch()
         IO.Directory.CreateDirectory(IO.Path.Combine(home, "Alrotro"))
         IO.File.WriteAllText(WaitFile(), "1")
-        Dim first = Files.RunCopier(home, {"wait:1000", "?fMain.Height", "fMain.bExpand", "?fMain.Height", "?fMain.BackColor", "fMain.close"}, {"/ac " & target}, Items("a.txt"))
+        Dim swatches = Enumerable.Range(1, 10).Select(Function(i) "?fMain.bc" & i & ".BackColor")
+        Dim first = Files.RunCopier(home, {"wait:1000", "?fMain.Height", "fMain.bExpand", "?fMain.Height", "?fMain.BackColor"}.Concat(swatches).Concat({"fMain.close"}).ToArray(), {"/ac " & target}, Items("a.txt"))
         IO.File.WriteAllText(WaitFile(), "1")
         Dim second = Files.RunCopier(home, {"wait:1000", "?fMain.Height", "fMain.close"}, {"/ac " & target}, Items("a.txt"))
         Assert.Equal({"fMain.Height=165", "fMain.Height=395"}, first.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Take(2).ToArray())
         Assert.Contains("fMain.Height=396", second)
-        Dim swatches = New BraviZa.fMain().Controls.Cast(Of Control).Where(Function(c) c.Name Like "bc#*").Select(Function(c) "fMain.BackColor=" & c.BackColor.ToString())
-        Assert.Contains(first.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)(2), swatches)
+        Dim lines = first.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Contains(lines(2).Split("="c)(1), lines.Skip(3).Select(Function(l) l.Split("="c)(1)))
     End Sub
 
     <Fact>

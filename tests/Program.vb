@@ -34,6 +34,21 @@ Module Program
         window.Invoke(New Action(Sub() target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})))
     End Sub
 
+    ''' <summary>Starts an action on the window's thread without waiting, for one that opens a dialog.</summary>
+    Sub Trigger(ByVal window As Form, ByVal action As Action)
+        window.BeginInvoke(action)
+    End Sub
+
+    ''' <summary>Waits for a shown dialog of the given form name and hands it back.</summary>
+    Function Dialog(ByVal name As String) As Form
+        For i As Integer = 1 To 100
+            Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible)
+            If shown IsNot Nothing Then Return shown
+            Thread.Sleep(100)
+        Next
+        Throw New TimeoutException("no dialog " & name)
+    End Function
+
     Sub Close(ByVal window As Form)
         window.Invoke(New Action(AddressOf window.Close))
     End Sub

@@ -172,6 +172,7 @@ Partial Public Class fMain
 
     Private Sub fMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim args As String
+        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro")
 
         'Files Assoc
         Try

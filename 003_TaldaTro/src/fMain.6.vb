@@ -514,6 +514,9 @@ Partial Public Class fMain
             ' Fixed, network, CD and ready removable drives go to DriveList, so a ready removable
             ' A lands in both.
             For Each DrI As DriveInfo In DriveInfo.GetDrives
+                ' Only drives named by a letter, such as C:\, are listed; a mount point such as /
+                ' has none.
+                If Not Char.IsLetter(DrI.Name(0)) Then Continue For
                 If DrI.Name(0) = "A" Then
                     fl = fl & "A"
                 End If

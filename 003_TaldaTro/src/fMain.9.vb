@@ -215,13 +215,14 @@ complete:
         If accepted = True Then
             Try
                 If My.Computer.FileSystem.DirectoryExists(path + "\" + item) = True Then
-                    ' The second comparison covers a parent path that already ends in a backslash.
-                    ' For parent "C:\" and name "Docs", the first form gives "C:\\Docs" and the
-                    ' second gives "C:\Docs". Keeping the same name exits without renaming.
-                    If path + "\" + item = selectedItem Or path + item = selectedItem Then
+                    ' CombinePath joins with the system's separator and covers a parent path that
+                    ' already ends in one, such as "C:\". Keeping the same name exits without
+                    ' renaming.
+                    If My.Computer.FileSystem.CombinePath(path, item) = selectedItem Then
                         Exit Sub
                     End If
                     fMessege.Lmessage.Text = "The folder name is already exists"
+                    fMessege.ShowDialog()
                     ' Calls itself so the rename dialog opens again after a name clash.
                     RenameToolStripMenuItem_Click(sender, e)
                     Exit Sub
@@ -404,9 +405,9 @@ complete:
         If accepted = True Then
             Try
                 If My.Computer.FileSystem.FileExists(path + "\" + item + extension) = True Then
-                    ' Same backslash handling as the folder rename; an unchanged name exits
-                    ' without touching the file.
-                    If path + "\" + item + extension = selectedItem Or path + item + extension = selectedItem Then
+                    ' Joined as in the folder rename; an unchanged name exits without touching
+                    ' the file.
+                    If My.Computer.FileSystem.CombinePath(path, item + extension) = selectedItem Then
                         Exit Sub
                     End If
                     MsgBox("The file is already existing.")
