@@ -5,7 +5,14 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build TaldaTro.slnx -nologo -v quiet
 export MONO_IOMAP=all PATH="$PWD/stubs/bin:$PATH"
-cd tests/bin
-# The tests keep their settings and My Documents in a home of their own, new on every run.
-HOME=$(mktemp -d) xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.exe -parallel none -noshadow | tee /tmp/taldatro-tests.log
-awk '/Tests +Total:/ { gsub(",", ""); print $3 - $5 - $7 - $9 " passed, " $5 + $7 " failed" }' /tmp/taldatro-tests.log
+log=/tmp/taldatro-tests.log
+: > "$log"
+failed=0
+# Each test class runs in a process of its own: Mono's Windows Forms does not bear many windows on
+# many threads of one process. Its settings and My Documents are in a home of its own, new each time.
+for class in $(sed -n 's/^Public Class \([A-Za-z]*\).*/\1/p' tests/*.vb); do
+  (cd tests/bin && HOME=$(mktemp -d) xvfb-run -a -s "-screen 0 1280x1024x24" \
+    mono xunit.console.exe Tests.exe -class "Tests.$class" -parallel none -noshadow) | tee -a "$log" || failed=1
+done
+awk '/Tests +Total:/ { gsub(",", ""); t += $3; f += $5 + $7; s += $9 } END { print t - f - s " passed, " f " failed" }' "$log"
+exit "$failed"

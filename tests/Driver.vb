@@ -30,6 +30,8 @@ Module Driver
             Dim read = [step].StartsWith("?")
             Dim parts = [step].TrimStart("?"c, "~"c).Split("."c)
             Dim window = WaitFor(parts(0))
+            ' A person looks at a window a moment before acting on it.
+            Thread.Sleep(500)
             If Not read AndAlso parts(1) <> "close" Then
                 Dim target = window.Controls.Find(parts(1), True)(0)
                 While Not target.Enabled

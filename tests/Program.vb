@@ -26,12 +26,18 @@ Module Program
 
     ''' <summary>Runs an action on the window's own thread and waits for it.</summary>
     Sub OnUI(ByVal window As Form, ByVal action As Action)
-        window.Invoke(action)
+        Dim pending = window.BeginInvoke(action)
+        If Not pending.AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("the window did not answer")
+        window.EndInvoke(pending)
     End Sub
 
-    ''' <summary>Clicks a control as a person would, shown or not.</summary>
+    ''' <summary>Clicks a control as a person would, shown or not, on its window's thread.</summary>
     Sub Click(ByVal window As Form, ByVal target As Control)
-        window.Invoke(New Action(Sub() target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})))
+        OnUI(window, Sub() Press(target))
+    End Sub
+
+    Sub Press(ByVal target As Object)
+        target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Starts an action on the window's thread without waiting, for one that opens a dialog.</summary>
@@ -50,6 +56,10 @@ Module Program
     End Function
 
     Sub Close(ByVal window As Form)
-        window.Invoke(New Action(AddressOf window.Close))
+        window.BeginInvoke(New Action(AddressOf window.Close))
+        For i As Integer = 1 To 300
+            If window.IsDisposed Then Exit For
+            Thread.Sleep(100)
+        Next
     End Sub
 End Module

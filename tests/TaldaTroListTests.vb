@@ -24,16 +24,16 @@ Public Class TaldaTroListTests
         Return panel.Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray()
     End Function
 
-    ''' <summary>Answers a message box with the given title by its Yes button.</summary>
+    ''' <summary>
+    ''' Answers a message box with the given title by its default button, Yes, as a person at the
+    ''' keyboard would: Mono does not list message boxes among the open forms. Controls are X
+    ''' windows too, so only windows of the screen's top level are searched.
+    ''' </summary>
     Private Shared Sub AnswerYes(ByVal title As String)
-        Dim box As Form = Nothing
-        For i As Integer = 1 To 100
-            box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = title AndAlso f.Visible)
-            If box IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Program.OnUI(box, Sub() box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick())
-        Threading.Thread.Sleep(300)
+        Threading.Thread.Sleep(1000)
+        Dim keys = Process.Start(New ProcessStartInfo("xdotool", "search --sync --maxdepth 1 --name """ & title & """ windowfocus --sync key Return") With {.UseShellExecute = False})
+        Assert.True(keys.WaitForExit(20000))
+        Threading.Thread.Sleep(500)
     End Sub
 
     <Fact>
@@ -57,14 +57,14 @@ Public Class TaldaTroListTests
                                  window.tabC.SelectedIndex = 0
                                  window.ItemRightCLickMenu.Tag = folder
                              End Sub)
-        Program.Trigger(window, Sub() window.ToolStripMenuItem27.PerformClick())
+        Program.Trigger(window, Sub() Program.Press(window.ToolStripMenuItem27))
         Dim confirm = Program.Dialog("fConfirm")
         Program.OnUI(confirm, Sub() CType(confirm.Controls.Find("bOk", True)(0), Button).PerformClick())
         Threading.Thread.Sleep(300)
         Assert.DoesNotContain(folder, favourites.Cast(Of String))
         Assert.DoesNotContain(name, Names(window.OPPanelFavo))
 
-        Program.Trigger(window, Sub() window.bClearFavo.PerformClick())
+        Program.Trigger(window, Sub() Program.Press(window.bClearFavo))
         AnswerYes("My favorites")
         Assert.Empty(favourites)
         Assert.Empty(Names(window.OPPanelFavo))
@@ -83,7 +83,7 @@ Public Class TaldaTroListTests
         Assert.Equal(folder, recents(0))
         Open(folder)
         Assert.Equal(IO.Path.GetFileName(folder), Names(window.OPPanelRecent)(0))
-        Program.Trigger(window, Sub() window.bClearRecents.PerformClick())
+        Program.Trigger(window, Sub() Program.Press(window.bClearRecents))
         AnswerYes("Recently browsed")
         Assert.Empty(Names(window.OPPanelRecent))
     End Sub
