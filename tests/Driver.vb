@@ -29,7 +29,7 @@ Module Driver
             End If
             Dim read = [step].StartsWith("?")
             Dim parts = [step].TrimStart("?"c, "~"c).Split("."c)
-            Dim window = WaitFor(parts(0))
+            Dim window = Program.Dialog(parts(0))
             ' A person looks at a window a moment before acting on it.
             Thread.Sleep(500)
             If Not read AndAlso parts(1) <> "close" Then
@@ -56,15 +56,4 @@ Module Driver
             CType(target, Button).PerformClick()
         End If
     End Sub
-
-    Private Function WaitFor(ByVal name As String) As Form
-        For i As Integer = 1 To 300
-            Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible)
-            If shown IsNot Nothing Then Return shown
-            Thread.Sleep(100)
-        Next
-        Console.WriteLine("no window " & name)
-        Environment.Exit(3)
-        Return Nothing
-    End Function
 End Module

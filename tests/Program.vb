@@ -45,9 +45,9 @@ Module Program
         window.BeginInvoke(action)
     End Sub
 
-    ''' <summary>Waits for a shown dialog of the given form name and hands it back.</summary>
+    ''' <summary>Waits for a shown window of the given form name and hands it back.</summary>
     Function Dialog(ByVal name As String) As Form
-        For i As Integer = 1 To 100
+        For i As Integer = 1 To 300
             Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible)
             If shown IsNot Nothing Then Return shown
             Thread.Sleep(100)
