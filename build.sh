@@ -4,6 +4,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build TaldaTro.slnx -nologo -v quiet
+# The registry stand-in writes this machine's programs into Mono's registry (stubs/OpenWithRegistry).
+mono out/stubs/OpenWithRegistry.exe
 export MONO_IOMAP=all PATH="$PWD/stubs/bin:$PATH"
 log=/tmp/taldatro-tests.log
 : > "$log"

@@ -36,6 +36,11 @@ Module Program
         OnUI(window, Sub() Press(target))
     End Sub
 
+    ''' <summary>Releases the right mouse button over a control, which opens its context menu.</summary>
+    Sub RightClick(ByVal window As Form, ByVal target As Control)
+        OnUI(window, Sub() target.GetType().GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)}))
+    End Sub
+
     Sub Press(ByVal target As Object)
         target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
@@ -54,6 +59,21 @@ Module Program
         Next
         Throw New TimeoutException("no dialog " & name)
     End Function
+
+    ''' <summary>
+    ''' Answers a window of the given title, typing the text if one is given, with Return (its default
+    ''' button), as a person at the keyboard would: Mono does not list message boxes and file dialogs
+    ''' among the open forms. Controls are X windows too, so only top-level windows are searched.
+    ''' </summary>
+    Sub Answer(ByVal title As String, Optional ByVal text As String = "")
+        Thread.Sleep(1000)
+        Dim typing = If(text = "", "", " type --delay 50 """ & text & """")
+        For Each keys In {"search --sync --onlyvisible --maxdepth 1 --name """ & title & """ windowfocus --sync" & typing, "key Return"}
+            Dim xdotool = Process.Start(New ProcessStartInfo("xdotool", keys) With {.UseShellExecute = False})
+            If Not xdotool.WaitForExit(20000) Then Throw New TimeoutException("no window " & title)
+        Next
+        Thread.Sleep(500)
+    End Sub
 
     Sub Close(ByVal window As Form)
         window.BeginInvoke(New Action(AddressOf window.Close))

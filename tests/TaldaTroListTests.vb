@@ -24,18 +24,6 @@ Public Class TaldaTroListTests
         Return panel.Controls.Cast(Of Control).Select(Function(c) c.Text).ToArray()
     End Function
 
-    ''' <summary>
-    ''' Answers a message box with the given title by its default button, Yes, as a person at the
-    ''' keyboard would: Mono does not list message boxes among the open forms. Controls are X
-    ''' windows too, so only windows of the screen's top level are searched.
-    ''' </summary>
-    Private Shared Sub AnswerYes(ByVal title As String)
-        Threading.Thread.Sleep(1000)
-        Dim keys = Process.Start(New ProcessStartInfo("xdotool", "search --sync --maxdepth 1 --name """ & title & """ windowfocus --sync key Return") With {.UseShellExecute = False})
-        Assert.True(keys.WaitForExit(20000))
-        Threading.Thread.Sleep(500)
-    End Sub
-
     <Fact>
     Public Sub FavouritesAddOnceOpenRemoveAndClear()
         Open(folder)
@@ -65,7 +53,7 @@ Public Class TaldaTroListTests
         Assert.DoesNotContain(name, Names(window.OPPanelFavo))
 
         Program.Trigger(window, Sub() Program.Press(window.bClearFavo))
-        AnswerYes("My favorites")
+        Program.Answer("My favorites")
         Assert.Empty(favourites)
         Assert.Empty(Names(window.OPPanelFavo))
     End Sub
@@ -84,7 +72,7 @@ Public Class TaldaTroListTests
         Open(folder)
         Assert.Equal(IO.Path.GetFileName(folder), Names(window.OPPanelRecent)(0))
         Program.Trigger(window, Sub() Program.Press(window.bClearRecents))
-        AnswerYes("Recently browsed")
+        Program.Answer("Recently browsed")
         Assert.Empty(Names(window.OPPanelRecent))
     End Sub
 

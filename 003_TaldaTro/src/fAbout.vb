@@ -13,7 +13,7 @@ Public Class fAbout
         Me.lProduct.Text = ": " & My.Application.Info.ProductName
         Me.lVersion.Text = ": " & My.Application.Info.Version.ToString
         Me.lcopyright.Text = My.Application.Info.Copyright
-        Dim math As Double = My.Application.Info.WorkingSet
+        Dim math As Double = Process.GetCurrentProcess.WorkingSet64
         If math < 1024 Then
             Me.lSize.Text = math.ToString
             If lSize.Text.Length > 5 Then
@@ -53,7 +53,7 @@ Public Class fAbout
     ''' </summary>
     Private Sub bSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSize.Click
 
-        Dim math As Double = My.Application.Info.WorkingSet
+        Dim math As Double = Process.GetCurrentProcess.WorkingSet64
         If math < 1024 Then
             Me.lSize.Text = math.ToString
             ' Keeps the first five characters, which truncates rather than rounds: 48.234375

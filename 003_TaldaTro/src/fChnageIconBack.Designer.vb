@@ -270,7 +270,6 @@ Partial Class fChnageIconBack
         '
         Me.bBack.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.bBack.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bBack.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.bBack.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.bBack.Location = New System.Drawing.Point(253, 123)
         Me.bBack.Name = "bBack"

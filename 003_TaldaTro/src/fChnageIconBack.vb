@@ -186,8 +186,9 @@ Public Class fChnageIconBack
         ElseIf rbDefault.Checked = True Then
             Try
                 ' Failures such as a missing icon.ico are ignored, so going back to the default
-                ' works for folders that never had a custom icon.
-                My.Computer.FileSystem.DeleteFile(path & "\Folder settings\" & "icon.ico", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                ' works for folders that never had a custom icon. The form with a cancel option
+                ' is used because Mono's three-argument DeleteFile looks for a directory.
+                My.Computer.FileSystem.DeleteFile(path & "\Folder settings\" & "icon.ico", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
             Catch ex As Exception
 
             End Try
@@ -207,12 +208,12 @@ Public Class fChnageIconBack
         ElseIf rbNone.Checked = True Then
             Try
                 ' Both names are removed because the load step accepts either one.
-                My.Computer.FileSystem.DeleteFile(path & "\Folder settings\" & "background.jpg", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(path & "\Folder settings\" & "background.jpg", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
             Catch ex As Exception
 
             End Try
             Try
-                My.Computer.FileSystem.DeleteFile(path & "\Folder settings\" & "background.bmp", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(path & "\Folder settings\" & "background.bmp", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
             Catch ex As Exception
 
             End Try

@@ -170,7 +170,7 @@ Public Class fOpenWith
                 Try
                     ' A missing character makes IndexOf return -1 and Remove throw, which leaves
                     ' the string as it was. For example, "C:\App\app.exe" "%1" becomes
-                    ' C:\App\app.exe followed by a trailing space.
+                    ' C:\App\app.exe followed by a space, which Trim drops below.
                     progra = progra.Remove(progra.IndexOf("%"), progra.Length - progra.IndexOf("%"))
                 Catch ex As Exception
 
@@ -184,7 +184,7 @@ Public Class fOpenWith
                 subkey = subkey.Replace(".EXE", "")
 
                 Dim butn As New Button
-                butn.Tag = progra
+                butn.Tag = progra.Trim()
                 butn.Width = 160
                 butn.Height = 50
                 butn.Font = My.Settings.ItemFont

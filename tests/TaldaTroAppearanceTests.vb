@@ -1,0 +1,81 @@
+Imports Xunit
+
+''' <summary>
+''' A folder's look: its icon, its background and picture thumbnails, on TaldaTro's real main window.
+''' Pictures load in the background and report back through the first window thread of a process
+''' under Mono, so each such test has a class, and so a process, of its own.
+''' </summary>
+Public Class TaldaTroAppearanceTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Files.NewFolder("a.txt", "sub/inner.txt")
+    Private ReadOnly window As TaldaTro.fMain
+
+    Public Sub New()
+        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Program.Close(window)
+    End Sub
+
+    Private Function Item(ByVal name As String) As String
+        Return IO.Path.Combine(folder, name)
+    End Function
+
+    Private Function Tile(ByVal name As String) As Button
+        Threading.Thread.Sleep(600)
+        Dim found As Button = Nothing
+        Program.OnUI(window, Sub() found = window.PanelFolder.Controls.Cast(Of Button).First(Function(b) b.Text = name))
+        Return found
+    End Function
+
+    Private Sub SelectTile(ByVal name As String)
+        Program.Click(window, Tile(name))
+    End Sub
+
+    <Fact>
+    Public Sub FolderAppearanceWritesIconAndBackgroundThatTheViewShowsAndNoneRemoves()
+        Dim picture = Item("pic.png")
+        Using bitmap As New Bitmap(8, 8)
+            bitmap.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Dim settings = Item("sub/Folder settings")
+        SelectTile("sub")
+        Program.Trigger(window, Sub() window.FolderAppearanceToolStripMenuItem.PerformClick())
+        Dim look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
+        Program.OnUI(look, Sub() look.rbAnyIco.Checked = True)
+        Program.Trigger(look, Sub() Program.Press(look.bconBrowse))
+        Program.Answer("^Open$", IO.Path.Combine(Application.StartupPath, "icons", "1.ico"))
+        Program.OnUI(look, Sub() look.rbBack.Checked = True)
+        Program.Trigger(look, Sub() Program.Press(look.bBack))
+        Program.Answer("^Open$", picture)
+        Program.OnUI(look, Sub() look.bOK.PerformClick())
+        Assert.True(IO.File.Exists(IO.Path.Combine(settings, "icon.ico")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(settings, "background.jpg")))
+        Assert.Equal(48, Tile("sub").Image.Width)
+        Program.OnUI(window, Sub() window.chkBackground.Checked = True)
+        Program.OnUI(window, Sub()
+                                 window.cmbAdd.Text = Item("sub")
+                                 window.bGo.PerformClick()
+                             End Sub)
+        Dim background As Image = Nothing
+        For i As Integer = 1 To 50
+            Threading.Thread.Sleep(100)
+            Program.OnUI(window, Sub() background = window.PanelFolder.BackgroundImage)
+            If background IsNot Nothing Then Exit For
+        Next
+        Assert.NotNull(background)
+        Program.Click(window, window.bUp)
+        SelectTile("sub")
+        Program.Trigger(window, Sub() window.FolderAppearanceToolStripMenuItem.PerformClick())
+        look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
+        Program.OnUI(look, Sub()
+                               look.rbDefault.Checked = True
+                               look.rbNone.Checked = True
+                               look.bOK.PerformClick()
+                           End Sub)
+        Assert.Empty(IO.Directory.GetFiles(settings))
+    End Sub
+
+End Class
