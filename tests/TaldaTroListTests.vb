@@ -87,4 +87,68 @@ Public Class TaldaTroListTests
         Next
         Assert.Equal({"Help.exe /Main", "Help.exe /Search"}, IO.File.ReadAllLines(log))
     End Sub
+
+    Private Function Manage(ByVal menu As ToolStripMenuItem) As TaldaTro.fManage
+        Program.Trigger(window, Sub() menu.PerformClick())
+        Return CType(Program.Dialog("fManage"), TaldaTro.fManage)
+    End Function
+
+    Private Shared Function Listed(ByVal manage As TaldaTro.fManage) As String()
+        Dim items As String() = Nothing
+        Program.OnUI(manage, Sub() items = manage.ListB.Items.Cast(Of String).ToArray())
+        Return items
+    End Function
+
+    <Fact>
+    Public Sub ManageClipboardAddsRemovesSwitchesToMoveAndSavesBack()
+        Open(folder)
+        Dim second = IO.Path.Combine(folder, "b.txt")
+        IO.File.WriteAllText(second, "b")
+        Program.Click(window, window.PanelFolder.Controls.Cast(Of Button).First(Function(b) b.Text = "a.txt"))
+        Program.Click(window, window.bCopy)
+        Dim manage = Me.Manage(window.ManageClipboardToolStripMenuItem)
+        Assert.Equal({IO.Path.Combine(folder, "a.txt")}, Listed(manage))
+        Assert.EndsWith("Copy list", manage.Text)
+        Program.Trigger(manage, Sub() manage.bAddFile.PerformClick())
+        Program.Answer("Open", second)
+        Assert.Equal({IO.Path.Combine(folder, "a.txt"), second}, Listed(manage))
+        Program.Trigger(manage, Sub() manage.bDel.PerformClick())
+        Dim message = CType(Program.Dialog("fMessege"), TaldaTro.fMessege)
+        Program.OnUI(message, Sub()
+                                  Assert.Equal("Please select an item to remove", message.Lmessage.Text)
+                                  message.bOk.PerformClick()
+                              End Sub)
+        Program.OnUI(manage, Sub()
+                                 manage.ListB.SelectedIndex = 0
+                                 manage.bDel.PerformClick()
+                             End Sub)
+        Program.Trigger(manage, Sub() manage.bChange.PerformClick())
+        Program.Answer("Change type")
+        Assert.Equal("move", IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Alrotro", "FS.sni")))
+        Program.OnUI(manage, Sub() manage.Bsave.PerformClick())
+        Program.OnUI(window, Sub() Assert.Equal({second}, Clipboard.GetFileDropList().Cast(Of String)))
+    End Sub
+
+    <Fact>
+    Public Sub ManageFavouritesAndRecentsSaveTheirListsAndTheWindowShowsThem()
+        Dim other = Files.NewFolder()
+        TaldaTro.My.MySettings.Default.FavoList.Clear()
+        TaldaTro.My.MySettings.Default.FavoList.AddRange({folder, other})
+        Open(folder)
+        Dim manage = Me.Manage(window.ManageFavouritesToolStripMenuItem)
+        Assert.Equal({folder, other}, Listed(manage))
+        Program.OnUI(manage, Sub()
+                                 manage.ListB.SelectedIndex = 0
+                                 manage.bDel.PerformClick()
+                                 manage.Bsave.PerformClick()
+                             End Sub)
+        Assert.Equal({other}, TaldaTro.My.MySettings.Default.FavoList.Cast(Of String))
+        Assert.Equal({IO.Path.GetFileName(other)}, Names(window.OPPanelFavo))
+        manage = Me.Manage(window.ManageRecentsToolStripMenuItem)
+        Program.Trigger(manage, Sub() manage.BDelHis.PerformClick())
+        Program.Answer("Clear list")
+        Program.OnUI(manage, Sub() manage.Bsave.PerformClick())
+        Assert.Empty(TaldaTro.My.MySettings.Default.RecentList)
+        Assert.Empty(Names(window.OPPanelRecent))
+    End Sub
 End Class

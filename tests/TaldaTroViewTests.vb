@@ -198,4 +198,39 @@ Public Class TaldaTroViewTests
                              End Sub)
         Assert.Equal({"inner.txt"}, Tiles().Select(Function(b) b.Text))
     End Sub
+
+    <Fact>
+    Public Sub FolderIconComesFromDesktopIniAndTheProgressBarCountsTheItems()
+        Dim folder = Files.NewFolder("plain/a.txt", "marked/a.txt", "note.txt")
+        IO.File.WriteAllText(IO.Path.Combine(folder, "marked", "Desktop.ini"), "[.ShellClassInfo]" & vbCrLf & "IconIndex=2" & vbCrLf)
+        Open(folder)
+        Assert.Equal(48, Tile("marked").Image.Width)
+        Assert.Equal(16, Tile("plain").Image.Width)
+        Program.OnUI(window, Sub()
+                                 Assert.Equal(3, window.pPro.Maximum)
+                                 Assert.False(window.pPro.Visible)
+                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenOpensTheSelectedFolder()
+        Dim folder = Files.NewFolder("sub/inner.txt")
+        Open(folder)
+        Program.Click(window, Tile("sub"))
+        Program.Click(window, window.bExecute)
+        Assert.Equal(IO.Path.Combine(folder, "sub"), Shown())
+    End Sub
+
+    <Fact>
+    Public Sub PasteIsEnabledWhileTheClipboardHoldsFiles()
+        Open(Files.NewFolder("a.txt"))
+        Dim pasteAfterTick = Function(files As String())
+                                 Program.OnUI(window, Sub() If files.Length = 0 Then Clipboard.Clear() Else Clipboard.SetFileDropList(New Specialized.StringCollection From {files(0)}))
+                                 Threading.Thread.Sleep(1500)
+                                 Program.Click(window, window.bDeselect)
+                                 Return window.bPaste.Enabled
+                             End Function
+        Assert.True(pasteAfterTick({IO.Path.Combine(Shown(), "a.txt")}))
+        Assert.False(pasteAfterTick({}))
+    End Sub
 End Class
