@@ -233,4 +233,28 @@ Public Class TaldaTroViewTests
         Assert.True(pasteAfterTick({IO.Path.Combine(Shown(), "a.txt")}))
         Assert.False(pasteAfterTick({}))
     End Sub
+
+    <Fact>
+    Public Sub FiltersByNameExtensionSizeAllTogetherAndClear()
+        Dim folder = Files.NewFolder("report.txt", "notes.md", "sub/inner.txt")
+        IO.File.WriteAllBytes(IO.Path.Combine(folder, "big.bin"), New Byte(600 * 1024) {})
+        Open(folder)
+        Dim shownAfter = Function(change As Action)
+                             Dim names As String() = Nothing
+                             Program.OnUI(window, Sub()
+                                                      change()
+                                                      names = window.PanelFolder.Controls.Cast(Of Button).Where(Function(b) b.Visible).Select(Function(b) b.Text).OrderBy(Function(n) n).ToArray()
+                                                  End Sub)
+                             Return names
+                         End Function
+        Assert.Equal({"report.txt"}, shownAfter(Sub() window.txtFiltFileName.Text = "rep"))
+        Assert.Equal({"notes.md"}, shownAfter(Sub() window.txtFilterExten.Text = ".md"))
+        Assert.Equal({"big.bin"}, shownAfter(Sub() window.cmbFileSize.SelectedIndex = 2))
+        Assert.Equal({"big.bin"}, shownAfter(Sub()
+                                                 window.txtFiltFileName.Text = "b"
+                                                 window.txtFilterExten.Text = ""
+                                                 Program.Press(window.bFilterAll)
+                                             End Sub))
+        Assert.Equal(4, shownAfter(Sub() Program.Press(window.bClarFilters)).Length)
+    End Sub
 End Class
