@@ -2,23 +2,33 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' Test helper process: runs the clipboard stand-in, and through it Copier.exe's own start, in
-''' this process, while a script works Copier's windows as a person would. Each step waits for a
-''' shown window of the form it names: "fConfirm.bReplace" clicks a button, "fConfirm.chkReplace"
-''' ticks a box, "fMain.close" closes the window, "~fMain.bStop" waits until that control is
-''' enabled, "?fMain.Height" writes a value to the output and "wait:500" pauses. Forms and controls are found by name, for Copier.exe is loaded from out/.
-''' Use: Tests.exe step [step ...] -- stand-in arguments
+''' Test helper process: runs the clipboard stand-in, and through it Copier.exe's own start, or
+''' TaldaTro's own start when the part's arguments begin with TaldaTro.exe, in this process, while
+''' a script works the windows as a person would. Each step waits for a shown window of the form it
+''' names: "fConfirm.bReplace" clicks a button or menu item, "fConfirm.chkReplace" ticks a box,
+''' "fMain.close" closes the window, "~fMain.bStop" waits until that control is enabled,
+''' "?fMain.Height" writes a value to the output and "wait:500" pauses. Forms and controls are
+''' found by name, for Copier.exe is loaded from out/.
+''' Use: Tests.exe step [step ...] -- stand-in arguments | TaldaTro.exe argument
 ''' </summary>
 Module Driver
 
     <STAThread()>
     Sub Main(ByVal args As String())
+        ' A part that starts its own program again (TaldaTro's new window, a restart) starts this
+        ' one here: it says so in the stand-ins' log and ends.
+        If Environment.GetEnvironmentVariable("TESTS_DRIVER_RUNNING") IsNot Nothing Then
+            IO.File.AppendAllText(Environment.GetEnvironmentVariable("TALDATRO_STUB_LOG"), "Tests.exe " & String.Join(" ", args) & vbLf)
+            Return
+        End If
+        Environment.SetEnvironmentVariable("TESTS_DRIVER_RUNNING", "1")
         Dim split As Integer = Array.IndexOf(args, "--")
         Dim steps = args.Take(split).ToArray()
         Dim script As New Thread(Sub() RunSteps(steps)) With {.IsBackground = True}
         script.Start()
-        Dim stub = Assembly.LoadFrom(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "out", "stubs", "ClipboardHand.exe"))
-        stub.EntryPoint.Invoke(Nothing, New Object() {args.Skip(split + 1).ToArray()})
+        Dim part = args.Skip(split + 1).ToArray()
+        Dim start = If(part.FirstOrDefault() = "TaldaTro.exe", GetType(TaldaTro.fMain).Assembly, Assembly.LoadFrom(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "out", "stubs", "ClipboardHand.exe")))
+        start.EntryPoint.Invoke(Nothing, New Object() {If(part.FirstOrDefault() = "TaldaTro.exe", part.Skip(1).ToArray(), part)})
     End Sub
 
     Private Sub RunSteps(ByVal steps As String())
@@ -32,20 +42,23 @@ Module Driver
             Dim window = Program.Dialog(parts(0))
             ' A person looks at a window a moment before acting on it.
             Thread.Sleep(500)
-            If Not read AndAlso parts(1) <> "close" Then
+            If Not read AndAlso parts(1) <> "close" AndAlso window.Controls.Find(parts(1), True).Length > 0 Then
                 Dim target = window.Controls.Find(parts(1), True)(0)
                 While Not target.Enabled
                     Thread.Sleep(20)
                 End While
             End If
-            If Not [step].StartsWith("~") Then window.Invoke(New Action(Sub() Act(window, parts, read)))
+            ' A click that opens a modal window must not hold this script up, so only reads wait.
+            If read Then window.Invoke(New Action(Sub() Act(window, parts, read)))
+            If Not read AndAlso Not [step].StartsWith("~") Then window.BeginInvoke(New Action(Sub() Act(window, parts, read)))
             Thread.Sleep(300)
         Next
     End Sub
 
     Private Sub Act(ByVal window As Form, ByVal parts As String(), ByVal read As Boolean)
         Dim found = window.Controls.Find(parts(1), True)
-        Dim target As Object = If(found.Length = 0, window, found(0))
+        Dim item = window.GetType().GetProperty(parts(1), BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim target As Object = If(found.Length > 0, found(0), If(read OrElse item Is Nothing, window, item.GetValue(window)))
         If read Then
             Console.WriteLine(String.Join(".", parts) & "=" & CallByName(target, parts.Last(), CallType.Get).ToString())
         ElseIf parts(1) = "close" Then
@@ -53,7 +66,7 @@ Module Driver
         ElseIf TypeOf target Is CheckBox Then
             CType(target, CheckBox).Checked = True
         Else
-            CType(target, Button).PerformClick()
+            Program.Press(target)
         End If
     End Sub
 End Module

@@ -73,4 +73,19 @@ Public Class TaldaTroTests
         Assert.True(run.WaitForExit(30000))
         Assert.Equal({"explorer shell:nowhere"}, LogLines(log, 1))
     End Sub
+
+    <Fact>
+    Public Sub NewWindowAndRestartStartTaldaTroAgain()
+        Dim log = StubLog()
+        Dim folder = Files.NewFolder("a.txt")
+        ' Without the stand-ins on the PATH, perfmon is missing and Button9 shows the error dialog.
+        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ fMain.NewToolStripMenuItem wait:2000 fMain.Button9 fMessege.Button1 -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False}
+        info.EnvironmentVariables("HOME") = Files.NewFolder()
+        info.EnvironmentVariables("PATH") = "/usr/bin:/bin"
+        Dim run = Process.Start(info)
+        Dim lines = LogLines(log, 2)
+        run.Kill()
+        Assert.Equal("Tests.exe " & folder, lines(0))
+        Assert.EndsWith("-- TaldaTro.exe " & folder, lines(1))
+    End Sub
 End Class
