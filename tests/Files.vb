@@ -35,4 +35,22 @@ Module Files
         End If
         Return output.Result
     End Function
+
+    ''' <summary>Points the Windows program stand-ins of stubs/bin at a log of this test's own.</summary>
+    Function StubLog() As String
+        Dim log = IO.Path.Combine(NewFolder(), "stubs.log")
+        Environment.SetEnvironmentVariable("TALDATRO_STUB_LOG", log)
+        Return log
+    End Function
+
+    ''' <summary>Waits for the stand-ins' log and hands back, and clears, the last command line in it.</summary>
+    Function Started(ByVal log As String) As String
+        For i As Integer = 1 To 50
+            If IO.File.Exists(log) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Dim line = IO.File.ReadAllLines(log).Last()
+        IO.File.Delete(log)
+        Return line
+    End Function
 End Module

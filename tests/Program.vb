@@ -24,6 +24,18 @@ Module Program
         Throw New TimeoutException("no window was shown")
     End Function
 
+    ''' <summary>Finds TaldaTro's tile of the given name once the folder view has settled.</summary>
+    Function Tile(ByVal window As TaldaTro.fMain, ByVal name As String) As Button
+        Thread.Sleep(600)
+        Dim found As Button = Nothing
+        OnUI(window, Sub() found = window.PanelFolder.Controls.Cast(Of Button).First(Function(b) b.Text = name))
+        Return found
+    End Function
+
+    Sub SelectTile(ByVal window As TaldaTro.fMain, ByVal name As String)
+        Click(window, Tile(window, name))
+    End Sub
+
     ''' <summary>Runs an action on the window's own thread and waits for it.</summary>
     Sub OnUI(ByVal window As Form, ByVal action As Action)
         Dim pending = window.BeginInvoke(action)

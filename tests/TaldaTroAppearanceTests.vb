@@ -23,17 +23,6 @@ Public Class TaldaTroAppearanceTests
         Return IO.Path.Combine(folder, name)
     End Function
 
-    Private Function Tile(ByVal name As String) As Button
-        Threading.Thread.Sleep(600)
-        Dim found As Button = Nothing
-        Program.OnUI(window, Sub() found = window.PanelFolder.Controls.Cast(Of Button).First(Function(b) b.Text = name))
-        Return found
-    End Function
-
-    Private Sub SelectTile(ByVal name As String)
-        Program.Click(window, Tile(name))
-    End Sub
-
     <Fact>
     Public Sub FolderAppearanceWritesIconAndBackgroundThatTheViewShowsAndNoneRemoves()
         Dim picture = Item("pic.png")
@@ -41,7 +30,7 @@ Public Class TaldaTroAppearanceTests
             bitmap.Save(picture, Imaging.ImageFormat.Png)
         End Using
         Dim settings = Item("sub/Folder settings")
-        SelectTile("sub")
+        Program.SelectTile(window, "sub")
         Program.Trigger(window, Sub() window.FolderAppearanceToolStripMenuItem.PerformClick())
         Dim look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
         Program.OnUI(look, Sub() look.rbAnyIco.Checked = True)
@@ -53,7 +42,7 @@ Public Class TaldaTroAppearanceTests
         Program.OnUI(look, Sub() look.bOK.PerformClick())
         Assert.True(IO.File.Exists(IO.Path.Combine(settings, "icon.ico")))
         Assert.True(IO.File.Exists(IO.Path.Combine(settings, "background.jpg")))
-        Assert.Equal(48, Tile("sub").Image.Width)
+        Assert.Equal(48, Program.Tile(window, "sub").Image.Width)
         Program.OnUI(window, Sub() window.chkBackground.Checked = True)
         Program.OnUI(window, Sub()
                                  window.cmbAdd.Text = Item("sub")
@@ -67,7 +56,7 @@ Public Class TaldaTroAppearanceTests
         Next
         Assert.NotNull(background)
         Program.Click(window, window.bUp)
-        SelectTile("sub")
+        Program.SelectTile(window, "sub")
         Program.Trigger(window, Sub() window.FolderAppearanceToolStripMenuItem.PerformClick())
         look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
         Program.OnUI(look, Sub()

@@ -5,11 +5,10 @@ Public Class TaldaTroDialogTests
     Implements IDisposable
 
     Private ReadOnly folder As String = Files.NewFolder("a.txt", "b.txt", "sub/inner.txt")
-    Private ReadOnly log As String = IO.Path.Combine(Files.NewFolder(), "stubs.log")
+    Private ReadOnly log As String = Files.StubLog()
     Private ReadOnly window As TaldaTro.fMain
 
     Public Sub New()
-        Environment.SetEnvironmentVariable("TALDATRO_STUB_LOG", log)
         window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
     End Sub
 
@@ -17,29 +16,8 @@ Public Class TaldaTroDialogTests
         Program.Close(window)
     End Sub
 
-    Private Function Tile(ByVal name As String) As Button
-        Threading.Thread.Sleep(600)
-        Dim found As Button = Nothing
-        Program.OnUI(window, Sub() found = window.PanelFolder.Controls.Cast(Of Button).First(Function(b) b.Text = name))
-        Return found
-    End Function
-
-    Private Sub SelectTile(ByVal name As String)
-        Program.Click(window, Tile(name))
-    End Sub
-
     Private Function Item(ByVal name As String) As String
         Return IO.Path.Combine(folder, name)
-    End Function
-
-    Private Function Started() As String
-        For i As Integer = 1 To 50
-            If IO.File.Exists(log) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Dim line = IO.File.ReadAllLines(log).Last()
-        IO.File.Delete(log)
-        Return line
     End Function
 
     Private Shared Function Buttons(ByVal dialog As Form, ByVal panel As Panel) As Button()
@@ -50,7 +28,7 @@ Public Class TaldaTroDialogTests
 
     <Fact>
     Public Sub PropertiesOfAFileShowItAndOkAppliesItsBoxes()
-        SelectTile("a.txt")
+        Program.SelectTile(window, "a.txt")
         Program.Trigger(window, Sub() window.PropertiesToolStripMenuItem1.PerformClick())
         Dim props = CType(Program.Dialog("fProperties"), TaldaTro.fProperties)
         Threading.Thread.Sleep(1500)
@@ -69,7 +47,7 @@ Public Class TaldaTroDialogTests
         Dim script = Item("run.sh")
         IO.File.WriteAllText(script, "touch '" & Item("opened") & "'" & vbLf)
         Program.Click(window, window.BRefresh)
-        Program.RightClick(window, Tile("run.sh"))
+        Program.RightClick(window, Program.Tile(window, "run.sh"))
         Program.Trigger(window, Sub() window.OpenWithMenus.DropDownItems.Cast(Of ToolStripItem).Last().PerformClick())
         Dim openWith = CType(Program.Dialog("fOpenWith"), TaldaTro.fOpenWith)
         Program.OnUI(openWith, Sub() openWith.tabC.SelectedIndex = 1)
@@ -85,7 +63,7 @@ Public Class TaldaTroDialogTests
         Next
         Assert.True(IO.File.Exists(Item("opened")))
         Program.OnUI(openWith, Sub() openWith.bCan.PerformClick())
-        Program.RightClick(window, Tile("run.sh"))
+        Program.RightClick(window, Program.Tile(window, "run.sh"))
         Program.OnUI(window, Sub() Assert.Equal("sh", window.OpenWithMenus.DropDownItems(0).Text))
     End Sub
 
@@ -143,14 +121,14 @@ Public Class TaldaTroDialogTests
 
     <Fact>
     Public Sub F1InEachDialogStartsHelpDeskWithItsTopic()
-        SelectTile("sub")
+        Program.SelectTile(window, "sub")
         For Each opened In {Tuple.Create(window.MyProgramsToolStripMenuItem, "fOpenWith", " /OpenWith"), Tuple.Create(window.OptionsToolStripMenuItem, "fSettings", " /Settings"),
                             Tuple.Create(window.ManageFavouritesToolStripMenuItem, "fManage", " /Favorites"), Tuple.Create(window.PropertiesToolStripMenuItem1, "fProperties", ""),
                             Tuple.Create(window.FolderAppearanceToolStripMenuItem, "fChnageIconBack", " /Appearance"), Tuple.Create(window.TipsAndLessonsToolStripMenuItem, "fWhatsNew", " /WhatsNew")}
             Program.Trigger(window, Sub() opened.Item1.PerformClick())
             Dim dialog = Program.Dialog(opened.Item2)
             PressF1(dialog)
-            Assert.Equal("Help.exe" & opened.Item3, Started())
+            Assert.Equal("Help.exe" & opened.Item3, Files.Started(log))
             Program.OnUI(dialog, AddressOf dialog.Close)
         Next
     End Sub
@@ -164,7 +142,7 @@ Public Class TaldaTroDialogTests
             Dim message = CType(Program.Dialog("fMessege"), TaldaTro.fMessege)
             Program.OnUI(message, Sub() Assert.Equal("Performance does not support your OS", message.Lmessage.Text))
             PressF1(message)
-            Assert.Equal("Help.exe /Error", Started())
+            Assert.Equal("Help.exe /Error", Files.Started(log))
             Program.OnUI(message, Sub() message.bOk.PerformClick())
         Finally
             Environment.SetEnvironmentVariable("PATH", path)

@@ -5,11 +5,10 @@ Public Class TaldaTroFileTests
     Implements IDisposable
 
     Private ReadOnly folder As String = Files.NewFolder("a.txt", "b.txt", "sub/inner.txt")
-    Private ReadOnly log As String = IO.Path.Combine(Files.NewFolder(), "stubs.log")
+    Private ReadOnly log As String = Files.StubLog()
     Private ReadOnly window As TaldaTro.fMain
 
     Public Sub New()
-        Environment.SetEnvironmentVariable("TALDATRO_STUB_LOG", log)
         window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
     End Sub
 
@@ -21,25 +20,8 @@ Public Class TaldaTroFileTests
         Return IO.Path.Combine(folder, name)
     End Function
 
-    Private Sub SelectTile(ByVal name As String)
-        Threading.Thread.Sleep(600)
-        Dim tile As Button = Nothing
-        Program.OnUI(window, Sub() tile = window.PanelFolder.Controls.Cast(Of Button).First(Function(b) b.Text = name))
-        Program.Click(window, tile)
-    End Sub
-
     Private Shared Function Marker() As String
         Return IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Alrotro", "FS.sni"))
-    End Function
-
-    Private Function Started() As String
-        For i As Integer = 1 To 50
-            If IO.File.Exists(log) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Dim line = IO.File.ReadAllLines(log).Last()
-        IO.File.Delete(log)
-        Return line
     End Function
 
     ''' <summary>Answers the name dialog (fNewFolder) with a name and OK.</summary>
@@ -60,7 +42,7 @@ Public Class TaldaTroFileTests
 
     <Fact>
     Public Sub CopyAndCutPutTheSelectionOnTheClipboard()
-        SelectTile("a.txt")
+        Program.SelectTile(window, "a.txt")
         Program.Click(window, window.bCopy)
         Dim files As String() = Nothing
         Program.OnUI(window, Sub() files = Clipboard.GetFileDropList().Cast(Of String).ToArray())
@@ -72,19 +54,19 @@ Public Class TaldaTroFileTests
 
     <Fact>
     Public Sub PasteStartsCopierWithSwitchAndTarget()
-        SelectTile("a.txt")
+        Program.SelectTile(window, "a.txt")
         Program.Click(window, window.bCopy)
         Program.Click(window, window.bDeselect)
         Program.Click(window, window.bPaste)
-        Assert.Equal("Copier.exe /nc " & folder, Started())
-        SelectTile("a.txt")
+        Assert.Equal("Copier.exe /nc " & folder, Files.Started(log))
+        Program.SelectTile(window, "a.txt")
         Program.Click(window, window.bCut)
         Program.Click(window, window.bDeselect)
         Program.Click(window, window.bPaste)
-        Assert.Equal("Copier.exe /nm " & folder, Started())
-        SelectTile("sub")
+        Assert.Equal("Copier.exe /nm " & folder, Files.Started(log))
+        Program.SelectTile(window, "sub")
         Program.Click(window, window.bPasteAfter)
-        Assert.Equal("Copier.exe /ac " & Item("sub"), Started())
+        Assert.Equal("Copier.exe /ac " & Item("sub"), Files.Started(log))
     End Sub
 
     <Fact>
@@ -92,7 +74,7 @@ Public Class TaldaTroFileTests
         Dim other = Files.NewFolder("dropped.txt")
         Dim data As New DataObject(DataFormats.FileDrop, {IO.Path.Combine(other, "dropped.txt")})
         Program.OnUI(window, Sub() GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window.PanelFolder, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)}))
-        Assert.Equal("Copier.exe /nc " & folder, Started())
+        Assert.Equal("Copier.exe /nc " & folder, Files.Started(log))
     End Sub
 
     <Fact>
@@ -106,18 +88,18 @@ Public Class TaldaTroFileTests
 
     <Fact>
     Public Sub RenameKeepsTheFileExtensionAndAsksAgainOnAClash()
-        SelectTile("a.txt")
+        Program.SelectTile(window, "a.txt")
         Program.Trigger(window, Sub() window.RenameToolStripMenuItem1.PerformClick())
         Answer("renamed")
         Assert.True(IO.File.Exists(Item("renamed.txt")))
 
-        SelectTile("sub")
+        Program.SelectTile(window, "sub")
         Program.Trigger(window, Sub() window.RenameToolStripMenuItem1.PerformClick())
         Answer("sub")
         Assert.True(IO.Directory.Exists(Item("sub")))
         IO.Directory.CreateDirectory(Item("taken"))
         Threading.Thread.Sleep(1500)
-        SelectTile("sub")
+        Program.SelectTile(window, "sub")
         Program.Trigger(window, Sub() window.RenameToolStripMenuItem1.PerformClick())
         Answer("taken")
         Confirm("fMessege")
@@ -128,15 +110,15 @@ Public Class TaldaTroFileTests
 
     <Fact>
     Public Sub DeleteRemovesSelectedItemsAfterConfirming()
-        SelectTile("a.txt")
+        Program.SelectTile(window, "a.txt")
         Program.Trigger(window, Sub() window.DeleteToolStripMenuItem1.PerformClick())
         Confirm("fConfirm")
         Assert.False(IO.File.Exists(Item("a.txt")))
 
         Threading.Thread.Sleep(1500)
         Program.OnUI(window, Sub() window.chkMulty.Checked = True)
-        SelectTile("b.txt")
-        SelectTile("sub")
+        Program.SelectTile(window, "b.txt")
+        Program.SelectTile(window, "sub")
         Program.Trigger(window, Sub() window.DeleteToolStripMenuItem.PerformClick())
         Confirm("fConfirm")
         Assert.False(IO.File.Exists(Item("b.txt")))

@@ -5,12 +5,8 @@ Public Class TaldaTroListTests
     Implements IDisposable
 
     Private ReadOnly folder As String = Files.NewFolder("a.txt")
-    Private ReadOnly log As String = IO.Path.Combine(Files.NewFolder(), "stubs.log")
+    Private ReadOnly log As String = Files.StubLog()
     Private window As TaldaTro.fMain
-
-    Public Sub New()
-        Environment.SetEnvironmentVariable("TALDATRO_STUB_LOG", log)
-    End Sub
 
     Private Sub Open(ByVal ParamArray args As String())
         window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, args), TaldaTro.fMain)

@@ -12,13 +12,6 @@ Public Class TaldaTroTests
         Return names
     End Function
 
-    ''' <summary>Points the Windows program stand-ins of stubs/bin at a log of this test's own.</summary>
-    Private Shared Function StubLog() As String
-        Dim log = IO.Path.Combine(Files.NewFolder(), "stubs.log")
-        Environment.SetEnvironmentVariable("TALDATRO_STUB_LOG", log)
-        Return log
-    End Function
-
     Private Shared Function LogLines(ByVal log As String, ByVal count As Integer) As String()
         For i As Integer = 1 To 100
             If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length >= count Then Exit For
@@ -40,7 +33,7 @@ Public Class TaldaTroTests
 
     <Fact>
     Public Sub ControlShortcutsStartTheirWindowsPrograms()
-        Dim log = StubLog()
+        Dim log = Files.StubLog()
         Dim window = StartTaldaTro(Files.NewFolder())
         Try
             Dim names = {"bfg", "Button20", "Button11", "Button18", "Button14", "Button21", "Button12", "Button2", "Button9", "Button13", "Button15", "Button19", "Button22", "Button16", "Button3", "bControlPanel"}
@@ -68,7 +61,7 @@ Public Class TaldaTroTests
 
     <Fact>
     Public Sub StartWithWhatIsNoPathHandsItToExplorerAndEnds()
-        Dim log = StubLog()
+        Dim log = Files.StubLog()
         Dim run = Process.Start(New ProcessStartInfo("mono", IO.Path.Combine(Application.StartupPath, "TaldaTro.exe") & " shell:nowhere") With {.UseShellExecute = False})
         Assert.True(run.WaitForExit(30000))
         Assert.Equal({"explorer shell:nowhere"}, LogLines(log, 1))
@@ -76,7 +69,7 @@ Public Class TaldaTroTests
 
     <Fact>
     Public Sub NewWindowAndRestartStartTaldaTroAgain()
-        Dim log = StubLog()
+        Dim log = Files.StubLog()
         Dim folder = Files.NewFolder("a.txt")
         ' Without the stand-ins on the PATH, perfmon is missing and Button9 shows the error dialog.
         Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ fMain.NewToolStripMenuItem wait:2000 fMain.Button9 fMessege.Button1 -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False}
