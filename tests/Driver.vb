@@ -6,7 +6,7 @@ Imports System.Threading
 ''' TaldaTro's own start when the part's arguments begin with TaldaTro.exe, in this process, while
 ''' a script works the windows as a person would. Each step waits for a shown window of the form it
 ''' names: "fConfirm.bReplace" clicks a button or menu item, "fConfirm.chkReplace" ticks a box,
-''' "fMain.close" closes the window, "~fMain.bStop" waits until that control is enabled,
+''' "fMain.close" closes the window, "fManage.ListB" double clicks a list's first item, "~fMain.bStop" waits until that control is enabled,
 ''' "?fMain.Height" writes a value to the output and "wait:500" pauses. Forms and controls are
 ''' found by name, for Copier.exe is loaded from out/.
 ''' Use: Tests.exe step [step ...] -- stand-in arguments | TaldaTro.exe argument
@@ -65,6 +65,9 @@ Module Driver
             window.Close()
         ElseIf TypeOf target Is CheckBox Then
             CType(target, CheckBox).Checked = True
+        ElseIf TypeOf target Is ListBox Then
+            CType(target, ListBox).SelectedIndex = 0
+            target.GetType().GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
         Else
             Program.Press(target)
         End If

@@ -62,7 +62,6 @@ Public Class TaldaTroDialogTests
             Threading.Thread.Sleep(100)
         Next
         Assert.True(IO.File.Exists(Item("opened")))
-        Program.OnUI(openWith, Sub() openWith.bCan.PerformClick())
         Program.RightClick(window, Program.Tile(window, "run.sh"))
         Program.OnUI(window, Sub() Assert.Equal("sh", window.OpenWithMenus.DropDownItems(0).Text))
     End Sub

@@ -74,4 +74,31 @@ Public Class TaldaTroSettingsTests
                              End Sub)
         Assert.Equal(New Size(120, 100), TaldaTro.My.Settings.ThumbSize)
     End Sub
+
+    <Fact>
+    Public Sub FontAndColourDialogsRedValueAndRandomColourAtTheNextStart()
+        Open()
+        Program.Trigger(window, Sub() window.OptionsToolStripMenuItem.PerformClick())
+        Dim settings = CType(Program.Dialog("fSettings"), TaldaTro.fSettings)
+        Program.Trigger(settings, Sub() Program.Press(settings.bFont))
+        Program.Answer("^Font$", "Bold")
+        ' Mono's colour dialog takes no keys: its red swatch and its OK are clicked where it draws them.
+        Program.Trigger(settings, Sub() Program.Press(settings.BSelect))
+        Threading.Thread.Sleep(1000)
+        For Each spot In {"15 54", "39 281"}
+            Process.Start(New ProcessStartInfo("xdotool", "search --sync --onlyvisible --maxdepth 1 --name ^Color$ mousemove --window %1 " & spot & " click 1") With {.UseShellExecute = False}).WaitForExit(20000)
+            Threading.Thread.Sleep(500)
+        Next
+        Program.OnUI(settings, Sub()
+                                   settings.nmRed.Value = 95
+                                   CType(settings.Controls.Find("chkRandColor", True)(0), CheckBox).Checked = True
+                                   Program.Press(settings.bSave)
+                               End Sub)
+        Assert.True(TaldaTro.My.Settings.ItemFont.Bold)
+        Assert.Equal(95, TaldaTro.My.Settings.RedValue)
+        Program.OnUI(window, Sub() Assert.Equal(Color.Red.ToArgb(), window.BackColor.ToArgb()))
+        Program.Close(window)
+        Open()
+        Program.OnUI(window, Sub() Assert.Contains(window.BackColor, Enumerable.Range(1, 10).Select(Function(n) TaldaTro.My.Forms.fSettings.Controls.Find("bc" & n, True)(0).BackColor)))
+    End Sub
 End Class

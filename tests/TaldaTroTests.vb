@@ -81,4 +81,16 @@ Public Class TaldaTroTests
         Assert.Equal("Tests.exe " & folder, lines(0))
         Assert.EndsWith("-- TaldaTro.exe " & folder, lines(1))
     End Sub
+
+    <Fact>
+    Public Sub ManageDoubleClickOpensTheItemInANewWindow()
+        Dim log = Files.StubLog()
+        Dim folder = Files.NewFolder("a.txt")
+        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ fMain.bAddFavo fMain.ManageFavouritesToolStripMenuItem fManage.ListB -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False}
+        info.EnvironmentVariables("HOME") = Files.NewFolder()
+        Dim run = Process.Start(info)
+        Dim lines = LogLines(log, 1)
+        run.Kill()
+        Assert.Equal({"Tests.exe " & folder}, lines)
+    End Sub
 End Class

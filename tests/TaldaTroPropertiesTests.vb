@@ -1,0 +1,61 @@
+Imports Xunit
+
+''' <summary>
+''' Properties of a folder and of several items, and the dialogs that its buttons open. A class,
+''' and so a process, of its own: Mono's X11 layer gives way under many dialogs in one process.
+''' </summary>
+Public Class TaldaTroPropertiesTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Files.NewFolder("a.txt", "b.txt", "sub/inner.txt")
+    Private ReadOnly window As TaldaTro.fMain
+
+    Public Sub New()
+        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Program.Close(window)
+    End Sub
+
+    Private Function Properties() As TaldaTro.fProperties
+        Program.Trigger(window, Sub() window.PropertiesToolStripMenuItem1.PerformClick())
+        Dim props = CType(Program.Dialog("fProperties"), TaldaTro.fProperties)
+        Threading.Thread.Sleep(1500)
+        Return props
+    End Function
+
+    <Fact>
+    Public Sub PropertiesOfAFolderAndOfSeveralItemsCountTheirContent()
+        Program.SelectTile(window, "sub")
+        Dim props = Properties()
+        Program.OnUI(props, Sub() Assert.Equal("0 Folders, 1 Files", props.FoldContent.Text))
+        For Each button In {props.Button9, props.Button10}
+            Program.Trigger(props, Sub() Program.Press(button))
+            Dim look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
+            Program.OnUI(look, Sub()
+                                   Assert.Equal(IO.Path.Combine(folder, "sub"), look.path)
+                                   Assert.Equal(If(button Is props.Button9, 0, 1), look.TabC.SelectedIndex)
+                                   look.bCan.PerformClick()
+                               End Sub)
+        Next
+        Program.OnUI(props, Sub() props.bCan.PerformClick())
+        Program.Click(window, window.BSelAll)
+        props = Properties()
+        Program.OnUI(props, Sub() Assert.Equal({"3 items", "0 Folders, 3 Files"}, {props.ManyText.Text, props.ManyContent.Text}))
+        Program.OnUI(props, Sub() props.bCan.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub PropertiesOfAFileOpensOpenWithForIt()
+        Program.SelectTile(window, "a.txt")
+        Dim props = Properties()
+        Program.Trigger(props, Sub() Program.Press(props.Button1))
+        Dim openWith = CType(Program.Dialog("fOpenWith"), TaldaTro.fOpenWith)
+        Program.OnUI(openWith, Sub()
+                                   Assert.Equal(IO.Path.Combine(folder, "a.txt"), openWith.path)
+                                   openWith.bCan.PerformClick()
+                               End Sub)
+        Program.OnUI(props, Sub() props.bCan.PerformClick())
+    End Sub
+End Class
