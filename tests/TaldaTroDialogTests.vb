@@ -33,8 +33,8 @@ Public Class TaldaTroDialogTests
         Dim props = CType(Program.Dialog("fProperties"), TaldaTro.fProperties)
         Threading.Thread.Sleep(1500)
         Dim seen As String() = Nothing
-        Program.OnUI(props, Sub() seen = {props.FileText.Text, props.FileSize.Text, props.FileType.Text, props.FileModifd.Text})
-        Assert.Equal({"a.txt", "5 Bytes", "Text Document", IO.File.GetLastWriteTime(Item("a.txt")).ToString()}, seen)
+        Program.OnUI(props, Sub() seen = {props.TabFile.Visible.ToString(), props.FileText.Text, props.FileSize.Text, props.FileType.Text, props.FileModifd.Text})
+        Assert.Equal({"True", "a.txt", "5 Bytes", "Text Document", IO.File.GetLastWriteTime(Item("a.txt")).ToString()}, seen)
         Program.OnUI(props, Sub()
                                 props.FileReadOnly.Checked = True
                                 props.bOK.PerformClick()

@@ -29,7 +29,7 @@ Public Class TaldaTroPropertiesTests
     Public Sub PropertiesOfAFolderAndOfSeveralItemsCountTheirContent()
         Program.SelectTile(window, "sub")
         Dim props = Properties()
-        Program.OnUI(props, Sub() Assert.Equal("0 Folders, 1 Files", props.FoldContent.Text))
+        Program.OnUI(props, Sub() Assert.Equal({"True", "0 Folders, 1 Files"}, {props.TabFolder.Visible.ToString(), props.FoldContent.Text}))
         For Each button In {props.Button9, props.Button10}
             Program.Trigger(props, Sub() Program.Press(button))
             Dim look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
@@ -38,11 +38,13 @@ Public Class TaldaTroPropertiesTests
                                    Assert.Equal(If(button Is props.Button9, 0, 1), look.TabC.SelectedIndex)
                                    look.bCan.PerformClick()
                                End Sub)
+            ' As a person would, the next click waits for the closed dialog to have returned.
+            Threading.Thread.Sleep(1000)
         Next
         Program.OnUI(props, Sub() props.bCan.PerformClick())
         Program.Click(window, window.BSelAll)
         props = Properties()
-        Program.OnUI(props, Sub() Assert.Equal({"3 items", "0 Folders, 3 Files"}, {props.ManyText.Text, props.ManyContent.Text}))
+        Program.OnUI(props, Sub() Assert.Equal({"True", "3 items", "0 Folders, 3 Files"}, {props.TabMany.Visible.ToString(), props.ManyText.Text, props.ManyContent.Text}))
         Program.OnUI(props, Sub() props.bCan.PerformClick())
     End Sub
 

@@ -75,6 +75,9 @@ Partial Public Class fProperties
 
             bManyGetinfo_Click(sender, e)
         End If
+        ' The tab left in the place of the disposed selected one is the selected tab, but Mono
+        ' leaves it hidden until it is shown.
+        TabC.SelectedTab.Show()
 
         If fMain.PanelInfo.Visible = True Then
             Me.Text = fMain.lblName.Text & " properties"
