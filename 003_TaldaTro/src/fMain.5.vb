@@ -173,6 +173,8 @@ Partial Public Class fMain
     Private Sub fMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim args As String
         My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro")
+        ' The clipboard's list type, read by the manage dialog before a copy or cut first writes it.
+        If Not My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") Then My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
 
         'Files Assoc
         Try
