@@ -6,22 +6,11 @@ Imports Xunit
 ''' under Mono, so each such test has a class, and so a process, of its own.
 ''' </summary>
 Public Class TaldaTroAppearanceTests
-    Implements IDisposable
-
-    Private ReadOnly folder As String = Files.NewFolder("a.txt", "sub/inner.txt")
-    Private ReadOnly window As TaldaTro.fMain
+    Inherits TaldaTroWindow
 
     Public Sub New()
-        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
+        MyBase.New("a.txt", "sub/inner.txt")
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Close(window)
-    End Sub
-
-    Private Function Item(ByVal name As String) As String
-        Return IO.Path.Combine(folder, name)
-    End Function
 
     <Fact>
     Public Sub FolderAppearanceWritesIconAndBackgroundThatTheViewShowsAndNoneRemoves()

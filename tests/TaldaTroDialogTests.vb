@@ -2,23 +2,13 @@ Imports Xunit
 
 ''' <summary>TaldaTro's properties, folder appearance, open with, tips, about and error dialogs.</summary>
 Public Class TaldaTroDialogTests
-    Implements IDisposable
+    Inherits TaldaTroWindow
 
-    Private ReadOnly folder As String = Files.NewFolder("a.txt", "b.txt", "sub/inner.txt")
     Private ReadOnly log As String = Files.StubLog()
-    Private ReadOnly window As TaldaTro.fMain
 
     Public Sub New()
-        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
+        MyBase.New("a.txt", "b.txt", "sub/inner.txt")
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Close(window)
-    End Sub
-
-    Private Function Item(ByVal name As String) As String
-        Return IO.Path.Combine(folder, name)
-    End Function
 
     Private Shared Function Buttons(ByVal dialog As Form, ByVal panel As Panel) As Button()
         Dim found As Button() = Nothing

@@ -5,17 +5,10 @@ Imports Xunit
 ''' and so a process, of its own: Mono's X11 layer gives way under many dialogs in one process.
 ''' </summary>
 Public Class TaldaTroPropertiesTests
-    Implements IDisposable
-
-    Private ReadOnly folder As String = Files.NewFolder("a.txt", "b.txt", "sub/inner.txt")
-    Private ReadOnly window As TaldaTro.fMain
+    Inherits TaldaTroWindow
 
     Public Sub New()
-        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Close(window)
+        MyBase.New("a.txt", "b.txt", "sub/inner.txt")
     End Sub
 
     Private Function Properties() As TaldaTro.fProperties
@@ -34,7 +27,7 @@ Public Class TaldaTroPropertiesTests
             Program.Trigger(props, Sub() Program.Press(button))
             Dim look = CType(Program.Dialog("fChnageIconBack"), TaldaTro.fChnageIconBack)
             Program.OnUI(look, Sub()
-                                   Assert.Equal(IO.Path.Combine(folder, "sub"), look.path)
+                                   Assert.Equal(Item("sub"), look.path)
                                    Assert.Equal(If(button Is props.Button9, 0, 1), look.TabC.SelectedIndex)
                                    look.bCan.PerformClick()
                                End Sub)
@@ -55,7 +48,7 @@ Public Class TaldaTroPropertiesTests
         Program.Trigger(props, Sub() Program.Press(props.Button1))
         Dim openWith = CType(Program.Dialog("fOpenWith"), TaldaTro.fOpenWith)
         Program.OnUI(openWith, Sub()
-                                   Assert.Equal(IO.Path.Combine(folder, "a.txt"), openWith.path)
+                                   Assert.Equal(Item("a.txt"), openWith.path)
                                    openWith.bCan.PerformClick()
                                End Sub)
         Program.OnUI(props, Sub() props.bCan.PerformClick())
