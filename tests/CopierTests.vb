@@ -71,6 +71,7 @@ Public Class CopierTests
         Files.RunCopier(home, {"fConfirm.bStop"}, {"/nc " & target}, Items("a.txt", "b.txt"))
         Assert.Equal("old", Copied("a.txt"))
         Assert.False(IO.File.Exists(IO.Path.Combine(target, "b.txt")))
+        Assert.Equal("0", IO.File.ReadAllText(WaitFile()))
     End Sub
 
     <Fact>
@@ -93,10 +94,12 @@ Public Class CopierTests
     <Theory>
     <InlineData("fMain.bStop")>
     <InlineData("fMain.close")>
-    Public Sub StopAndClosingEndAfterTheCurrentItem(ByVal action As String)
+    <InlineData("fMain.bPause wait:1500 fMain.close")>
+    Public Sub StopAndClosingEndAfterTheCurrentItem(ByVal actions As String)
         Dim many = Files.NewFolder(Enumerable.Range(1, 2000).Select(Function(i) "many/f" & i).ToArray())
-        Files.RunCopier(home, {"~fMain.bStop", action}, {"/nc " & target}, IO.Path.Combine(many, "many"))
+        Files.RunCopier(home, {"~fMain.bStop"}.Concat(actions.Split(" "c)).ToArray(), {"/nc " & target}, IO.Path.Combine(many, "many"))
         Assert.InRange(IO.Directory.GetFiles(IO.Path.Combine(target, "many")).Length, 1, 1999)
+        Assert.Equal("0", IO.File.ReadAllText(WaitFile()))
     End Sub
 
     <Fact>
@@ -120,5 +123,6 @@ Public Class CopierTests
         Files.RunCopier(home, {}, {"/nc " & source}, Items("a.txt"))
         Assert.Empty(IO.Directory.GetFileSystemEntries(target))
         Assert.Equal(3, IO.Directory.GetFileSystemEntries(source).Length)
+        Assert.False(IO.File.Exists(WaitFile()))
     End Sub
 End Class

@@ -54,6 +54,8 @@ Public Class TaldaTroFileTests
         Program.Click(window, window.bDeselect)
         Program.Click(window, window.bPaste)
         Assert.Equal("Copier.exe /nm " & folder, Files.Started(log))
+        Program.Click(window, window.bPasteAfter)
+        Assert.Equal("Copier.exe /ac " & folder, Files.Started(log))
         Program.SelectTile(window, "sub")
         Program.Click(window, window.bPasteAfter)
         Assert.Equal("Copier.exe /ac " & Item("sub"), Files.Started(log))

@@ -1,8 +1,10 @@
 Public Class fConfirm
     ''' <summary>
     ''' End stops the program at once, so FormClosing never runs and tmrStatus is not restarted.
+    ''' The count in FSWait.sni is given back first.
     ''' </summary>
     Private Sub bStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bStop.Click
+        fMain.Release()
         End
     End Sub
 

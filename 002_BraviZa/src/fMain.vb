@@ -24,26 +24,17 @@ Public Class fMain
         If BackgroundCopy.IsBusy = False Then
             tmrEnd.Start()
         Else
-            ' Closing is refused while an item is in progress. Stopping lets the worker finish
-            ' that item, and tmrEnd then exits.
+            ' While an item is in progress, stopping lets the worker finish that item.
             bStop_Click(sender, e)
-            e.Cancel = True
         End If
+        ' Closing is refused: tmrEnd gives the count back and exits.
+        e.Cancel = True
     End Sub
 
     Private Sub fMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If My.Computer.Clipboard.ContainsFileDropList = True Then
             My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro")
-            If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni") = True Then
-                ' FSWait.sni counts the running instances. Each one adds itself here and removes
-                ' itself in tmrEnd_Tick, and tmrWait_Tick holds back until only one is left.
-                values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
-                values = values + 1
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
-            Else
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", "1", False)
-            End If
         Else
             End
         End If
@@ -168,6 +159,16 @@ Public Class fMain
                 End If
             End If
         Next
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni") = True Then
+            ' FSWait.sni counts the running instances. Each one adds itself here, once there is
+            ' something to transfer, and removes itself in Release, and tmrWait_Tick holds back
+            ' until only one is left.
+            values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
+            values = values + 1
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
+        Else
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", "1", False)
+        End If
         ' Every add to ListS is paired with an add to listD, so both lists have the same count and
         ' val points at the same item in each.
         max = listD.Items.Count
@@ -448,13 +449,20 @@ Public Class fMain
         ' The counter is released only once the worker is idle; End then stops the process at
         ' once.
         If BackgroundCopy.IsBusy = False Then
-            values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
-            values = values - 1
-            ' The stored count never goes below zero.
-            If values < 0 Then values = 0
-            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
+            Release()
             End
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Gives this instance's place in FSWait.sni back.
+    ''' </summary>
+    Friend Sub Release()
+        values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
+        values = values - 1
+        ' The stored count never goes below zero.
+        If values < 0 Then values = 0
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
     End Sub
 
     Private Sub tmrWait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrWait.Tick

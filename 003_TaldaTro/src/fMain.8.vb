@@ -80,11 +80,17 @@ Partial Public Class fMain
     Private Sub bPasteAfter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPasteAfter.Click
 
         Dim fp As String = Application.StartupPath & "\Copier.exe"
+        Dim ct As String = selectedItem
 
+        ' With nothing selected it pastes into the shown folder, as Paste does.
+        If selectedItem = "0" Then
+            If cmbAdd.Tag.ToString = "Computer" Then Exit Sub
+            ct = cmbAdd.Tag.ToString
+        End If
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
-            Shell(fp & " " & Chr(34) & "/am" & " " & selectedItem, AppWinStyle.NormalFocus)
+            Shell(fp & " " & Chr(34) & "/am" & " " & ct, AppWinStyle.NormalFocus)
         Else
-            Shell(fp & " " & Chr(34) & "/ac" & " " & selectedItem, AppWinStyle.NormalFocus)
+            Shell(fp & " " & Chr(34) & "/ac" & " " & ct, AppWinStyle.NormalFocus)
         End If
         My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
 
