@@ -7,7 +7,8 @@ Imports System.Threading
 ''' a script works the windows as a person would. Each step waits for a shown window of the form it
 ''' names: "fConfirm.bReplace" clicks a button or menu item, "fConfirm.chkReplace" ticks a box,
 ''' "fMain.close" closes the window, "fManage.ListB" double clicks a list's first item, "~fMain.bStop" waits until that control is enabled,
-''' "?fMain.Height" writes a value to the output and "wait:500" pauses. Forms and controls are
+''' "?fMain.Height" writes a value to the output ("?fMain.OPPanelFavo.Controls" the texts of a
+''' panel's controls) and "wait:500" pauses. Forms and controls are
 ''' found by name, for Copier.exe is loaded from out/.
 ''' Use: Tests.exe step [step ...] -- stand-in arguments | TaldaTro.exe argument
 ''' </summary>
@@ -60,7 +61,9 @@ Module Driver
         Dim item = window.GetType().GetProperty(parts(1), BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim target As Object = If(found.Length > 0, found(0), If(read OrElse item Is Nothing, window, item.GetValue(window)))
         If read Then
-            Console.WriteLine(String.Join(".", parts) & "=" & CallByName(target, parts.Last(), CallType.Get).ToString())
+            Dim value = CallByName(target, parts.Last(), CallType.Get)
+            If TypeOf value Is Control.ControlCollection Then value = String.Join("|", CType(value, Control.ControlCollection).Cast(Of Control).Select(Function(c) c.Text))
+            Console.WriteLine(String.Join(".", parts) & "=" & value.ToString())
         ElseIf parts(1) = "close" Then
             window.Close()
         ElseIf TypeOf target Is CheckBox Then

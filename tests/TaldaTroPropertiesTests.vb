@@ -38,7 +38,21 @@ Public Class TaldaTroPropertiesTests
         Program.Click(window, window.BSelAll)
         props = Properties()
         Program.OnUI(props, Sub() Assert.Equal({"True", "3 items", "0 Folders, 3 Files"}, {props.TabMany.Visible.ToString(), props.ManyText.Text, props.ManyContent.Text}))
-        Program.OnUI(props, Sub() props.bCan.PerformClick())
+        Program.OnUI(props, Sub()
+                                Program.Press(props.ManyReadOnly)
+                                props.bOK.PerformClick()
+                            End Sub)
+        Assert.True(IO.File.GetAttributes(Item("a.txt")).HasFlag(IO.FileAttributes.ReadOnly))
+    End Sub
+
+    <Fact>
+    Public Sub PropertiesInTheComputerViewOpenNothingWithoutALetteredDrive()
+        Program.SelectTile(window, "sub")
+        Program.Click(window, window.BCom)
+        Program.Trigger(window, Sub() window.PropertiesToolStripMenuItem1.PerformClick())
+        Threading.Thread.Sleep(1500)
+        Assert.DoesNotContain("fProperties", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name))
+        Assert.True(window.Visible)
     End Sub
 
     <Fact>

@@ -21,6 +21,7 @@ Public Class TaldaTroSettingsTests
 
     <Fact>
     Public Sub ViewOptionsKeepTheirTwinsInStepAndAreSavedForTheNextStart()
+        IO.File.WriteAllText(IO.Path.Combine(folder, ".hidden"), "")
         Open()
         Program.OnUI(window, Sub()
                                  window.chkMulty.Checked = True
@@ -32,6 +33,7 @@ Public Class TaldaTroSettingsTests
         Toggle(window.OptionPaneToolStripMenuItem)
         Toggle(window.InformationPaneToolStripMenuItem)
         Toggle(window.AutoSaveSettingsToolStripMenuItem)
+        Toggle(window.ShowHiddenFilesToolStripMenuItem)
         Program.OnUI(window, Sub()
                                  Assert.False(window.PanelNavi.Visible Or window.tabC.Visible)
                                  Assert.True(window.SplitMain.Panel1Collapsed And window.ChkAutoSave.Checked)
@@ -44,12 +46,14 @@ Public Class TaldaTroSettingsTests
                                  Assert.False(window.PanelNavi.Visible Or window.tabC.Visible)
                                  Assert.True(window.SplitMain.Panel1Collapsed)
                                  Assert.Equal(New Size(700, 500), window.Size)
+                                 Assert.Contains(".hidden", window.PanelFolder.Controls.Cast(Of Button).Select(Function(b) b.Text))
                              End Sub)
     End Sub
 
     <Fact>
     Public Sub SettingsDialogSavesAndTheWindowAppliesAtOnce()
         IO.File.WriteAllText(IO.Path.Combine(folder, ".hidden"), "")
+        TaldaTro.My.Settings.PaneInfo = False
         Open()
         Program.Trigger(window, Sub() window.OptionsToolStripMenuItem.PerformClick())
         Dim settings = CType(Program.Dialog("fSettings"), TaldaTro.fSettings)
@@ -57,10 +61,12 @@ Public Class TaldaTroSettingsTests
         Program.OnUI(settings, Sub()
                                    Program.Press(settings.bDefault)
                                    Assert.Equal(New Size(120, 100), settings.picThumb.Size)
-                                   swatch = settings.bc3.BackColor
-                                   Program.Press(settings.bc3)
+                                   swatch = settings.bc1.BackColor
+                                   Program.Press(settings.bc10)
+                                   Program.Press(settings.bc1)
                                    CType(settings.Controls.Find("chkHidden", True)(0), CheckBox).Checked = True
                                    CType(settings.Controls.Find("chkNaviPane", True)(0), CheckBox).Checked = False
+                                   CType(settings.Controls.Find("chkInfoPane", True)(0), CheckBox).Checked = True
                                End Sub)
         Program.Trigger(settings, Sub() Program.Press(settings.Button4))
         Dim manage = Program.Dialog("fManage")
@@ -69,7 +75,7 @@ Public Class TaldaTroSettingsTests
         Program.OnUI(settings, Sub() Program.Press(settings.bSave))
         Program.OnUI(window, Sub()
                                  Assert.Equal(swatch, window.BackColor)
-                                 Assert.False(window.PanelNavi.Visible)
+                                 Assert.False(window.PanelNavi.Visible Or window.SplitMain.Panel1Collapsed)
                                  Assert.Contains(".hidden", window.PanelFolder.Controls.Cast(Of Button).Select(Function(b) b.Text))
                              End Sub)
         Assert.Equal(New Size(120, 100), TaldaTro.My.Settings.ThumbSize)

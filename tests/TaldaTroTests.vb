@@ -77,7 +77,9 @@ Public Class TaldaTroTests
         info.EnvironmentVariables("PATH") = "/usr/bin:/bin"
         Dim run = Process.Start(info)
         Dim lines = LogLines(log, 2)
-        run.Kill()
+        Dim ended = run.WaitForExit(10000)
+        If Not ended Then run.Kill()
+        Assert.True(ended)
         Assert.Equal("Tests.exe " & folder, lines(0))
         Assert.EndsWith("-- TaldaTro.exe " & folder, lines(1))
     End Sub
@@ -92,5 +94,26 @@ Public Class TaldaTroTests
         Dim lines = LogLines(log, 1)
         run.Kill()
         Assert.Equal({"Tests.exe " & folder}, lines)
+    End Sub
+
+    ''' <summary>Starts TaldaTro on a folder in a process of its own, as a person starts it, with Driver's steps and the given home.</summary>
+    Private Shared Function StartAlone(ByVal home As String, ByVal folder As String, ByVal ParamArray steps As String()) As Process
+        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ " & String.Join(" ", steps) & " -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        info.EnvironmentVariables("HOME") = home
+        Return Process.Start(info)
+    End Function
+
+    <Fact>
+    Public Sub FavouritesRecentsAndMyProgramsAreThereAtTheNextStart()
+        Dim home = Files.NewFolder()
+        Dim folder = Files.NewFolder()
+        Dim first = StartAlone(home, folder, "fMain.bAddFavo", "fMain.MyProgramsToolStripMenuItem", "fOpenWith.bAdd", "wait:5000", "fOpenWith.close", "fMain.close")
+        Program.Answer("Select a program", "/bin/sh")
+        Assert.True(first.WaitForExit(60000))
+        Dim shown = StartAlone(home, folder, "?fMain.OPPanelFavo.Controls", "?fMain.OPPanelRecent.Controls", "fMain.MyProgramsToolStripMenuItem", "?fOpenWith.PanelMyPro.Controls", "fOpenWith.close", "fMain.close").StandardOutput.ReadToEnd()
+        Dim name = IO.Path.GetFileName(folder)
+        Assert.Contains("fMain.OPPanelFavo.Controls=" & name, shown)
+        Assert.Contains("fMain.OPPanelRecent.Controls=" & name, shown)
+        Assert.Contains("fOpenWith.PanelMyPro.Controls=sh", shown)
     End Sub
 End Class

@@ -70,10 +70,11 @@ Public Class TaldaTroViewTests
                                  window.bGo.PerformClick()
                              End Sub)
         Assert.Equal(subfolder, Shown())
+        Assert.Equal("sub : Alrotro FileScout", window.Text)
         Assert.Equal({"inner.txt"}, Tiles().Select(Function(b) b.Text))
         Program.Click(window, window.BBack)
         Assert.Equal(folder, Shown())
-        Program.Click(window, window.BForward)
+        Program.OnUI(window, Sub() window.GoForwardToolStripMenuItem.PerformClick())
         Assert.Equal(subfolder, Shown())
         Program.Click(window, window.bUp)
         Assert.Equal(folder, Shown())
@@ -115,18 +116,22 @@ Public Class TaldaTroViewTests
     <Fact>
     Public Sub SelectionFollowsClicksAndTheInfoPaneShowsTheItem()
         Open(Files.NewFolder("a.txt", "b.txt", "c.txt"))
-        Program.Click(window, Tile("a.txt"))
-        Assert.Equal(Color.DarkGray, Tile("a.txt").BackColor)
-        Assert.Equal("a.txt", window.lblName.Text)
         Program.Click(window, window.BSelAll)
         Assert.All(Tiles(), Sub(b) Assert.Equal(Color.DarkGray, b.BackColor))
         Assert.Equal("3 items selected", window.lblName.Text)
         Program.Click(window, window.bDeselect)
-        Program.OnUI(window, Sub() window.chkMulty.Checked = True)
-        Threading.Thread.Sleep(600)
         Program.Click(window, Tile("a.txt"))
+        Assert.Equal(Color.DarkGray, Tile("a.txt").BackColor)
+        Assert.Equal("a.txt", window.lblName.Text)
+        Program.Click(window, window.bDeselect)
+        Program.OnUI(window, Sub() window.chkMulty.Checked = True)
+        For Each name In {"a.txt", "b.txt", "a.txt"}
+            Threading.Thread.Sleep(600)
+            Program.Click(window, Tile(name))
+        Next
+        Assert.Equal("1 items selected", window.lblName.Text)
         Program.Click(window, window.bSeleInverse)
-        Assert.Equal({Color.Transparent, Color.DarkGray, Color.DarkGray}, {"a.txt", "b.txt", "c.txt"}.Select(Function(n) Tile(n).BackColor))
+        Assert.Equal({Color.DarkGray, Color.Transparent, Color.DarkGray}, {"a.txt", "b.txt", "c.txt"}.Select(Function(n) Tile(n).BackColor))
         Program.OnUI(window, Sub() window.chkMulty.Checked = False)
         Program.Click(window, window.PanelFolder)
         Assert.All(Tiles(), Sub(b) Assert.NotEqual(Color.DarkGray, b.BackColor))
@@ -255,6 +260,16 @@ Public Class TaldaTroViewTests
                                                  window.txtFilterExten.Text = ""
                                                  Program.Press(window.bFilterAll)
                                              End Sub))
+        Assert.Equal({"report.txt"}, shownAfter(Sub()
+                                                    window.txtFiltFileName.Text = ""
+                                                    window.cmbFileSize.SelectedIndex = 1
+                                                    window.txtFilterExten.Text = "txt"
+                                                    Program.Press(window.bFilterAll)
+                                                End Sub))
+        Assert.Equal({"report.txt"}, shownAfter(Sub()
+                                                    window.cmbFileSize.SelectedIndex = 0
+                                                    Program.Press(window.bFilterAll)
+                                                End Sub))
         Assert.Equal(4, shownAfter(Sub() Program.Press(window.bClarFilters)).Length)
     End Sub
 End Class

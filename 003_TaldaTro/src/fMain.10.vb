@@ -277,6 +277,8 @@ Partial Public Class fMain
         frmProps.mode = 0
         ' A path of length 3 is treated as a drive root such as "C:\".
         If cmbAdd.Tag.ToString = "Computer" Or selectedItem.Length = 3 Then
+            ' Only a lettered drive such as C:\ has drive properties, as only those are listed.
+            If Not selectedItem Like "[A-Za-z]:\" Then Exit Sub
             If My.Computer.FileSystem.GetDriveInfo(selectedItem).DriveType = IO.DriveType.Fixed Then
                 frmProps.mode = 1
             ElseIf My.Computer.FileSystem.GetDriveInfo(selectedItem).DriveType = IO.DriveType.Removable And _

@@ -249,7 +249,8 @@ Partial Public Class fMain
 
                     If My.Computer.FileSystem.FileExists(bo.Tag.ToString) Then
                         Dim l As Long = My.Computer.FileSystem.GetFileInfo(bo.Tag.ToString).Length
-                        If l < lbig And l > lsmall Then
+                        ' [None] tests no size; the extension is tested as its own box does.
+                        If (cmbFileSize.SelectedIndex = 0 Or (l < lbig And l > lsmall)) And My.Computer.FileSystem.GetFileInfo(bo.Tag.ToString).Extension.ToLower.Contains(txtFilterExten.Text.ToLower) Then
 
                         Else
                             bo.Visible = False
@@ -261,14 +262,15 @@ Partial Public Class fMain
     End Sub
 
     Private Sub bClarFilters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bClarFilters.Click
-        For Each bo As Button In PanelFolder.Controls
-            bo.Visible = True
-        Next
-
         bFilterAll.Tag = 0
         txtFiltFileName.Clear()
         txtFilterExten.Clear()
         cmbFileSize.SelectedIndex = 0
+
+        ' Clearing the extension box hides the folders, so all are shown after the boxes.
+        For Each bo As Button In PanelFolder.Controls
+            bo.Visible = True
+        Next
     End Sub
 
     Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click

@@ -164,6 +164,7 @@ Partial Public Class fMain
             If CType(sender, Button).BackColor = Color.DarkGray Then
 
                 CType(sender, Button).BackColor = Color.Transparent
+                CType(sender, Button).FlatAppearance.BorderSize = 0
 
 
             Else

@@ -180,7 +180,7 @@ Partial Public Class fMain
         Try
             ' Outside a ClickOnce deployment, Deployment throws, and the error is ignored. On
             ' first run, FSRegX.exe runs and the load waits for it to exit.
-            If (Function() My.Application.Deployment.IsFirstRun).Invoke() Then
+            If IsFirstRun() Then
                 My.Computer.FileSystem.CurrentDirectory = Application.StartupPath
                 Shell(Application.StartupPath & "\FSRegX.exe " & Application.StartupPath, AppWinStyle.NormalFocus, True)
             End If
@@ -210,6 +210,8 @@ Partial Public Class fMain
         End If
 
 final:
+        ' The settings, Show hidden files among them, are loaded before the folder is listed.
+        bLoadSettings_Click(sender, e)
         'Commandline
         For Each result As String In My.Application.CommandLineArgs
             args = result
@@ -244,7 +246,6 @@ final:
                 End
             End If
         End If
-        bLoadSettings_Click(sender, e)
         tmrStartup.Start()
         tmrFocus.Start()
 
@@ -253,6 +254,14 @@ final:
         cmbFileSize.SelectedIndex = 0
 
     End Sub
+
+    ''' <summary>
+    ''' Mono has no ClickOnce deployment type, and a method that names it fails as a whole before
+    ''' any line of it runs; named here alone, the error comes at the call, inside fMain_Load's Try.
+    ''' </summary>
+    Private Function IsFirstRun() As Boolean
+        Return My.Application.Deployment.IsFirstRun
+    End Function
 
     ''' <summary>
     ''' Rebuilds the drive view. Floppies, optical and removable drives go to PanelRem, fixed and

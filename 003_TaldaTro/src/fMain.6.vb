@@ -354,6 +354,8 @@ Partial Public Class fMain
             Else
                 bFolder_Click(sender, e)
             End If
+            ' The title follows the new Tag; the box's TextChanged ran with the old one.
+            cmbAdd_TextChanged(sender, e)
             tmrFocus.Start()
         Catch ex As Exception
 

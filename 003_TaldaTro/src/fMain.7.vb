@@ -185,6 +185,8 @@ Partial Public Class fMain
         Next
         ' MultiSelected follows the control count, not how many items were visible.
         If PanelFolder.Controls.Count > 0 Then MultiSelected = True
+        ' The selected tiles are the folder panel's.
+        itemOwn = 1
         bGetinfo_Click(sender, e)
     End Sub
 

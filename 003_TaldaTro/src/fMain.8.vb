@@ -244,6 +244,8 @@ Partial Public Class fMain
         InformationPaneToolStripMenuItem.Checked = My.Settings.PaneInfo
         If My.Settings.PaneInfo = False Then
             SplitMain.Panel1Collapsed = True
+        Else
+            SplitMain.Panel1Collapsed = False
         End If
 
         OptionPaneToolStripMenuItem.Checked = My.Settings.PaneOP
@@ -320,7 +322,7 @@ Partial Public Class fMain
 
     Private Sub GoForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoForwardToolStripMenuItem.Click
         If BForward.Enabled Then
-            bFolder_Click(sender, e)
+            BForward_Click(sender, e)
         End If
     End Sub
 

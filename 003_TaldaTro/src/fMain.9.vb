@@ -221,6 +221,7 @@ complete:
                     If My.Computer.FileSystem.CombinePath(path, item) = selectedItem Then
                         Exit Sub
                     End If
+                    fMessege.Dispose()
                     fMessege.Lmessage.Text = "The folder name is already exists"
                     fMessege.ShowDialog()
                     ' Calls itself so the rename dialog opens again after a name clash.

@@ -34,7 +34,8 @@ Public Class fMessege
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Restart closes this instance and starts a new process.
+        ' Restart starts a new process, and End ends this one, whose caller would go on.
         Application.Restart()
+        End
     End Sub
 End Class

@@ -626,15 +626,15 @@ Partial Public Class fProperties
     End Sub
 
 
-    Private Sub ManyHiddn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManyHiddn.CheckedChanged
+    Private Sub ManyHiddn_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManyHiddn.CheckStateChanged
         changed = True
     End Sub
 
-    Private Sub ManyReadOnly_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManyReadOnly.CheckedChanged
+    Private Sub ManyReadOnly_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManyReadOnly.CheckStateChanged
         changed = True
     End Sub
 
-    Private Sub ManySystem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManySystem.CheckedChanged
+    Private Sub ManySystem_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManySystem.CheckStateChanged
         changed = True
     End Sub
 

@@ -298,7 +298,6 @@ Partial Class fSettings
         '
         Me.bc10.BackColor = System.Drawing.Color.Snow
         Me.bc10.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bc10.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.bc10.Location = New System.Drawing.Point(182, 69)
         Me.bc10.Name = "bc10"
         Me.bc10.Size = New System.Drawing.Size(33, 23)
@@ -435,7 +434,6 @@ Partial Class fSettings
         '
         Me.bc1.BackColor = System.Drawing.Color.AliceBlue
         Me.bc1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bc1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.bc1.Location = New System.Drawing.Point(22, 40)
         Me.bc1.Name = "bc1"
         Me.bc1.Size = New System.Drawing.Size(33, 23)
