@@ -20,6 +20,13 @@ Public Class TaldaTroTests
         Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), New String() {})
     End Function
 
+    ''' <summary>Starts TaldaTro on a folder in a process of its own, as a person starts it, with Driver's steps and the given home.</summary>
+    Private Shared Function StartAlone(ByVal home As String, ByVal folder As String, ByVal ParamArray steps As String()) As Process
+        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ " & String.Join(" ", steps) & " -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        info.EnvironmentVariables("HOME") = home
+        Return Process.Start(info)
+    End Function
+
     <Fact>
     Public Sub StartOnFolderShowsATileForEachItem()
         Dim folder = Files.NewFolder("note.txt", "sub/inner.txt")
@@ -88,20 +95,11 @@ Public Class TaldaTroTests
     Public Sub ManageDoubleClickOpensTheItemInANewWindow()
         Dim log = Files.StubLog()
         Dim folder = Files.NewFolder("a.txt")
-        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ fMain.bAddFavo fMain.ManageFavouritesToolStripMenuItem fManage.ListB -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False}
-        info.EnvironmentVariables("HOME") = Files.NewFolder()
-        Dim run = Process.Start(info)
+        Dim run = StartAlone(Files.NewFolder(), folder, "fMain.bAddFavo", "fMain.ManageFavouritesToolStripMenuItem", "fManage.ListB")
         Dim lines = LogLines(log, 1)
         run.Kill()
         Assert.Equal({"Tests.exe " & folder}, lines)
     End Sub
-
-    ''' <summary>Starts TaldaTro on a folder in a process of its own, as a person starts it, with Driver's steps and the given home.</summary>
-    Private Shared Function StartAlone(ByVal home As String, ByVal folder As String, ByVal ParamArray steps As String()) As Process
-        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Tests.exe") & """ " & String.Join(" ", steps) & " -- TaldaTro.exe """ & folder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        info.EnvironmentVariables("HOME") = home
-        Return Process.Start(info)
-    End Function
 
     <Fact>
     Public Sub FavouritesRecentsAndMyProgramsAreThereAtTheNextStart()
