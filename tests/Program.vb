@@ -7,6 +7,8 @@ Imports System.Threading
 ''' </summary>
 Module Program
 
+    Private ReadOnly runners As New Dictionary(Of Form, Thread)
+
     Function Start(ByVal part As Assembly, ByVal ParamArray args As String()) As Form
         Dim before = Application.OpenForms.Cast(Of Form).ToList()
         Dim runner As New Thread(Sub() part.EntryPoint.Invoke(Nothing, New Object() {args}))
@@ -18,6 +20,7 @@ Module Program
             Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible AndAlso f.Name = "fMain")
             If shown IsNot Nothing Then
                 Thread.Sleep(500)
+                runners(shown) = runner
                 Return shown
             End If
         Next
@@ -87,11 +90,24 @@ Module Program
         Thread.Sleep(500)
     End Sub
 
+    ''' <summary>
+    ''' Closes a window and, for a part's main window, waits for the end of the thread it runs on.
+    ''' Mono may post the quit of that thread's loop to the first window thread of the process, and a
+    ''' loop left running reads the next window's X events beside that window's own thread; so the
+    ''' thread is sent its own quit through a control of its own.
+    ''' </summary>
     Sub Close(ByVal window As Form)
+        Dim own As IntPtr
+        If runners.ContainsKey(window) Then OnUI(window, Sub() own = New Control().Handle)
         window.BeginInvoke(New Action(AddressOf window.Close))
         For i As Integer = 1 To 300
             If window.IsDisposed Then Exit For
             Thread.Sleep(100)
         Next
+        If Not runners.ContainsKey(window) OrElse runners(window).Join(1000) Then Exit Sub
+        Dim forms = GetType(Control).Assembly, message = forms.GetType("System.Windows.Forms.Msg")
+        Dim post = forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), message, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        post.Invoke(Nothing, {own, [Enum].Parse(message, "WM_QUIT"), IntPtr.Zero, IntPtr.Zero})
+        runners(window).Join(10000)
     End Sub
 End Module

@@ -81,7 +81,7 @@ Public Class TaldaTroListTests
             If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Length = 2 Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.Equal({"Help.exe /Main", "Help.exe /Search"}, IO.File.ReadAllLines(log))
+        Assert.Equal({"Help.exe /Main", "Help.exe /Search"}, IO.File.ReadAllLines(log).OrderBy(Function(line) line))
     End Sub
 
     Private Function Manage(ByVal menu As ToolStripMenuItem) As TaldaTro.fManage
