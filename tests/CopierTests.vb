@@ -41,16 +41,34 @@ Public Class CopierTests
     End Sub
 
     <Fact>
-    Public Sub CopyAfterWaitsWhileAnotherTransferIsRegistered()
+    Public Sub MoveKeepsASourceFolderThatStillHoldsAFile()
+        IO.Directory.CreateDirectory(IO.Path.Combine(target, "fold"))
+        IO.File.WriteAllText(IO.Path.Combine(target, "fold", "c.txt"), "old")
+        Files.RunCopier(home, {"fConfirm.bSkip", "fConfirm.bSkip"}, {"/nm " & target}, Items("fold"))
+        Assert.Equal("old", Copied("fold/c.txt"))
+        Assert.Equal("fold/inner/d.txt", Copied("fold/inner/d.txt"))
+        Assert.True(IO.File.Exists(IO.Path.Combine(source, "fold", "c.txt")))
+        Assert.False(IO.Directory.Exists(IO.Path.Combine(source, "fold", "inner")))
+    End Sub
+
+    <Fact>
+    Public Sub CopiesAfterWaitWhileAnotherTransferIsRegisteredThenRunEachInTurn()
         IO.Directory.CreateDirectory(IO.Path.Combine(home, "Alrotro"))
         IO.File.WriteAllText(WaitFile(), "1")
-        Dim run = Files.StartCopier(home, {}, {"/ac " & target}, Items("a.txt"))
+        ' Each start has read its own items from the clipboard before the next puts its own there.
+        Dim runs = {Items("a.txt", "b.txt"), Items("fold")}.Select(Function(items)
+                                                                      Threading.Thread.Sleep(4000)
+                                                                      Return Files.StartCopier(home, {}, {"/ac " & target}, items)
+                                                                  End Function).ToArray()
         Threading.Thread.Sleep(4000)
-        Assert.False(IO.File.Exists(IO.Path.Combine(target, "a.txt")))
-        Assert.Equal("2", IO.File.ReadAllText(WaitFile()).Trim(ChrW(&HFEFF)))
-        IO.File.WriteAllText(WaitFile(), "1")
-        Assert.True(run.WaitForExit(30000))
-        Assert.Equal("a.txt", Copied("a.txt"))
+        Assert.Empty(IO.Directory.GetFileSystemEntries(target))
+        ' A listed item that is gone by the time the transfer begins is passed over.
+        IO.File.Delete(IO.Path.Combine(source, "a.txt"))
+        ' The other transfer ends and gives its place back.
+        IO.File.WriteAllText(WaitFile(), CStr(CInt(IO.File.ReadAllText(WaitFile()).Trim(ChrW(&HFEFF))) - 1))
+        Assert.True(runs.All(Function(run) run.WaitForExit(30000)))
+        Assert.Equal("b.txt", Copied("b.txt"))
+        Assert.Equal("fold/inner/d.txt", Copied("fold/inner/d.txt"))
         Assert.Equal("0", IO.File.ReadAllText(WaitFile()).Trim(ChrW(&HFEFF)))
     End Sub
 

@@ -115,6 +115,10 @@ Public Class fMain
                             Next
                             ListS.Items.Add(dir)
                             listD.Items.Add(dir.Replace(":", ""))
+                            For Each file2 In My.Computer.FileSystem.GetFiles(dir, FileIO.SearchOption.SearchTopLevelOnly)
+                                ListS.Items.Add(file2)
+                                listD.Items.Add(file2.Replace(":", ""))
+                            Next
 
                         Catch ex As Exception
 
@@ -160,9 +164,9 @@ Public Class fMain
             End If
         Next
         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni") = True Then
-            ' FSWait.sni counts the running instances. Each one adds itself here, once there is
-            ' something to transfer, and removes itself in Release, and tmrWait_Tick holds back
-            ' until only one is left.
+            ' FSWait.sni counts the running transfers. Each one adds itself here, once there is
+            ' something to transfer, and removes itself in Release; one that waits gives its place
+            ' back at once and takes it again in tmrWait_Tick when no other transfer is left.
             values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
             values = values + 1
             My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
@@ -176,6 +180,7 @@ Public Class fMain
         If fafter = False Then
             bStart_Click(sender, e)
         Else
+            Release()
             tmrWait.Start()
             If fmove = True Then
                 Me.Text = "Waiting for moving"
@@ -297,6 +302,9 @@ Public Class fMain
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "BraviZa")
                 End Try
                 val += 1&
+            Else
+                ' An item that is gone by now is passed over.
+                val += 1&
             End If
         Else
             If My.Computer.FileSystem.FileExists(file) = True Then
@@ -343,6 +351,9 @@ Public Class fMain
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "BraviZa")
                 End Try
                 val += 1&
+            Else
+                ' An item that is gone by now is passed over.
+                val += 1&
             End If
         End If
     End Sub
@@ -355,9 +366,11 @@ Public Class fMain
                 Dim delete As String
                 For Each delete In ListDir.Items
                     Try
-                        ' Folders are deleted permanently, not to the Recycle Bin, and one that
-                        ' cannot be deleted is skipped.
-                        My.Computer.FileSystem.DeleteDirectory(delete, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
+                        ' Folders are deleted permanently, not to the Recycle Bin, once no file is
+                        ' left in them; one that cannot be deleted is skipped.
+                        If My.Computer.FileSystem.GetFiles(delete, FileIO.SearchOption.SearchAllSubDirectories).Count = 0 Then
+                            My.Computer.FileSystem.DeleteDirectory(delete, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
+                        End If
                     Catch ex As Exception
 
                     End Try
@@ -449,7 +462,8 @@ Public Class fMain
         ' The counter is released only once the worker is idle; End then stops the process at
         ' once.
         If BackgroundCopy.IsBusy = False Then
-            Release()
+            ' One that still waits holds no place.
+            If fafter = False Then Release()
             End
         End If
     End Sub
@@ -467,8 +481,10 @@ Public Class fMain
 
     Private Sub tmrWait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrWait.Tick
         values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
-        ' A count of 1 means only this instance is registered, so its transfer may begin.
-        If values <= 1 Then
+        ' A count of 0 means no other transfer is running, so this one takes its place and begins.
+        If values < 1 Then
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", "1", False)
+            fafter = False
             tmrWait.Stop()
             bStart_Click(sender, e)
         Else
