@@ -43,6 +43,17 @@ Public Class TaldaTroPropertiesTests
                                 props.bOK.PerformClick()
                             End Sub)
         Assert.True(IO.File.GetAttributes(Item("a.txt")).HasFlag(IO.FileAttributes.ReadOnly))
+        ' A box left grey keeps each item's own flag.
+        IO.File.SetAttributes(Item("a.txt"), IO.FileAttributes.Normal)
+        Threading.Thread.Sleep(1500)
+        Program.Click(window, window.BSelAll)
+        props = Properties()
+        Program.OnUI(props, Sub()
+                                Program.Press(props.ManyHiddn)
+                                props.bOK.PerformClick()
+                            End Sub)
+        Assert.False(IO.File.GetAttributes(Item("a.txt")).HasFlag(IO.FileAttributes.ReadOnly))
+        Assert.True(IO.File.GetAttributes(Item("b.txt")).HasFlag(IO.FileAttributes.ReadOnly))
     End Sub
 
     <Fact>

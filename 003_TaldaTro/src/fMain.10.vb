@@ -98,9 +98,9 @@ Partial Public Class fMain
                             img = btn.Image
                             lab = btn.Text
                             BackgroundSize.CancelAsync()
-                            ' CancelAsync only requests cancellation and does not stop a
-                            ' running DoWork, so the worker can still be busy here. In that
-                            ' case this call starts no new scan.
+                            ' CancelAsync only requests cancellation: DoWork stops at its next
+                            ' check, so the worker can still be busy here. In that case this
+                            ' call starts no new scan, and the stopped one starts it again.
                             If BackgroundSize.IsBusy = False Then
                                 totsize = 0
                                 ended = False
@@ -176,13 +176,13 @@ Partial Public Class fMain
         Try
             If My.Computer.FileSystem.FileExists(sizeitem) Then
                 totsize = totsize + My.Computer.FileSystem.GetFileInfo(sizeitem).Length
-                If ended = True Then
+                If ended = True Or BackgroundSize.CancellationPending Then
                     Exit Sub
                 End If
             Else
                 For Each ffItem As String In My.Computer.FileSystem.GetFiles(sizeitem, FileIO.SearchOption.SearchTopLevelOnly)
                     totsize = totsize + My.Computer.FileSystem.GetFileInfo(ffItem).Length
-                    If ended = True Then
+                    If ended = True Or BackgroundSize.CancellationPending Then
                         Exit Sub
                     End If
                 Next
@@ -190,14 +190,14 @@ Partial Public Class fMain
                 ' returning, so one unreadable folder anywhere below throws before any
                 ' subfolder file is counted.
                 For Each FolderItem As String In My.Computer.FileSystem.GetDirectories(sizeitem, FileIO.SearchOption.SearchAllSubDirectories)
-                    If ended = True Then
+                    If ended = True Or BackgroundSize.CancellationPending Then
                         Exit Sub
                     End If
                     ' Each folder in the list contributes only its own top-level files, so
                     ' every file is counted exactly once.
                     For Each ffItem As String In My.Computer.FileSystem.GetFiles(FolderItem, FileIO.SearchOption.SearchTopLevelOnly)
                         totsize = totsize + My.Computer.FileSystem.GetFileInfo(ffItem).Length
-                        If ended = True Then
+                        If ended = True Or BackgroundSize.CancellationPending Then
                             Exit Sub
                         End If
                     Next
@@ -205,6 +205,8 @@ Partial Public Class fMain
             End If
         Catch ex As Exception
             accessed = False
+        Finally
+            e.Cancel = BackgroundSize.CancellationPending
         End Try
     End Sub
 
@@ -223,6 +225,11 @@ Partial Public Class fMain
     ''' </summary>
     Private Sub BackgroundSize_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundSize.RunWorkerCompleted
         tmrSize.Stop()
+        ' A scan stopped by a newer info refresh is counted again for the item now selected.
+        If e.Cancelled Then
+            bGetinfo_Click(sender, e)
+            Exit Sub
+        End If
         lSize.Text = totsize
         bSize_Click(sender, e)
         lblFoldSize.Text = lSize.Text

@@ -550,6 +550,7 @@ Partial Public Class fMain
         Catch ex As Exception
 
         End Try
+        If ListBack.Items.Count = 0 Then BBack.Enabled = False
 
 
     End Sub

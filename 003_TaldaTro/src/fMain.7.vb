@@ -193,7 +193,7 @@ Partial Public Class fMain
     Friend Sub bLoadFavo_Click(sender As Object, e As System.EventArgs) Handles bLoadFavo.Click
         OPPanelFavo.Controls.Clear()
         Dim isFolder As Boolean = False
-        For Each sTag As String In My.Settings.FavoList
+        For Each sTag As String In My.Settings.FavoList.Cast(Of String).ToArray()
             Try
                 isFolder = False
                 Dim bFavo As New Button
@@ -247,12 +247,13 @@ Partial Public Class fMain
                     End If
 
                 Catch ex As Exception
-                    My.Settings.FavoList.Remove(sTag)
-                    My.Settings.Save()
-                    ' Exit Sub right after Remove stops the For Each from stepping on over the
-                    ' collection it just changed, which would throw. Entries after the removed one
-                    ' stay hidden until the next load.
-                    Exit Sub
+                    ' A place that is gone from a drive that is there is dropped; one on a drive
+                    ' that is not there now is kept. The loop runs over a copy of the list, so the
+                    ' entries after it are still shown.
+                    If My.Computer.FileSystem.GetDriveInfo(sTag).IsReady Then
+                        My.Settings.FavoList.Remove(sTag)
+                        My.Settings.Save()
+                    End If
                 End Try
             Catch ex As Exception
                 Exit Try
@@ -268,7 +269,7 @@ Partial Public Class fMain
         OPPanelRecent.Controls.Clear()
         Dim isFolder As Boolean = False
         ' Built by the same rules as bLoadFavo_Click, from RecentList into OPPanelRecent.
-        For Each sTag As String In My.Settings.RecentList
+        For Each sTag As String In My.Settings.RecentList.Cast(Of String).ToArray()
             Try
                 isFolder = False
                 Dim bRecent As New Button
@@ -321,9 +322,10 @@ Partial Public Class fMain
                     End If
 
                 Catch ex As Exception
-                    My.Settings.RecentList.Remove(sTag)
-                    My.Settings.Save()
-                    Exit Sub
+                    If My.Computer.FileSystem.GetDriveInfo(sTag).IsReady Then
+                        My.Settings.RecentList.Remove(sTag)
+                        My.Settings.Save()
+                    End If
                 End Try
             Catch ex As Exception
                 Exit Try

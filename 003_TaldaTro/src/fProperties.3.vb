@@ -229,13 +229,13 @@ Partial Public Class fProperties
                 FlopPicUse.BackgroundImage = My.Resources.GreenBack
             End If
 
-            lSize.Text = drive.TotalFreeSpace
+            lSize.Text = drive.TotalSize
             bSize_Click(sender, e)
             FlopTotal.Text = lSize.Text
 
-            lSize.Text = drive.TotalSize
+            lSize.Text = drive.TotalFreeSpace
             bSize_Click(sender, e)
-            FlopPicFree.Text = lSize.Text
+            FlopFree.Text = lSize.Text
 
             lSize.Text = drive.TotalSize - drive.TotalFreeSpace
             bSize_Click(sender, e)
@@ -278,11 +278,11 @@ Partial Public Class fProperties
                 OptPicUse.BackgroundImage = My.Resources.GreenBack
             End If
 
-            lSize.Text = drive.TotalFreeSpace
+            lSize.Text = drive.TotalSize
             bSize_Click(sender, e)
             OptTotal.Text = lSize.Text
 
-            lSize.Text = drive.TotalSize
+            lSize.Text = drive.TotalFreeSpace
             bSize_Click(sender, e)
             OptFree.Text = lSize.Text
 
@@ -327,7 +327,7 @@ Partial Public Class fProperties
         If File.GetAttributes(path) And FileAttributes.ReadOnly Then
             FoldReadOnly.Checked = True
         End If
-        If File.GetAttributes(path) And FileAttributes.SparseFile Then
+        If File.GetAttributes(path) And FileAttributes.System Then
             FoldSystem.Checked = True
         End If
 
@@ -458,7 +458,7 @@ Partial Public Class fProperties
         If File.GetAttributes(path) And FileAttributes.ReadOnly Then
             FileReadOnly.Checked = True
         End If
-        If File.GetAttributes(path) And FileAttributes.SparseFile Then
+        If File.GetAttributes(path) And FileAttributes.System Then
             FileSystem.Checked = True
         End If
 
@@ -575,18 +575,19 @@ Partial Public Class fProperties
             ElseIf mode = 6 Then
 
                 For Each ding In multi
-                    ' Each item is reset to Normal and then rebuilt from the three boxes, so every
-                    ' item ends with the same attribute set whatever it had before.
+                    ' Each item is reset to Normal and then rebuilt from the three boxes; a box
+                    ' left grey keeps each item's own flag.
+                    Dim own As FileAttributes = File.GetAttributes(ding)
                     System.IO.File.SetAttributes(ding, FileAttributes.Normal)
 
 
-                    If ManyReadOnly.Checked Then
+                    If ManyReadOnly.CheckState = CheckState.Checked Or (ManyReadOnly.CheckState = CheckState.Indeterminate And own.HasFlag(FileAttributes.ReadOnly)) Then
                         System.IO.File.SetAttributes(ding, File.GetAttributes(ding) Or FileAttributes.ReadOnly)
                     End If
-                    If ManyHiddn.Checked Then
+                    If ManyHiddn.CheckState = CheckState.Checked Or (ManyHiddn.CheckState = CheckState.Indeterminate And own.HasFlag(FileAttributes.Hidden)) Then
                         System.IO.File.SetAttributes(ding, File.GetAttributes(ding) Or FileAttributes.Hidden)
                     End If
-                    If ManySystem.Checked Then
+                    If ManySystem.CheckState = CheckState.Checked Or (ManySystem.CheckState = CheckState.Indeterminate And own.HasFlag(FileAttributes.System)) Then
                         System.IO.File.SetAttributes(ding, File.GetAttributes(ding) Or FileAttributes.System)
                     End If
                 Next
