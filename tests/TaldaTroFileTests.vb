@@ -54,6 +54,7 @@ Public Class TaldaTroFileTests
         Program.Click(window, window.bDeselect)
         Program.Click(window, window.bPaste)
         Assert.Equal("Copier.exe /nm " & folder, Files.Started(log))
+        Assert.Equal("copy", Marker())
         Program.Click(window, window.bPasteAfter)
         Assert.Equal("Copier.exe /ac " & folder, Files.Started(log))
         Program.SelectTile(window, "sub")

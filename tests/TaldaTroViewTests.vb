@@ -160,11 +160,17 @@ Public Class TaldaTroViewTests
 
     <Fact>
     Public Sub TypingAndKeypadMoveBetweenTiles()
-        Open(Files.NewFolder("alpha.txt", "beta.txt", "gamma.txt"))
+        Open(Files.NewFolder("alpha.txt", "beta.txt", "gamma.txt", "al/x.txt"))
         Dim raise = Sub(name As String, args As EventArgs) Program.OnUI(window, Sub() GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window, {args}))
         raise("OnKeyPress", New KeyPressEventArgs("g"c))
         raise("OnKeyPress", New KeyPressEventArgs("a"c))
         Assert.True(Tile("gamma.txt").Focused)
+        ' After a pause the typing starts again; the folder "al", shorter than "alp", is passed over.
+        Threading.Thread.Sleep(2000)
+        For Each key In "alp"
+            raise("OnKeyPress", New KeyPressEventArgs(key))
+        Next
+        Assert.True(Tile("alpha.txt").Focused)
         Dim order = Tiles()
         Program.OnUI(window, Sub() order(0).Focus())
         raise("OnKeyDown", New KeyEventArgs(Keys.NumPad6))

@@ -257,7 +257,7 @@ Public Class fChnageIconBack
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") = True Then
             ' The "/Appearance" argument is passed to Help.exe, which is started only if it
             ' exists.
-            Call Shell(Application.StartupPath & "\Help Desk\Help.exe /Appearance", AppWinStyle.NormalFocus)
+            Call Shell("""" & Application.StartupPath & "\Help Desk\Help.exe"" /Appearance", AppWinStyle.NormalFocus)
         End If
     End Sub
 End Class

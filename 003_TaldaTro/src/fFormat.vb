@@ -72,6 +72,8 @@ Public Class fFormat
                 Else
                     lSize.Text = lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
                 End If
+            Else
+                lSize.Text = lSize.Text & " GB"
             End If
         End If
     End Sub
@@ -122,13 +124,13 @@ Public Class fFormat
             Next
             ' Drive name "E:\" becomes "E:" once the backslash at index 2 is removed, the form
             ' format expects.
-            txt = "format " & tName.Text.Remove(2, 1) & " /FS:" & cmbFS.SelectedItem.ToString & " /V:" & safeLabel & qopt & cmd & label
+            txt = "format " & tName.Text.Remove(2, 1) & " /FS:" & cmbFS.SelectedItem.ToString & " /V:""" & safeLabel & """" & qopt & cmd & label
             My.Computer.FileSystem.WriteAllText("C:\Alrotro\format.bat", txt, False)
             txt = My.Computer.FileSystem.ReadAllText("C:\Alrotro\format.bat")
-            ' The first three characters are cut from the text read back, so whatever ReadAllText
-            ' returns must start with three characters meant to be dropped.
-            txt = txt.Remove(0, 3)
-            My.Computer.FileSystem.WriteAllText("C:\Alrotro\format.bat", txt, False)
+            ' ReadAllText drops the byte order mark that WriteAllText put first, and the text is
+            ' written again in the system's code page, with none, for the command line would read
+            ' the mark as part of the command.
+            My.Computer.FileSystem.WriteAllText("C:\Alrotro\format.bat", txt, False, System.Text.Encoding.Default)
             ' Waits with no timeout until the batch file exits, so the form stays blocked while
             ' format runs.
             Shell("C:\Alrotro\format.bat", AppWinStyle.NormalFocus, True, -1)

@@ -518,7 +518,7 @@ Partial Public Class fMain
     ''' not wait for the helper to finish.
     ''' </summary>
     Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoldPasteToolStripMenuItem1.Click
-        Dim copierPath As String = Application.StartupPath & "\Copier.exe"
+        Dim copierPath As String = """" & Application.StartupPath & "\Copier.exe"""
         ' The marker file must already exist, or the read throws.
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             Shell(copierPath & " " & Chr(34) & "/nm " & selectedItem, vbNormalFocus)
@@ -527,6 +527,6 @@ Partial Public Class fMain
         End If
         ' The marker is reset right after launch. Because this appends, its content afterwards
         ' never equals "move" exactly, so later pastes copy until the marker is rewritten.
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 End Class

@@ -4,7 +4,7 @@ Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
     Private Sub PasteAfterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoldPasteAfterToolStripMenuItem1.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         ' The mode comes from FS.sni, which must already exist. ReadAllText throws if the file or
         ' the Alrotro folder is missing, and nothing here catches it. Only the exact text "move"
         ' selects the move flag; anything else copies.
@@ -15,10 +15,9 @@ Partial Public Class fMain
         Else
             Shell(sLoc & " " & ChrW(34) & "/ac " & selectedItem, AppWinStyle.NormalFocus)
         End If
-        ' The third argument appends rather than overwrites. After this paste, FS.sni no longer
-        ' reads exactly "move", so any later paste copies. Shell does not wait for Copier.exe, so
-        ' this write happens as soon as the helper is launched.
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        ' After this paste, FS.sni reads "copy", so any later paste copies. Shell does not wait
+        ' for Copier.exe, so this write happens as soon as the helper is launched.
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub FolderRightClickMenu_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles FolderRightClickMenu.Opening
@@ -407,47 +406,47 @@ Partial Public Class fMain
     End Sub
 
     Private Sub DrivePasteToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrivePasteToolStripMenuItem7.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             Shell(sLoc & " " & ChrW(34) & "/nm " & selectedItem, AppWinStyle.NormalFocus)
         Else
             Shell(sLoc & " " & ChrW(34) & "/nc " & selectedItem, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub DrivePasteAfterToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrivePasteAfterToolStripMenuItem8.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             Shell(sLoc & " " & ChrW(34) & "/am " & selectedItem, AppWinStyle.NormalFocus)
         Else
             Shell(sLoc & " " & ChrW(34) & "/ac " & selectedItem, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub ItemPasteToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemPasteToolStripMenuItem25.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             Shell(sLoc & " " & ChrW(34) & "/nm " & selectedItem, AppWinStyle.NormalFocus)
         Else
             Shell(sLoc & " " & ChrW(34) & "/nc " & selectedItem, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub ItemPasteAfterToolStripMenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemPasteAfterToolStripMenuItem26.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             Shell(sLoc & " " & ChrW(34) & "/am " & selectedItem, AppWinStyle.NormalFocus)
         Else
             Shell(sLoc & " " & ChrW(34) & "/ac " & selectedItem, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub EmptyPasteToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmptyPasteToolStripMenuItem18.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             ' Pasting on empty space targets the folder being shown, held in cmbAdd.Tag, rather
             ' than selectedItem.
@@ -455,17 +454,17 @@ Partial Public Class fMain
         Else
             Shell(sLoc & " " & ChrW(34) & "/nc " & cmbAdd.Tag.ToString, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub EmptyPasteAfterToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmptyPasteAfterToolStripMenuItem19.Click
-        Dim sLoc As String = Application.StartupPath & "\Copier.exe"
+        Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
             Shell(sLoc & " " & ChrW(34) & "/am " & cmbAdd.Tag.ToString, AppWinStyle.NormalFocus)
         Else
             Shell(sLoc & " " & ChrW(34) & "/ac " & cmbAdd.Tag.ToString, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
     Private Sub FormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReLabelToolStripMenuItem.Click

@@ -16,7 +16,7 @@ Partial Public Class fMain
         ' A process started here inherits this working directory, so setting it first makes the
         ' tool run in the application folder, which is also passed to it as its argument.
         My.Computer.FileSystem.CurrentDirectory = Application.StartupPath
-        Shell(Application.StartupPath & "\FSRegX.exe " & Application.StartupPath, AppWinStyle.NormalFocus)
+        Shell("""" & Application.StartupPath & "\FSRegX.exe"" """ & Application.StartupPath & """", AppWinStyle.NormalFocus)
     End Sub
 
 #Region "Fold size"
@@ -70,13 +70,13 @@ Partial Public Class fMain
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         ' If the help program is absent, the menu does nothing.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then
-            Shell(Application.StartupPath & "\Help Desk\Help.exe" & " /Main", AppWinStyle.NormalFocus)
+            Shell("""" & Application.StartupPath & "\Help Desk\Help.exe""" & " /Main", AppWinStyle.NormalFocus)
         End If
     End Sub
 
     Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then
-            Shell(Application.StartupPath & "\Help Desk\Help.exe" & " /Search", AppWinStyle.NormalFocus)
+            Shell("""" & Application.StartupPath & "\Help Desk\Help.exe""" & " /Search", AppWinStyle.NormalFocus)
         End If
     End Sub
 #End Region

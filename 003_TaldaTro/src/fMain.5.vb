@@ -182,7 +182,7 @@ Partial Public Class fMain
             ' first run, FSRegX.exe runs and the load waits for it to exit.
             If IsFirstRun() Then
                 My.Computer.FileSystem.CurrentDirectory = Application.StartupPath
-                Shell(Application.StartupPath & "\FSRegX.exe " & Application.StartupPath, AppWinStyle.NormalFocus, True)
+                Shell("""" & Application.StartupPath & "\FSRegX.exe"" """ & Application.StartupPath & """", AppWinStyle.NormalFocus, True)
             End If
         Catch ex As Exception : End Try
 

@@ -296,7 +296,7 @@ Partial Public Class fMain
                 tmrThumb.Start()
             End If
 
-        Catch ex As System.IO.IOException
+        Catch ex As Exception When TypeOf ex Is System.IO.IOException Or TypeOf ex Is UnauthorizedAccessException
             ' Disposing the default instance makes the next access to fMessege build a fresh form,
             ' so each dialog starts from a clean state.
             fMessege.Dispose()

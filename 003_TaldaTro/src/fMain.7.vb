@@ -59,25 +59,29 @@ Partial Public Class fMain
         Dim dummyCallback As Image.GetThumbnailImageAbort
         Try
             ' ListItem holds PanelFolder indexes, and the button's Tag holds the image path. Any
-            ' failure below is swallowed, and img keeps whatever it held before.
+            ' failure below is swallowed, and img stays Nothing.
+            img = Nothing
             bt = PanelFolder.Controls.Item(ListItem.Items.Item(0))
             itemNo = ListItem.Items.Item(0)
-            ''''''''''''''' calculate ratio of dim to reduce alot of code ''''''''''''''''
-            newW = Image.FromFile(bt.Tag).Size.Width
-            newH = Image.FromFile(bt.Tag).Size.Height
-            If newW > newH Then
-                ' Fits the longer side to the thumbnail box and scales the other side by the same
-                ' ratio, rounded to Integer. With ThumbSize 120x120, an 800x600 image gives newH =
-                ' 600 / (800 / 100) = 75 and newW = 110. A 600x800 image gives newW = 600 / (800 /
-                ' 80) = 60 and newH = 90.
-                newH = newH / (newW / (My.Settings.ThumbSize.Width - 20))
-                newW = My.Settings.ThumbSize.Width - 10
-            Else
-                newW = newW / (newH / (My.Settings.ThumbSize.Height - 40))
-                newH = My.Settings.ThumbSize.Height - 30
-            End If
-            ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            img = Image.FromFile(bt.Tag).GetThumbnailImage(newW, newH, dummyCallback, 1)
+            ' The picture is read once and let go of, so its file is not kept open.
+            Using picture As Image = Image.FromFile(bt.Tag)
+                ''''''''''''''' calculate ratio of dim to reduce alot of code ''''''''''''''''
+                newW = picture.Size.Width
+                newH = picture.Size.Height
+                If newW > newH Then
+                    ' Fits the longer side to the thumbnail box and scales the other side by the same
+                    ' ratio, rounded to Integer. With ThumbSize 120x120, an 800x600 image gives newH =
+                    ' 600 / (800 / 100) = 75 and newW = 110. A 600x800 image gives newW = 600 / (800 /
+                    ' 80) = 60 and newH = 90.
+                    newH = newH / (newW / (My.Settings.ThumbSize.Width - 20))
+                    newW = My.Settings.ThumbSize.Width - 10
+                Else
+                    newW = newW / (newH / (My.Settings.ThumbSize.Height - 40))
+                    newH = My.Settings.ThumbSize.Height - 30
+                End If
+                ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+                img = picture.GetThumbnailImage(newW, newH, dummyCallback, 1)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -89,7 +93,8 @@ Partial Public Class fMain
             ' not applied to any button.
             If pPro.Visible = True Then
                 bThumb = PanelFolder.Controls.Item(itemNo)
-                bThumb.Image = img
+                ' A file that could not be read keeps its icon.
+                If img IsNot Nothing Then bThumb.Image = img
             Else
                 BackgroundWorker.CancelAsync()
             End If

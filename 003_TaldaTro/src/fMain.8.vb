@@ -52,7 +52,7 @@ Partial Public Class fMain
 
     Private Sub bPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPaste.Click
 
-        Dim fp As String = Application.StartupPath & "\Copier.exe"
+        Dim fp As String = """" & Application.StartupPath & "\Copier.exe"""
         Dim ct As String = selectedItem
 
         If selectedItem = "0" Then
@@ -64,7 +64,7 @@ Partial Public Class fMain
                 Else
                     Shell(fp & " " & Chr(34) & "/nc" & " " & ct, AppWinStyle.NormalFocus)
                 End If
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
             End If
         End If
 
@@ -79,7 +79,7 @@ Partial Public Class fMain
 
     Private Sub bPasteAfter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPasteAfter.Click
 
-        Dim fp As String = Application.StartupPath & "\Copier.exe"
+        Dim fp As String = """" & Application.StartupPath & "\Copier.exe"""
         Dim ct As String = selectedItem
 
         ' With nothing selected it pastes into the shown folder, as Paste does.
@@ -92,7 +92,7 @@ Partial Public Class fMain
         Else
             Shell(fp & " " & Chr(34) & "/ac" & " " & ct, AppWinStyle.NormalFocus)
         End If
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", True)
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
 
     End Sub
 

@@ -24,11 +24,10 @@ Partial Public Class fMain
                 ' The file list goes on the clipboard before Copier.exe starts with "/nc" and the
                 ' current folder.
                 My.Computer.Clipboard.SetFileDropList(files)
-                Dim path As String = Application.StartupPath + "\Copier.exe"
+                Dim path As String = """" & Application.StartupPath + "\Copier.exe"""
                 Shell(path + " " + Chr(34) + "/nc " + cmbAdd.Tag.ToString, AppWinStyle.NormalFocus)
-                ' A drop appends "copy" to FS.sni, while the copy and cut menu items overwrite the
-                ' file with a single word.
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Alrotro\FS.sni", "copy", True)
+                ' A drop leaves "copy" in FS.sni, as the copy menu items do.
+                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Alrotro\FS.sni", "copy", False)
             Catch ex As Exception
                 ' Touching fMessege after Dispose makes the default form instance start afresh, so
                 ' each error shows in a new dialog with no leftover state.
@@ -102,9 +101,9 @@ c:
                     Dim text As String = Control.Text
                     ' Cuts each button caption to the typed length before comparing, e.g. typed
                     ' "doc" against "Documents" gives "Doc", which matches when both are
-                    ' lowercased. A caption shorter than the typed text makes Remove throw, and
-                    ' the catch ends the search at that button.
-                    text = text.Remove(lGoTo.Text.Length, text.Length - lGoTo.Text.Length)
+                    ' lowercased. A caption shorter than the typed text is compared whole, and so
+                    ' never matches.
+                    If text.Length > lGoTo.Text.Length Then text = text.Remove(lGoTo.Text.Length, text.Length - lGoTo.Text.Length)
                     If text.ToLower = lGoTo.Text.ToLower Then
                         check = True
                         Control.Focus()

@@ -244,7 +244,7 @@ Public Class fManage
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then
             ' Help opens only when Help.exe is present next to the program; otherwise F1 and the
             ' button do nothing.
-            Shell(Application.StartupPath + "\Help Desk\Help.exe /" & TopicName, AppWinStyle.NormalFocus)
+            Shell("""" & Application.StartupPath + "\Help Desk\Help.exe"" /" & TopicName, AppWinStyle.NormalFocus)
         End If
     End Sub
 End Class

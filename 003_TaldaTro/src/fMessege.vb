@@ -29,7 +29,7 @@ Public Class fMessege
 
     Private Sub bHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bHelp.Click
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then
-            Shell(Application.StartupPath & "\Help Desk\Help.exe" & " /Error", AppWinStyle.NormalFocus)
+            Shell("""" & Application.StartupPath & "\Help Desk\Help.exe""" & " /Error", AppWinStyle.NormalFocus)
         End If
     End Sub
 

@@ -409,7 +409,7 @@ Public Class fOpenWith
 
     Private Sub bHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bHelp.Click
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then
-            Shell(Application.StartupPath & "\Help Desk\Help.exe /OpenWith", AppWinStyle.NormalFocus)
+            Shell("""" & Application.StartupPath & "\Help Desk\Help.exe"" /OpenWith", AppWinStyle.NormalFocus)
         End If
     End Sub
 End Class

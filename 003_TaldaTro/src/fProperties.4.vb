@@ -36,7 +36,7 @@ Partial Public Class fProperties
     Private Sub bHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bHelp.Click
         ' Shell throws if the file is missing, so the help program runs only when it exists.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") = True Then
-            Shell(Application.StartupPath & "\Help Desk\Help.exe", vbNormalFocus)
+            Shell("""" & Application.StartupPath & "\Help Desk\Help.exe""", vbNormalFocus)
         End If
     End Sub
 End Class

@@ -355,7 +355,7 @@ Public Class fSettings
     Private Sub bHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bHelp.Click
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") = True Then
             ' Wait is False, so the help viewer runs alongside this dialog.
-            Shell(Application.StartupPath & "\Help Desk\Help.exe" & " /Settings", vbNormalFocus, False)
+            Shell("""" & Application.StartupPath & "\Help Desk\Help.exe""" & " /Settings", vbNormalFocus, False)
         End If
     End Sub
 End Class

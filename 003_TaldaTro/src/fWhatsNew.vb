@@ -102,7 +102,7 @@ Public Class fWhatsNew
 
     Private Sub bHelp_Click(sender As System.Object, e As System.EventArgs) Handles bHelp.Click
         ' If Help.exe is not in the startup folder, nothing happens.
-        If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then Shell(Application.StartupPath & "\Help Desk\Help.exe /WhatsNew", AppWinStyle.NormalFocus)
+        If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Help Desk\Help.exe") Then Shell("""" & Application.StartupPath & "\Help Desk\Help.exe"" /WhatsNew", AppWinStyle.NormalFocus)
     End Sub
 
 End Class
