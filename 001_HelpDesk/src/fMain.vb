@@ -57,6 +57,8 @@ Public Class fMain
     End Sub
 
     Private Sub ListB_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListB.SelectedIndexChanged
+        ' Clearing the list for a new search leaves nothing selected.
+        If ListB.SelectedItem Is Nothing Then Exit Sub
         web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
     End Sub
 

@@ -63,33 +63,33 @@ Public Class fChnageIconBack
             Try
                 ' A missing or unreadable Desktop.ini throws here and the Catch below ignores it,
                 ' so no index is found.
-                Dim f As New StreamReader(path & "\Desktop.ini")
-                Dim line As String 'Variabile linea
-                Dim localindex As Integer 'indice locale
+                Using f As New StreamReader(path & "\Desktop.ini")
+                    Dim line As String 'Variabile linea
+                    Dim localindex As Integer 'indice locale
 
-                'Read the lines to get the index
-                Do
-                    ' A later matching line overwrites an earlier one, so the last IconIndex or
-                    ' IconResource line wins. For "IconIndex=5" the first 10 characters are
-                    ' dropped, leaving "5".
-                    line = f.ReadLine 'Read each line
-                    'Read: "IconIndex="
-                    If line.Length >= 9 AndAlso line.Remove(9, line.Length - 9).ToLower = "iconindex" Then
-                        'the value inside the carachter IconIndex will go length 0 to the length of "iconindex"
-                        iconIndex = line.Remove(0, 10)
+                    'Read the lines to get the index
+                    Do
+                        ' A later matching line overwrites an earlier one, so the last IconIndex or
+                        ' IconResource line wins. For "IconIndex=5" the first 10 characters are
+                        ' dropped, leaving "5".
+                        line = f.ReadLine 'Read each line
+                        'Read: "IconIndex="
+                        If line.Length >= 9 AndAlso line.Remove(9, line.Length - 9).ToLower = "iconindex" Then
+                            'the value inside the carachter IconIndex will go length 0 to the length of "iconindex"
+                            iconIndex = line.Remove(0, 10)
 
-                        'Read: "IconResource"
-                    ElseIf line.Length >= 12 AndAlso line.Remove(12, line.Length - 12).ToLower = "iconresource" Then
-                        'Get the character index ','
-                        localindex = line.IndexOf(",")
-                        ' IconResource holds a path and an index separated by a comma, so
-                        ' everything after the first comma is kept; "IconResource=x.ico,3" yields
-                        ' "3".
-                        iconIndex = line.Remove(0, localindex + 1)
-                    End If
-                Loop While f.EndOfStream = False
+                            'Read: "IconResource"
+                        ElseIf line.Length >= 12 AndAlso line.Remove(12, line.Length - 12).ToLower = "iconresource" Then
+                            'Get the character index ','
+                            localindex = line.IndexOf(",")
+                            ' IconResource holds a path and an index separated by a comma, so
+                            ' everything after the first comma is kept; "IconResource=x.ico,3" yields
+                            ' "3".
+                            iconIndex = line.Remove(0, localindex + 1)
+                        End If
+                    Loop While f.EndOfStream = False
 
-                f.Close()
+                End Using
             Catch ex As Exception
             End Try
 

@@ -10,6 +10,7 @@ Public Class fConfirm
 
         Dim okIcon As Icon = New Icon(My.Resources.OK, 4, 4)
         Me.bOk.Image = okIcon.ToBitmap
+        okIcon.Dispose()
     End Sub
 
     ''' <summary>

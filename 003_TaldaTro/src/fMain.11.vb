@@ -34,9 +34,9 @@ Partial Public Class fMain
             ItemPasteToolStripMenuItem25.Enabled = False
         Else
             ItemPropToolStripMenuItem7.Enabled = True
+            ItemPasteAfterToolStripMenuItem26.Enabled = pasteTrue
+            ItemPasteToolStripMenuItem25.Enabled = pasteTrue
         End If
-        ItemPasteAfterToolStripMenuItem26.Enabled = pasteTrue
-        ItemPasteToolStripMenuItem25.Enabled = pasteTrue
     End Sub
 
     Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
@@ -175,10 +175,10 @@ Partial Public Class fMain
         For Each bo As Button In PanelFolder.Controls
             If My.Computer.FileSystem.FileExists(bo.Tag.ToString) Then
                 Dim l As Long = My.Computer.FileSystem.GetFileInfo(bo.Tag.ToString).Length
-                ' Both comparisons are strict, so a length equal to a band edge falls outside both
-                ' neighbouring bands; for example, exactly 512,000 bytes. Only items whose Tag is
-                ' an existing file can match, so folders stay hidden whenever a band is chosen.
-                If l < lbig And l > lsmall Then
+                ' A length equal to a band's lower edge, such as an empty file, falls in that band.
+                ' Only items whose Tag is an existing file can match, so folders stay hidden
+                ' whenever a band is chosen.
+                If l < lbig And l >= lsmall Then
                     bo.Visible = True
                 End If
             End If
@@ -249,7 +249,7 @@ Partial Public Class fMain
                     If My.Computer.FileSystem.FileExists(bo.Tag.ToString) Then
                         Dim l As Long = My.Computer.FileSystem.GetFileInfo(bo.Tag.ToString).Length
                         ' [None] tests no size; the extension is tested as its own box does.
-                        If (cmbFileSize.SelectedIndex = 0 Or (l < lbig And l > lsmall)) And My.Computer.FileSystem.GetFileInfo(bo.Tag.ToString).Extension.ToLower.Contains(txtFilterExten.Text.ToLower) Then
+                        If (cmbFileSize.SelectedIndex = 0 Or (l < lbig And l >= lsmall)) And My.Computer.FileSystem.GetFileInfo(bo.Tag.ToString).Extension.ToLower.Contains(txtFilterExten.Text.ToLower) Then
 
                         Else
                             bo.Visible = False

@@ -416,37 +416,37 @@ final:
                     ' tile is already added by then, so it stays.
                     If drive.IsReady = True And My.Computer.FileSystem.FileExists(drive.Name & "autorun.inf") = True Then
                         btn.Text = Stitle
-                        Dim SR As New StreamReader(drive.Name & "autorun.inf")
-                        Dim eof = False
-                        Do Until eof = True
-                            Dim odd = SR.ReadLine
-                            Dim Sfile As String
-                            If odd.ToLower.Contains("open") Then
-                                Sfile = odd.Remove(0, odd.IndexOf("=") + 1)
-                                ' For an autorun CD, Tag becomes the program named by the open=
-                                ' line, while Name keeps the drive root. Code that needs the root,
-                                ' such as the Autoplay menu item, reads Name.
-                                btn.Name = btn.Tag
-                                btn.Tag = drive.Name & Sfile
-                            ElseIf odd.ToLower.Contains("icon") Then
-                                Sfile = odd.Remove(0, odd.IndexOf("=") + 1)
-                                Try
-                                    ' An icon entry may end in ",index", for example "setup.exe,0"
-                                    ' becomes "setup.exe". With no comma, IndexOf returns -1,
-                                    ' Remove throws, and the whole value is kept.
-                                    Sfile = Sfile.Remove(Sfile.IndexOf(","), Sfile.Length - Sfile.IndexOf(","))
-                                Catch ex As Exception
-                                End Try
-                                Dim df As New Icon(My.Resources.OK, 3, 3)
-                                df = Icon.ExtractAssociatedIcon(drive.Name & Sfile)
-                                btn.BackgroundImage = df.ToBitmap
-                            End If
-                            ' EndOfStream is checked after each ReadLine, so at least one line is
-                            ' always read.
-                            eof = SR.EndOfStream
+                        Using SR As New StreamReader(drive.Name & "autorun.inf")
+                            Dim eof = False
+                            Do Until eof = True
+                                Dim odd = SR.ReadLine
+                                Dim Sfile As String
+                                If odd.ToLower.Contains("open") Then
+                                    Sfile = odd.Remove(0, odd.IndexOf("=") + 1)
+                                    ' For an autorun CD, Tag becomes the program named by the open=
+                                    ' line, while Name keeps the drive root. Code that needs the root,
+                                    ' such as the Autoplay menu item, reads Name.
+                                    btn.Name = btn.Tag
+                                    btn.Tag = drive.Name & Sfile
+                                ElseIf odd.ToLower.Contains("icon") Then
+                                    Sfile = odd.Remove(0, odd.IndexOf("=") + 1)
+                                    Try
+                                        ' An icon entry may end in ",index", for example "setup.exe,0"
+                                        ' becomes "setup.exe". With no comma, IndexOf returns -1,
+                                        ' Remove throws, and the whole value is kept.
+                                        Sfile = Sfile.Remove(Sfile.IndexOf(","), Sfile.Length - Sfile.IndexOf(","))
+                                    Catch ex As Exception
+                                    End Try
+                                    Dim df As New Icon(My.Resources.OK, 3, 3)
+                                    df = Icon.ExtractAssociatedIcon(drive.Name & Sfile)
+                                    btn.BackgroundImage = df.ToBitmap
+                                End If
+                                ' EndOfStream is checked after each ReadLine, so at least one line is
+                                ' always read.
+                                eof = SR.EndOfStream
 
-                        Loop
-                        SR.Close()
+                            Loop
+                        End Using
                     End If
                 Catch ex As Exception
                     ' Disposing the default instance first means the next access to fMessege

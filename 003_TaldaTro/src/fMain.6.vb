@@ -164,23 +164,23 @@ Partial Public Class fMain
                 Else
                     If My.Computer.FileSystem.FileExists(fDirectory & "\Desktop.ini") Then
                         Try
-                            Dim sr As New StreamReader(fDirectory & "\Desktop.ini")
-                            Dim eof As Boolean = False
-                            Do While eof = False
-                                Dim lastLine As String = sr.ReadLine
-                                ' A line shorter than 9 or 12 characters, or a null line from an
-                                ' empty file, makes Remove throw. The Catch then ends the scan,
-                                ' and sIcon keeps whatever it had so far. Example: "IconIndex=5"
-                                ' gives "5".
-                                If lastLine.Remove(9, lastLine.Length - 9).ToLower = "iconindex" Then
-                                    sIcon = lastLine.Remove(0, 10)
-                                ElseIf lastLine.Remove(12, lastLine.Length - 12).ToLower = "iconresource" Then
-                                    Dim k As Integer = lastLine.IndexOf(",")
-                                    sIcon = lastLine.Remove(0, k + 1)
-                                End If
-                                eof = sr.EndOfStream
-                            Loop
-                            sr.Close()
+                            Using sr As New StreamReader(fDirectory & "\Desktop.ini")
+                                Dim eof As Boolean = False
+                                Do While eof = False
+                                    Dim lastLine As String = sr.ReadLine
+                                    ' A line shorter than 9 or 12 characters, or a null line from an
+                                    ' empty file, makes Remove throw. The Catch then ends the scan,
+                                    ' and sIcon keeps whatever it had so far. Example: "IconIndex=5"
+                                    ' gives "5".
+                                    If lastLine.Remove(9, lastLine.Length - 9).ToLower = "iconindex" Then
+                                        sIcon = lastLine.Remove(0, 10)
+                                    ElseIf lastLine.Remove(12, lastLine.Length - 12).ToLower = "iconresource" Then
+                                        Dim k As Integer = lastLine.IndexOf(",")
+                                        sIcon = lastLine.Remove(0, k + 1)
+                                    End If
+                                    eof = sr.EndOfStream
+                                Loop
+                            End Using
 
                         Catch ex As Exception
                         End Try
@@ -259,6 +259,7 @@ Partial Public Class fMain
                 Dim ico As Icon = New Icon(My.Resources.OK, 3, 3)
                 ico = System.Drawing.Icon.ExtractAssociatedIcon(fFile)
                 Dim bit As Image = ico.ToBitmap()
+                ico.Dispose()
 
                 If Me.pPro.Maximum > 50 Then
                     newMenu.Width = 180

@@ -402,9 +402,10 @@ Partial Public Class fMain
 
     Private Sub tabInfo_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tabInfo.SelectedIndexChanged
 
-        If tabInfo.SelectedIndex = 1 Then
+        If tabInfo.SelectedIndex = 1 And dtvwDirectory Is Nothing Then
 
-            ' The tree view is built when the folders tab (index 1) is selected, not at startup.
+            ' The tree view is built when the folders tab (index 1) is first selected, not at
+            ' startup.
             dtvwDirectory = New DirectoryTreeView()
             dtvwDirectory.Anchor = AnchorStyles.Top Or AnchorStyles.Left
             dtvwDirectory.Dock = DockStyle.Fill

@@ -198,7 +198,9 @@ complete:
                     My.Computer.FileSystem.CreateDirectory(cmbAdd.Tag + "\" + item)
                 End If
             Catch ex As Exception
-
+                fMessege.Dispose()
+                fMessege.Lmessage.Text = ex.Message
+                fMessege.ShowDialog()
             End Try
         End If
         accepted = False
@@ -401,6 +403,7 @@ complete:
         fNewFolder.tItemname.Text = name
         Dim fileIcon As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(selectedItem)
         fNewFolder.PicIcon.BackgroundImage = fileIcon.ToBitmap
+        fileIcon.Dispose()
         fNewFolder.ShowDialog()
         If accepted = True Then
             Try

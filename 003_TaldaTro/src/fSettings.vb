@@ -329,6 +329,7 @@ Public Class fSettings
 
         frmManage.mode = 0
         frmManage.ShowDialog()
+        frmManage.Dispose()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -339,6 +340,7 @@ Public Class fSettings
 
         frmManage.mode = 1
         frmManage.ShowDialog()
+        frmManage.Dispose()
 
     End Sub
 
@@ -350,6 +352,7 @@ Public Class fSettings
 
         frmManage.mode = 2
         frmManage.ShowDialog()
+        frmManage.Dispose()
     End Sub
 
     Private Sub bHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bHelp.Click
