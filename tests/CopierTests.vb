@@ -42,12 +42,16 @@ Public Class CopierTests
 
     <Fact>
     Public Sub MoveKeepsASourceFolderThatStillHoldsAFile()
-        IO.Directory.CreateDirectory(IO.Path.Combine(target, "fold"))
-        IO.File.WriteAllText(IO.Path.Combine(target, "fold", "c.txt"), "old")
-        Files.RunCopier(home, {"fConfirm.bSkip", "fConfirm.bSkip"}, {"/nm " & target}, Items("fold"))
-        Assert.Equal("old", Copied("fold/c.txt"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(home, "Alrotro"))
+        IO.File.WriteAllText(WaitFile(), "1")
+        Dim run = Files.StartCopier(home, {}, {"/am " & target}, Items("fold"))
+        Threading.Thread.Sleep(4000)
+        ' A file put into the folder after it was listed is not moved.
+        IO.File.WriteAllText(IO.Path.Combine(source, "fold", "new.txt"), "new")
+        IO.File.WriteAllText(WaitFile(), "0")
+        Assert.True(run.WaitForExit(30000))
         Assert.Equal("fold/inner/d.txt", Copied("fold/inner/d.txt"))
-        Assert.True(IO.File.Exists(IO.Path.Combine(source, "fold", "c.txt")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(source, "fold", "new.txt")))
         Assert.False(IO.Directory.Exists(IO.Path.Combine(source, "fold", "inner")))
     End Sub
 

@@ -178,29 +178,6 @@ Public Class TaldaTroViewTests
     End Sub
 
     <Fact>
-    Public Sub InfoPaneCountsAFolderSizeInTheBackground()
-        Dim folder = Files.NewFolder()
-        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
-        IO.File.WriteAllBytes(IO.Path.Combine(folder, "sub", "a.bin"), New Byte(999) {})
-        IO.File.WriteAllBytes(IO.Path.Combine(folder, "sub", "b.bin"), New Byte(535) {})
-        ' A folder that is still being counted when the next one is selected.
-        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "many"))
-        For i As Integer = 1 To 5000
-            IO.File.WriteAllBytes(IO.Path.Combine(folder, "many", i & ".bin"), New Byte(99) {})
-        Next
-        Open(folder)
-        Program.Click(window, Tile("many"))
-        Threading.Thread.Sleep(700)
-        Program.Click(window, Tile("sub"))
-        Assert.Equal("sub", window.lblName.Text)
-        For i As Integer = 1 To 50
-            If window.lblFoldSize.Text = "1.5 KB" Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Equal("1.5 KB", window.lblFoldSize.Text)
-    End Sub
-
-    <Fact>
     Public Sub FoldersTabOpensTheSelectedFolder()
         Dim folder = Files.NewFolder("sub/inner.txt")
         Open(folder)

@@ -225,8 +225,9 @@ Partial Public Class fMain
     ''' </summary>
     Private Sub BackgroundSize_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundSize.RunWorkerCompleted
         tmrSize.Stop()
-        ' A scan stopped by a newer info refresh is counted again for the item now selected.
-        If e.Cancelled Then
+        ' A scan stopped by a newer info refresh, or asked to stop once it was done, is counted
+        ' again for the item now selected.
+        If e.Cancelled Or BackgroundSize.CancellationPending Then
             bGetinfo_Click(sender, e)
             Exit Sub
         End If
