@@ -16,10 +16,11 @@ Partial Public Class fMain
         ' The timer restarts only at the end of a successful pass. An exception skips the
         ' restart.
         tmrGetInfo.Stop()
-        totsize = 0
+        ' The total is left alone while a count runs: the count is stopped below and counted again.
+        If BackgroundSize.IsBusy = False Then totsize = 0
         PanelInfo.Visible = False
         Try
-            totsize = 0
+            If BackgroundSize.IsBusy = False Then totsize = 0
             BackgroundSize.CancelAsync()
             Dim mcount As Integer = 0
             grFolders.Visible = False
@@ -114,7 +115,6 @@ Partial Public Class fMain
                                 tmrPop.Start()
                             Else
                                 BackgroundSize.CancelAsync()
-                                totsize = 0
                                 lblFoldSize.Text = "..."
                             End If
                             Dim kkk As String = "Folder"
@@ -225,9 +225,9 @@ Partial Public Class fMain
     ''' </summary>
     Private Sub BackgroundSize_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundSize.RunWorkerCompleted
         tmrSize.Stop()
-        ' A scan stopped by a newer info refresh, or asked to stop once it was done, is counted
-        ' again for the item now selected.
-        If e.Cancelled Or BackgroundSize.CancellationPending Then
+        ' A scan stopped by a newer info refresh, asked to stop once it was done, or made for an
+        ' item no longer selected, is counted again for the item now selected.
+        If e.Cancelled Or BackgroundSize.CancellationPending Or sizeitem <> selectedItem Then
             bGetinfo_Click(sender, e)
             Exit Sub
         End If

@@ -49,7 +49,7 @@ Partial Public Class fMain
 
     Private Sub item_select(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        totsize = 0
+        If BackgroundSize.IsBusy = False Then totsize = 0
 
         ' A second click counts as a double click while tmrDouble is still running or when entered
         ' is set; the first click only starts the timer and selects the item.

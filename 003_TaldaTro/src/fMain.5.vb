@@ -19,7 +19,7 @@ Partial Public Class fMain
 #Region "Item Events"
 
     Private Sub item_enter(sender As Object, e As System.EventArgs)
-        totsize = 0
+        If BackgroundSize.IsBusy = False Then totsize = 0
         CType(sender, Button).FlatAppearance.BorderSize = 1
         selectedItem = CType(sender, Button).Tag.ToString()
         ' itemOwn records the source panel: 0 for drive panels, 1 for folders, 2 for favourites

@@ -379,7 +379,7 @@ Partial Public Class fMain
 
     Private Sub bselected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bselected.Click
 
-        totsize = 0
+        If BackgroundSize.IsBusy = False Then totsize = 0
         If itemOwn = 0 Then
             If MultiSelected = False Then
                 bCut.Enabled = False
