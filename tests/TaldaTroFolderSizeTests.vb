@@ -5,25 +5,19 @@ Imports Xunit
 ''' in the background and reports back through the first window thread (see TaldaTroAppearanceTests).
 ''' </summary>
 Public Class TaldaTroFolderSizeTests
-    Implements IDisposable
-
-    Private ReadOnly folder As String = Files.NewFolder()
-    Private ReadOnly window As TaldaTro.fMain
+    Inherits TaldaTroWindow
 
     Public Sub New()
-        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
-        IO.File.WriteAllBytes(IO.Path.Combine(folder, "sub", "a.bin"), New Byte(999) {})
-        IO.File.WriteAllBytes(IO.Path.Combine(folder, "sub", "b.bin"), New Byte(535) {})
-        ' A folder that is still being counted when the next one is selected.
-        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "many"))
-        For i As Integer = 1 To 5000
-            IO.File.WriteAllBytes(IO.Path.Combine(folder, "many", i & ".bin"), New Byte(99) {})
-        Next
-        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Close(window)
+        MyBase.New(Sub(folder)
+                       IO.Directory.CreateDirectory(IO.Path.Combine(folder, "sub"))
+                       IO.File.WriteAllBytes(IO.Path.Combine(folder, "sub", "a.bin"), New Byte(999) {})
+                       IO.File.WriteAllBytes(IO.Path.Combine(folder, "sub", "b.bin"), New Byte(535) {})
+                       ' A folder that is still being counted when the next one is selected.
+                       IO.Directory.CreateDirectory(IO.Path.Combine(folder, "many"))
+                       For i As Integer = 1 To 5000
+                           IO.File.WriteAllBytes(IO.Path.Combine(folder, "many", i & ".bin"), New Byte(99) {})
+                       Next
+                   End Sub)
     End Sub
 
     <Fact>

@@ -5,20 +5,14 @@ Imports Xunit
 ''' TaldaTroAppearanceTests).
 ''' </summary>
 Public Class TaldaTroThumbnailTests
-    Implements IDisposable
-
-    Private ReadOnly folder As String = Files.NewFolder("a.txt")
-    Private ReadOnly window As TaldaTro.fMain
+    Inherits TaldaTroWindow
 
     Public Sub New()
-        Using bitmap As New Bitmap(100, 50)
-            bitmap.Save(IO.Path.Combine(folder, "wide.png"), Imaging.ImageFormat.Png)
-        End Using
-        window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Program.Close(window)
+        MyBase.New(Sub(folder)
+                       Using bitmap As New Bitmap(100, 50)
+                           bitmap.Save(IO.Path.Combine(folder, "wide.png"), Imaging.ImageFormat.Png)
+                       End Using
+                   End Sub, "a.txt")
     End Sub
 
     <Fact>

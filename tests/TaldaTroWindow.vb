@@ -9,7 +9,13 @@ Public MustInherit Class TaldaTroWindow
     Protected ReadOnly window As TaldaTro.fMain
 
     Protected Sub New(ByVal ParamArray items As String())
+        Me.New(Nothing, items)
+    End Sub
+
+    ''' <summary>Also lets the test put in the folder what a name alone does not make, before the window starts.</summary>
+    Protected Sub New(ByVal prepare As Action(Of String), ByVal ParamArray items As String())
         folder = Files.NewFolder(items)
+        If prepare IsNot Nothing Then prepare(folder)
         window = CType(Program.Start(GetType(TaldaTro.fMain).Assembly, folder), TaldaTro.fMain)
     End Sub
 
