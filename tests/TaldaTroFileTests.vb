@@ -72,7 +72,7 @@ Public Class TaldaTroFileTests
 
     <Fact>
     Public Sub NewFolderAsksANameAgainWhenItExists()
-        Program.Trigger(window, Sub() window.OpenToolStripMenuItem.PerformClick())
+        Program.Trigger(window, Sub() window.NewFolderToolStripMenuItem.PerformClick())
         Answer("sub")
         Confirm("fMessege")
         Answer("made")

@@ -43,7 +43,7 @@ Public Class TaldaTroTests
         Dim log = Files.StubLog()
         Dim window = StartTaldaTro(Files.NewFolder())
         Try
-            Dim names = {"bfg", "Button20", "Button11", "Button18", "Button14", "Button21", "Button12", "Button2", "Button9", "Button13", "Button15", "Button19", "Button22", "Button16", "Button3", "bControlPanel"}
+            Dim names = {"bProgramFeatures", "Button20", "Button11", "Button18", "Button14", "Button21", "Button12", "Button2", "Button9", "Button13", "Button15", "Button19", "Button22", "Button16", "Button3", "bControlPanel"}
             Program.OnUI(window, Sub()
                                      For Each name In names
                                          Dim button = CType(window.Controls.Find(name, True)(0), Button)

@@ -44,7 +44,7 @@ Partial Class fAbout
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.tUpdate = New System.Windows.Forms.Timer(Me.components)
         Me.Label1 = New System.Windows.Forms.Label
-        Me.lllblweb = New System.Windows.Forms.LinkLabel
+        Me.LlblWeb = New System.Windows.Forms.LinkLabel
         CType(Me.pIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -271,16 +271,16 @@ Partial Class fAbout
         Me.Label1.TabIndex = 152
         Me.Label1.Text = "FileScout"
         '
-        'lllblweb
+        'LlblWeb
         '
-        Me.lllblweb.AutoSize = True
-        Me.lllblweb.BackColor = System.Drawing.Color.Transparent
-        Me.lllblweb.Location = New System.Drawing.Point(75, 181)
-        Me.lllblweb.Name = "lllblweb"
-        Me.lllblweb.Size = New System.Drawing.Size(156, 13)
-        Me.lllblweb.TabIndex = 153
-        Me.lllblweb.TabStop = True
-        Me.lllblweb.Text = "http://filescout-home.example"
+        Me.LlblWeb.AutoSize = True
+        Me.LlblWeb.BackColor = System.Drawing.Color.Transparent
+        Me.LlblWeb.Location = New System.Drawing.Point(75, 181)
+        Me.LlblWeb.Name = "LlblWeb"
+        Me.LlblWeb.Size = New System.Drawing.Size(156, 13)
+        Me.LlblWeb.TabIndex = 153
+        Me.LlblWeb.TabStop = True
+        Me.LlblWeb.Text = "http://filescout-home.example"
         '
         'fAbout
         '
@@ -291,7 +291,7 @@ Partial Class fAbout
         Me.BackgroundImage = My.Resources.Back_copy
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(437, 228)
-        Me.Controls.Add(Me.lllblweb)
+        Me.Controls.Add(Me.LlblWeb)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.bSize)
         Me.Controls.Add(Me.lcopyright)
@@ -344,5 +344,5 @@ Partial Class fAbout
     Friend WithEvents pIcon As System.Windows.Forms.PictureBox
     Friend WithEvents tUpdate As System.Windows.Forms.Timer
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents lllblweb As System.Windows.Forms.LinkLabel
+    Friend WithEvents LlblWeb As System.Windows.Forms.LinkLabel
 End Class

@@ -7,8 +7,8 @@ Public Class fAbout
         Me.ToolTip.BackColor = My.Settings.BackColor
 
         ' Asks for the version of the OK icon closest to 3x3 pixels.
-        Dim gam As System.Drawing.Icon = New Icon(My.Resources.OK, 3, 3)
-        Me.bOk.Image = gam.ToBitmap
+        Dim okIcon As System.Drawing.Icon = New Icon(My.Resources.OK, 3, 3)
+        Me.bOk.Image = okIcon.ToBitmap
         Me.lDes.Text = My.Application.Info.Description
         Me.lProduct.Text = ": " & My.Application.Info.ProductName
         Me.lVersion.Text = ": " & My.Application.Info.Version.ToString
@@ -109,8 +109,8 @@ Public Class fAbout
         Me.Close()
     End Sub
 
-    Private Sub LlblWeb_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lllblweb.LinkClicked
+    Private Sub LlblWeb_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LlblWeb.LinkClicked
         ' The visible link text is the target, so editing the text changes where the link opens.
-        System.Diagnostics.Process.Start(Me.lllblweb.Text)
+        System.Diagnostics.Process.Start(Me.LlblWeb.Text)
     End Sub
 End Class

@@ -39,33 +39,33 @@ Public Class fFormat
     ''' 500107862016 bytes gives 465.76… and then "465.7 GB".
     ''' </summary>
     Private Sub bSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSize.Click
-        Dim Nu As Double = CDbl(lSize.Text)
-        If Nu < 1024 Then
-            lSize.Text = Nu.ToString
+        Dim tmpSize As Double = CDbl(lSize.Text)
+        If tmpSize < 1024 Then
+            lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes"
             Else
                 lSize.Text = lSize.Text & " Bytes"
             End If
-        ElseIf Nu < 1024 ^ 2 Then
-            Nu /= 1024
-            lSize.Text = Nu.ToString
+        ElseIf tmpSize < 1024 ^ 2 Then
+            tmpSize /= 1024
+            lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB"
             Else
                 lSize.Text = lSize.Text & " KB"
             End If
-        ElseIf Nu < 1024 ^ 3 Then
-            Nu /= 1024 ^ 2
-            lSize.Text = Nu.ToString
+        ElseIf tmpSize < 1024 ^ 3 Then
+            tmpSize /= 1024 ^ 2
+            lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB"
             Else
                 lSize.Text = lSize.Text & " MB"
             End If
         Else
-            Nu /= 1024 ^ 3
-            lSize.Text = Nu.ToString
+            tmpSize /= 1024 ^ 3
+            lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 If lSize.Text.IndexOf(".") < 5 Then
                     lSize.Text = lSize.Text.Remove(5, lSize.Text.Length - 5) & " GB"

@@ -146,13 +146,13 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub rightClickMenuITtems_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs)
+    Private Sub rightClickMenuItems_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs)
         For Each b As Button In PanelFolder.Controls
             b.BackColor = Color.Transparent
         Next
     End Sub
 
-    Private Sub rightClickMenuITtems_Closing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosingEventArgs)
+    Private Sub rightClickMenuItems_Closing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosingEventArgs)
         For Each b As Button In PanelFolder.Controls
             b.BackColor = Color.Transparent
         Next

@@ -28,7 +28,7 @@ Partial Class fMain
         Me.MainMenu = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewFolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AddToFavoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OptionsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.MultiSelectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -119,7 +119,7 @@ Partial Class fMain
         Me.tabPageFolders = New System.Windows.Forms.TabPage
         Me.TabPageControlP = New System.Windows.Forms.TabPage
         Me.PanelControlItems = New System.Windows.Forms.FlowLayoutPanel
-        Me.bfg = New System.Windows.Forms.Button
+        Me.bProgramFeatures = New System.Windows.Forms.Button
         Me.Button20 = New System.Windows.Forms.Button
         Me.Button11 = New System.Windows.Forms.Button
         Me.Button18 = New System.Windows.Forms.Button
@@ -163,7 +163,7 @@ Partial Class fMain
         Me.grRem = New System.Windows.Forms.GroupBox
         Me.PanelRem = New System.Windows.Forms.FlowLayoutPanel
         Me.picTest = New System.Windows.Forms.PictureBox
-        Me.zzzzzzzzPanel = New System.Windows.Forms.Panel
+        Me.PanelHidden = New System.Windows.Forms.Panel
         Me.bBySize = New System.Windows.Forms.Button
         Me.lFontsample = New System.Windows.Forms.Label
         Me.bByEx = New System.Windows.Forms.Button
@@ -301,7 +301,7 @@ Partial Class fMain
         Me.grHard.SuspendLayout()
         Me.grRem.SuspendLayout()
         CType(Me.picTest, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.zzzzzzzzPanel.SuspendLayout()
+        Me.PanelHidden.SuspendLayout()
         Me.tabC.SuspendLayout()
         Me.tabPageFavo.SuspendLayout()
         Me.TabPageRecent.SuspendLayout()
@@ -589,7 +589,7 @@ Partial Class fMain
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.AddToFavoToolStripMenuItem, Me.OptionsToolStripMenuItem1, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.toolStripSeparator1, Me.toolStripSeparator2, Me.CloseToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.NewFolderToolStripMenuItem, Me.AddToFavoToolStripMenuItem, Me.OptionsToolStripMenuItem1, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.toolStripSeparator1, Me.toolStripSeparator2, Me.CloseToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
         Me.FileToolStripMenuItem.Text = "&Tasks"
@@ -604,16 +604,16 @@ Partial Class fMain
         Me.NewToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
         Me.NewToolStripMenuItem.Text = "&New window"
         '
-        'OpenToolStripMenuItem
+        'NewFolderToolStripMenuItem
         '
-        Me.OpenToolStripMenuItem.BackColor = System.Drawing.Color.AliceBlue
-        Me.OpenToolStripMenuItem.Image = CType(resources.GetObject("OpenToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.OpenToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
-        Me.OpenToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+        Me.NewFolderToolStripMenuItem.BackColor = System.Drawing.Color.AliceBlue
+        Me.NewFolderToolStripMenuItem.Image = CType(resources.GetObject("NewFolderToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.NewFolderToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.NewFolderToolStripMenuItem.Name = "NewFolderToolStripMenuItem"
+        Me.NewFolderToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
                     Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
-        Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
-        Me.OpenToolStripMenuItem.Text = "&New folder"
+        Me.NewFolderToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
+        Me.NewFolderToolStripMenuItem.Text = "&New folder"
         '
         'AddToFavoToolStripMenuItem
         '
@@ -1416,7 +1416,7 @@ Partial Class fMain
         'PanelControlItems
         '
         Me.PanelControlItems.AutoScroll = True
-        Me.PanelControlItems.Controls.Add(Me.bfg)
+        Me.PanelControlItems.Controls.Add(Me.bProgramFeatures)
         Me.PanelControlItems.Controls.Add(Me.Button20)
         Me.PanelControlItems.Controls.Add(Me.Button11)
         Me.PanelControlItems.Controls.Add(Me.Button18)
@@ -1438,25 +1438,25 @@ Partial Class fMain
         Me.PanelControlItems.Size = New System.Drawing.Size(167, 340)
         Me.PanelControlItems.TabIndex = 0
         '
-        'bfg
+        'bProgramFeatures
         '
-        Me.bfg.BackColor = System.Drawing.Color.White
-        Me.bfg.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bfg.FlatAppearance.BorderColor = System.Drawing.Color.Black
-        Me.bfg.FlatAppearance.BorderSize = 2
-        Me.bfg.FlatAppearance.CheckedBackColor = System.Drawing.Color.Gray
-        Me.bfg.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Silver
-        Me.bfg.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.bfg.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.bfg.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.bfg.ImageIndex = 9
-        Me.bfg.Location = New System.Drawing.Point(3, 3)
-        Me.bfg.Name = "bfg"
-        Me.bfg.Size = New System.Drawing.Size(139, 25)
-        Me.bfg.TabIndex = 103
-        Me.bfg.Text = "Program features"
-        Me.ToolTip.SetToolTip(Me.bfg, "Install or remove programs and Window components")
-        Me.bfg.UseVisualStyleBackColor = False
+        Me.bProgramFeatures.BackColor = System.Drawing.Color.White
+        Me.bProgramFeatures.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bProgramFeatures.FlatAppearance.BorderColor = System.Drawing.Color.Black
+        Me.bProgramFeatures.FlatAppearance.BorderSize = 2
+        Me.bProgramFeatures.FlatAppearance.CheckedBackColor = System.Drawing.Color.Gray
+        Me.bProgramFeatures.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Silver
+        Me.bProgramFeatures.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.bProgramFeatures.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.bProgramFeatures.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.bProgramFeatures.ImageIndex = 9
+        Me.bProgramFeatures.Location = New System.Drawing.Point(3, 3)
+        Me.bProgramFeatures.Name = "bProgramFeatures"
+        Me.bProgramFeatures.Size = New System.Drawing.Size(139, 25)
+        Me.bProgramFeatures.TabIndex = 103
+        Me.bProgramFeatures.Text = "Program features"
+        Me.ToolTip.SetToolTip(Me.bProgramFeatures, "Install or remove programs and Window components")
+        Me.bProgramFeatures.UseVisualStyleBackColor = False
         '
         'Button20
         '
@@ -1980,41 +1980,41 @@ Partial Class fMain
         Me.picTest.TabIndex = 1
         Me.picTest.TabStop = False
         '
-        'zzzzzzzzPanel
+        'PanelHidden
         '
-        Me.zzzzzzzzPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.zzzzzzzzPanel.Controls.Add(Me.bBySize)
-        Me.zzzzzzzzPanel.Controls.Add(Me.lFontsample)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bByEx)
-        Me.zzzzzzzzPanel.Controls.Add(Me.Button1)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bByname)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bGetinfo)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bExecute)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bSeleInverse)
-        Me.zzzzzzzzPanel.Controls.Add(Me.lSelected)
-        Me.zzzzzzzzPanel.Controls.Add(Me.lGoTo)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bPerLine)
-        Me.zzzzzzzzPanel.Controls.Add(Me.lPerLine)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bselected)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bLoadSettings)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bLoadRecent)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bLoadFavo)
-        Me.zzzzzzzzPanel.Controls.Add(Me.listFold)
-        Me.zzzzzzzzPanel.Controls.Add(Me.BSelAll)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bDeselect)
-        Me.zzzzzzzzPanel.Controls.Add(Me.ListItem)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bLoadThumb)
-        Me.zzzzzzzzPanel.Controls.Add(Me.ListForward)
-        Me.zzzzzzzzPanel.Controls.Add(Me.ListBack)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bFolder)
-        Me.zzzzzzzzPanel.Controls.Add(Me.lSize)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bSize)
-        Me.zzzzzzzzPanel.Controls.Add(Me.bDrives)
-        Me.zzzzzzzzPanel.Location = New System.Drawing.Point(433, 0)
-        Me.zzzzzzzzPanel.Name = "zzzzzzzzPanel"
-        Me.zzzzzzzzPanel.Size = New System.Drawing.Size(272, 179)
-        Me.zzzzzzzzPanel.TabIndex = 2
-        Me.zzzzzzzzPanel.Visible = False
+        Me.PanelHidden.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PanelHidden.Controls.Add(Me.bBySize)
+        Me.PanelHidden.Controls.Add(Me.lFontsample)
+        Me.PanelHidden.Controls.Add(Me.bByEx)
+        Me.PanelHidden.Controls.Add(Me.Button1)
+        Me.PanelHidden.Controls.Add(Me.bByname)
+        Me.PanelHidden.Controls.Add(Me.bGetinfo)
+        Me.PanelHidden.Controls.Add(Me.bExecute)
+        Me.PanelHidden.Controls.Add(Me.bSeleInverse)
+        Me.PanelHidden.Controls.Add(Me.lSelected)
+        Me.PanelHidden.Controls.Add(Me.lGoTo)
+        Me.PanelHidden.Controls.Add(Me.bPerLine)
+        Me.PanelHidden.Controls.Add(Me.lPerLine)
+        Me.PanelHidden.Controls.Add(Me.bselected)
+        Me.PanelHidden.Controls.Add(Me.bLoadSettings)
+        Me.PanelHidden.Controls.Add(Me.bLoadRecent)
+        Me.PanelHidden.Controls.Add(Me.bLoadFavo)
+        Me.PanelHidden.Controls.Add(Me.listFold)
+        Me.PanelHidden.Controls.Add(Me.BSelAll)
+        Me.PanelHidden.Controls.Add(Me.bDeselect)
+        Me.PanelHidden.Controls.Add(Me.ListItem)
+        Me.PanelHidden.Controls.Add(Me.bLoadThumb)
+        Me.PanelHidden.Controls.Add(Me.ListForward)
+        Me.PanelHidden.Controls.Add(Me.ListBack)
+        Me.PanelHidden.Controls.Add(Me.bFolder)
+        Me.PanelHidden.Controls.Add(Me.lSize)
+        Me.PanelHidden.Controls.Add(Me.bSize)
+        Me.PanelHidden.Controls.Add(Me.bDrives)
+        Me.PanelHidden.Location = New System.Drawing.Point(433, 0)
+        Me.PanelHidden.Name = "PanelHidden"
+        Me.PanelHidden.Size = New System.Drawing.Size(272, 179)
+        Me.PanelHidden.TabIndex = 2
+        Me.PanelHidden.Visible = False
         '
         'bBySize
         '
@@ -2942,7 +2942,7 @@ Partial Class fMain
         Me.BackColor = System.Drawing.Color.AliceBlue
         Me.ClientSize = New System.Drawing.Size(773, 606)
         Me.Controls.Add(Me.picTest)
-        Me.Controls.Add(Me.zzzzzzzzPanel)
+        Me.Controls.Add(Me.PanelHidden)
         Me.Controls.Add(Me.ProText)
         Me.Controls.Add(Me.SplitMain)
         Me.Controls.Add(Me.PanelNavi)
@@ -2988,8 +2988,8 @@ Partial Class fMain
         Me.grHard.ResumeLayout(False)
         Me.grRem.ResumeLayout(False)
         CType(Me.picTest, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.zzzzzzzzPanel.ResumeLayout(False)
-        Me.zzzzzzzzPanel.PerformLayout()
+        Me.PanelHidden.ResumeLayout(False)
+        Me.PanelHidden.PerformLayout()
         Me.tabC.ResumeLayout(False)
         Me.tabPageFavo.ResumeLayout(False)
         Me.TabPageRecent.ResumeLayout(False)

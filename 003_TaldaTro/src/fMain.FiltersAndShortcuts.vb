@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub PasteAfterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoldPasteAfterToolStripMenuItem1.Click
+    Private Sub FoldPasteAfterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoldPasteAfterToolStripMenuItem1.Click
         Dim sLoc As String = """" & Application.StartupPath & "\Copier.exe"""
         ' The mode comes from FS.sni, which must already exist. ReadAllText throws if the file or
         ' the Alrotro folder is missing, and nothing here catches it. Only the exact text "move"
@@ -325,7 +325,7 @@ Partial Public Class fMain
         tabInfo.SelectedIndex = 2
     End Sub
 
-    Private Sub bfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bfg.Click
+    Private Sub bProgramFeatures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bProgramFeatures.Click
         ' The number after ",," is the zero-based tab that the control panel applet opens on.
         Shell("rundll32.exe shell32.dll,Control_RunDLL Appwiz.cpl,,0", AppWinStyle.NormalFocus)
     End Sub
@@ -467,7 +467,7 @@ Partial Public Class fMain
         My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni", "copy", False)
     End Sub
 
-    Private Sub FormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReLabelToolStripMenuItem.Click
+    Private Sub ReLabelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReLabelToolStripMenuItem.Click
         Dim info As DriveInfo = My.Computer.FileSystem.GetDriveInfo(DriveRightClickMenu.Tag.ToString)
         ' Reset before the dialog so that a True left by an earlier dialog cannot trigger a
         ' relabel; it is reset again at the end for the same reason.
@@ -516,8 +516,8 @@ Partial Public Class fMain
     Private Sub DefragToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DefragToolStripMenuItem.Click
         ' The Tag is a drive root such as "C:\", and Remove(2, 1) leaves "C:". A Tag shorter than
         ' three characters makes Remove throw.
-        Dim svar As String = "defrag " & DriveRightClickMenu.Tag.ToString.Remove(2, 1) & " -V -F"
-        Shell(svar, AppWinStyle.MaximizedFocus)
+        Dim defragCommand As String = "defrag " & DriveRightClickMenu.Tag.ToString.Remove(2, 1) & " -V -F"
+        Shell(defragCommand, AppWinStyle.MaximizedFocus)
     End Sub
 
     Private Sub CheckDiskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckDiskToolStripMenuItem.Click

@@ -8,7 +8,6 @@ Imports System.Security
 Imports System.Security.AccessControl
 Imports System.Runtime.InteropServices
 Imports System.Drawing.Text
-Imports ShellLib
 Imports Microsoft.Win32
 
 #End Region

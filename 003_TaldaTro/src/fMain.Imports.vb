@@ -7,8 +7,6 @@ Imports System.Environment
 Imports S = System.Environment
 Imports System.Text.Encoding
 
-Imports Collas = TaldaTro.gbFunc.InputBox
-Imports Coll = TaldaTro.gbFunc.MsgBox
 
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form

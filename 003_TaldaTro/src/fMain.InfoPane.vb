@@ -7,7 +7,7 @@ Partial Public Class fMain
     ''' Functions runs the information retrieval of selected item
     ''' </summary>
     Private Sub bGetinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bGetinfo.Click
-        Dim formatt As String
+        Dim driveFormat As String
         Dim fsize_Free As String
         Dim img As Image
         Dim lab As String
@@ -49,7 +49,7 @@ Partial Public Class fMain
                             ' so a volume labelled Data shows as "Data (C:)".
                             lab = My.Computer.FileSystem.GetDriveInfo(btn.Tag).VolumeLabel & " (" & My.Computer.FileSystem.GetDriveInfo(btn.Tag).Name.Remove(2, 1) & ")"
                             drivetype = My.Computer.FileSystem.GetDriveInfo(btn.Tag).DriveType.ToString
-                            formatt = My.Computer.FileSystem.GetDriveInfo(btn.Tag).DriveFormat.ToString
+                            driveFormat = My.Computer.FileSystem.GetDriveInfo(btn.Tag).DriveFormat.ToString
                             ' lSize.Text is both the input and the output of bSize_Click. The
                             ' raw byte count goes in, and whatever text bSize_Click leaves
                             ' there is read back on the next line.
@@ -70,7 +70,7 @@ Partial Public Class fMain
                             ' properties throw. The catch then leaves format and sizes unset,
                             ' so those labels are cleared.
                             Try
-                                formatt = My.Computer.FileSystem.GetDriveInfo(btn.Tag).DriveFormat.ToString
+                                driveFormat = My.Computer.FileSystem.GetDriveInfo(btn.Tag).DriveFormat.ToString
                                 lSize.Text = My.Computer.FileSystem.GetDriveInfo(btn.Tag).TotalSize
                                 bSize_Click(sender, e)
                                 fsize_Total = lSize.Text
@@ -117,15 +117,15 @@ Partial Public Class fMain
                                 BackgroundSize.CancelAsync()
                                 lblFoldSize.Text = "..."
                             End If
-                            Dim kkk As String = "Folder"
+                            Dim typeKey As String = "Folder"
                             If My.Computer.FileSystem.FileExists(selectedItem) Then
-                                kkk = My.Computer.FileSystem.GetFileInfo(selectedItem).Extension
+                                typeKey = My.Computer.FileSystem.GetFileInfo(selectedItem).Extension
                             End If
 
                             ' Two-step lookup: the extension key's default value names a file
                             ' type key, and that key's default value is the readable type
                             ' name. Folders start from the "Folder" key.
-                            Dim sHive As String = My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\" & kkk, "", "")
+                            Dim sHive As String = My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\" & typeKey, "", "")
                             sHive = My.Computer.Registry.GetValue("HKEY_CLASSES_ROOT\" & sHive, "", "")
                             drivetype = sHive
 
@@ -160,7 +160,7 @@ Partial Public Class fMain
 
 
             lblType.Text = drivetype
-            lblDriveFormat.Text = formatt
+            lblDriveFormat.Text = driveFormat
             lblDriveTotal.Text = fsize_Total
             lblDriveFree.Text = fsize_Free
             tmrGetInfo.Start()
@@ -254,7 +254,7 @@ Partial Public Class fMain
             ListItem.Items.Add(iFile)
         Next
         For Each item In Me.ListItem.Items
-            Dim filename As String = My.Computer.FileSystem.GetFileInfo(CStr(item)).Name
+            Dim filename As String = My.Computer.FileSystem.GetFileInfo(item).Name
             lSize.Text = filename.Remove(2, filename.Length - 2)
             filename = filename.Remove(0, 2)
             My.Computer.FileSystem.RenameFile(item, lSize.Text & " -" & filename)
@@ -331,11 +331,11 @@ Partial Public Class fMain
         Dim drv As System.IO.DriveInfo = New System.IO.DriveInfo(DriveRightClickMenu.Tag.ToString)
         DriveExToolStripMenuItem12.Text = "Open"
         AutoplayToolStripMenuItem.Visible = False
-        Dim vvv As Boolean = False
+        Dim showDiskTools As Boolean = False
         ' The relabel, defrag and check tools are shown only for ready fixed or removable
         ' drives.
         If (drv.DriveType = IO.DriveType.Fixed Or drv.DriveType = IO.DriveType.Removable) And drv.IsReady = True Then
-            vvv = True
+            showDiskTools = True
         ElseIf drv.DriveType = IO.DriveType.CDRom And My.Computer.FileSystem.FileExists(drv.Name & "autorun.inf") Then
             ' The changed caption is what later tells the copy entry to use the stored CD root
             ' instead of selectedItem.
@@ -343,9 +343,9 @@ Partial Public Class fMain
             AutoplayToolStripMenuItem.Visible = True
             AutoplayToolStripMenuItem.Tag = drv.Name
         End If
-        ReLabelToolStripMenuItem.Visible = vvv
-        DefragToolStripMenuItem.Visible = vvv
-        CheckDiskToolStripMenuItem.Visible = vvv
+        ReLabelToolStripMenuItem.Visible = showDiskTools
+        DefragToolStripMenuItem.Visible = showDiskTools
+        CheckDiskToolStripMenuItem.Visible = showDiskTools
         DrivePasteAfterToolStripMenuItem8.Enabled = pasteTrue
         DrivePasteToolStripMenuItem7.Enabled = pasteTrue
     End Sub
@@ -462,8 +462,8 @@ Partial Public Class fMain
     End Sub
 
     Private Sub FileRightClickMenu_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles FileRightClickMenu.Opening
-        Dim extt As String = My.Computer.FileSystem.GetFileInfo(FileRightClickMenu.Tag.ToString).Extension.ToLower
-        If extt = ".exe" Or extt = ".bat" Then
+        Dim extension As String = My.Computer.FileSystem.GetFileInfo(FileRightClickMenu.Tag.ToString).Extension.ToLower
+        If extension = ".exe" Or extension = ".bat" Then
             OpenWithMenus.Visible = False
         Else
             ' The list is rebuilt on every opening so program entries are not duplicated.
@@ -472,18 +472,17 @@ Partial Public Class fMain
             For Each manApp As String In My.Settings.MypRograms
                 ' Only programs whose file still exists are listed.
                 If My.Computer.FileSystem.FileExists(manApp) Then
-                    Dim pIcon As Icon = New Icon(My.Resources.OK, 3, 3)
-                    pIcon = System.Drawing.Icon.ExtractAssociatedIcon(manApp)
-                    Dim appnamee As String = My.Computer.FileSystem.GetFileInfo(manApp).Name
+                    Dim pIcon As Icon = System.Drawing.Icon.ExtractAssociatedIcon(manApp)
+                    Dim appName As String = My.Computer.FileSystem.GetFileInfo(manApp).Name
                     ' Only exact ".exe" or ".EXE" is removed, so "Setup.Exe" keeps its
                     ' extension.
-                    appnamee = appnamee.Replace(".exe", "")
-                    appnamee = appnamee.Replace(".EXE", "")
+                    appName = appName.Replace(".exe", "")
+                    appName = appName.Replace(".EXE", "")
 
                     Dim mnu As New ToolStripMenuItem
                     mnu.BackColor = My.Settings.BackColor
                     mnu.Image = pIcon.ToBitmap
-                    mnu.Text = appnamee
+                    mnu.Text = appName
                     mnu.Tag = manApp
                     AddHandler mnu.Click, AddressOf Mnu_select
                     OpenWithMenus.DropDownItems.Add(mnu)
@@ -518,7 +517,7 @@ Partial Public Class fMain
     ''' Starts the helper program with /nm to move or /nc to copy into selectedItem. Shell does
     ''' not wait for the helper to finish.
     ''' </summary>
-    Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoldPasteToolStripMenuItem1.Click
+    Private Sub FoldPasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FoldPasteToolStripMenuItem1.Click
         Dim copierPath As String = """" & Application.StartupPath & "\Copier.exe"""
         ' The marker file must already exist, or the read throws.
         If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then

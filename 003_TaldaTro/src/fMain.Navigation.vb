@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Microsoft.VisualBasic.FileIO.FileSystemOption
 Imports Microsoft.Win32
 Imports System.ComponentModel
 Imports System.Security.Cryptography

@@ -180,7 +180,7 @@ complete:
     End Sub
 
 
-    Private Sub NewFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+    Private Sub NewFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewFolderToolStripMenuItem.Click
         accepted = False
         fNewFolder.Dispose()
         fNewFolder.ShowDialog()
@@ -506,7 +506,7 @@ complete:
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DriveExToolStripMenuItem12.Click
+    Private Sub DriveExToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DriveExToolStripMenuItem12.Click
         bExecute_Click(sender, e)
     End Sub
 

@@ -4,7 +4,6 @@ Imports System.Collections.Specialized
 Imports System.Drawing
 Imports System.Security.Permissions
 #Disable Warning BC42105 ' Function doesn't return a value on all code paths
-#Disable Warning BC42105 ' Function doesn't return a value on all code paths
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
@@ -266,7 +265,7 @@ Partial Public Class fMain
         Next
     End Sub
 
-    Private Sub zzzzzzzzPanel_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles zzzzzzzzPanel.Paint
+    Private Sub PanelHidden_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PanelHidden.Paint
 
     End Sub
 

@@ -25,7 +25,7 @@ Partial Class fMain
     Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -46,7 +46,7 @@ Partial Class fMain
     Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitMain As System.Windows.Forms.SplitContainer
-    Friend WithEvents zzzzzzzzPanel As System.Windows.Forms.Panel
+    Friend WithEvents PanelHidden As System.Windows.Forms.Panel
     Friend WithEvents bDrives As System.Windows.Forms.Button
     Friend WithEvents lSize As System.Windows.Forms.TextBox
     Friend WithEvents bSize As System.Windows.Forms.Button
@@ -78,7 +78,7 @@ Partial Class fMain
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button19 As System.Windows.Forms.Button
     Friend WithEvents Button18 As System.Windows.Forms.Button
-    Friend WithEvents bfg As System.Windows.Forms.Button
+    Friend WithEvents bProgramFeatures As System.Windows.Forms.Button
     Friend WithEvents ControlPanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FolderAppearanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tmrPop As System.Windows.Forms.Timer

@@ -119,7 +119,7 @@ Public Class fManage
 
     Private Sub bDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bDel.Click
         If ListB.SelectedItem <> Nothing Then
-            Dim i As Integer = CInt(ListB.SelectedIndex)
+            Dim i As Integer = ListB.SelectedIndex
             ListB.Items.RemoveAt(i)
         Else
             ' Disposing the default instance makes the next access create a fresh form, so the
@@ -163,7 +163,7 @@ Public Class fManage
             Exit Sub
         End If
 
-        Dim i As Integer = CInt(ListB.SelectedIndex)
+        Dim i As Integer = ListB.SelectedIndex
 
 
         ' An entry that is neither an existing file nor an existing folder is left unchanged.

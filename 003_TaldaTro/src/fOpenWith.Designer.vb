@@ -54,14 +54,14 @@ Partial Class fOpenWith
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.lFileName = New System.Windows.Forms.Label()
         Me.grOpenWith = New System.Windows.Forms.GroupBox()
-        Me.pArrrow = New System.Windows.Forms.PictureBox()
+        Me.pArrow = New System.Windows.Forms.PictureBox()
         Me.tabC.SuspendLayout()
         Me.tabpMyList.SuspendLayout()
         Me.tabPAll.SuspendLayout()
         Me.TabPSpeci.SuspendLayout()
         CType(Me.PicProPic, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grOpenWith.SuspendLayout()
-        CType(Me.pArrrow, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pArrow, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'bCan
@@ -417,7 +417,7 @@ Partial Class fOpenWith
         'grOpenWith
         '
         Me.grOpenWith.BackColor = System.Drawing.Color.Transparent
-        Me.grOpenWith.Controls.Add(Me.pArrrow)
+        Me.grOpenWith.Controls.Add(Me.pArrow)
         Me.grOpenWith.Controls.Add(Me.lFileName)
         Me.grOpenWith.Controls.Add(Me.chkClose)
         Me.grOpenWith.Controls.Add(Me.bAddFavo)
@@ -432,16 +432,16 @@ Partial Class fOpenWith
         Me.grOpenWith.Text = "Open with details"
         Me.grOpenWith.Visible = False
         '
-        'pArrrow
+        'pArrow
         '
-        Me.pArrrow.BackColor = System.Drawing.Color.Transparent
-        Me.pArrrow.BackgroundImage = My.Resources.leftArrow
-        Me.pArrrow.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.pArrrow.Location = New System.Drawing.Point(222, 25)
-        Me.pArrrow.Name = "pArrrow"
-        Me.pArrrow.Size = New System.Drawing.Size(18, 22)
-        Me.pArrrow.TabIndex = 204
-        Me.pArrrow.TabStop = False
+        Me.pArrow.BackColor = System.Drawing.Color.Transparent
+        Me.pArrow.BackgroundImage = My.Resources.leftArrow
+        Me.pArrow.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.pArrow.Location = New System.Drawing.Point(222, 25)
+        Me.pArrow.Name = "pArrow"
+        Me.pArrow.Size = New System.Drawing.Size(18, 22)
+        Me.pArrow.TabIndex = 204
+        Me.pArrow.TabStop = False
         '
         'fOpenWith
         '
@@ -477,7 +477,7 @@ Partial Class fOpenWith
         CType(Me.PicProPic, System.ComponentModel.ISupportInitialize).EndInit()
         Me.grOpenWith.ResumeLayout(False)
         Me.grOpenWith.PerformLayout()
-        CType(Me.pArrrow, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pArrow, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -512,5 +512,5 @@ Partial Class fOpenWith
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lFileName As System.Windows.Forms.Label
     Friend WithEvents grOpenWith As System.Windows.Forms.GroupBox
-    Friend WithEvents pArrrow As System.Windows.Forms.PictureBox
+    Friend WithEvents pArrow As System.Windows.Forms.PictureBox
 End Class

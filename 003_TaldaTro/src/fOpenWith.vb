@@ -157,7 +157,7 @@ Public Class fOpenWith
         PanelAllApp.Controls.Clear()
         Dim RegistryProgram As RegistryKey = Registry.LocalMachine
         RegistryProgram = RegistryProgram.OpenSubKey("SOFTWARE\Classes\Applications")
-        Dim Premittee As Integer = 0
+        Dim added As Integer = 0
         Dim SKEYS As String() = RegistryProgram.GetSubKeyNames
         For Each subkey In SKEYS
             Try
@@ -165,18 +165,18 @@ Public Class fOpenWith
                 ' ToString gives the full key name that Registry.GetValue expects, and the empty
                 ' value name reads the key's default value. An application without this command
                 ' key has proReg as Nothing, throws here and is skipped.
-                Dim progra As String = Registry.GetValue(proReg.ToString(), "", "")
-                progra = progra.Replace("""", "")
+                Dim program As String = Registry.GetValue(proReg.ToString(), "", "")
+                program = program.Replace("""", "")
                 Try
                     ' A missing character makes IndexOf return -1 and Remove throw, which leaves
                     ' the string as it was. For example, "C:\App\app.exe" "%1" becomes
                     ' C:\App\app.exe followed by a space, which Trim drops below.
-                    progra = progra.Remove(progra.IndexOf("%"), progra.Length - progra.IndexOf("%"))
+                    program = program.Remove(program.IndexOf("%"), program.Length - program.IndexOf("%"))
                 Catch ex As Exception
 
                 End Try
                 Try
-                    progra = progra.Remove(progra.IndexOf("/"), progra.Length - progra.IndexOf("/"))
+                    program = program.Remove(program.IndexOf("/"), program.Length - program.IndexOf("/"))
                 Catch ex As Exception
 
                 End Try
@@ -184,7 +184,7 @@ Public Class fOpenWith
                 subkey = subkey.Replace(".EXE", "")
 
                 Dim butn As New Button
-                butn.Tag = progra.Trim()
+                butn.Tag = program.Trim()
                 butn.Width = 160
                 butn.Height = 50
                 butn.Font = My.Settings.ItemFont
@@ -203,12 +203,12 @@ Public Class fOpenWith
                 Dim ticon As Image = ico.ToBitmap
                 butn.Image = ticon
                 Try
-                    Dim ico2 As New Icon(Icon.ExtractAssociatedIcon(progra), 3, 3)
+                    Dim ico2 As New Icon(Icon.ExtractAssociatedIcon(program), 3, 3)
                     butn.Image = ico2.ToBitmap
                 Catch ex As Exception
                 End Try
                 PanelAllApp.Controls.Add(butn)
-                Premittee += 1
+                added += 1
             Catch ex As Exception
 
             End Try
@@ -241,7 +241,7 @@ Public Class fOpenWith
         Dim RegistryProgram As RegistryKey = Registry.LocalMachine
         Dim RegistryProgramPre As RegistryKey = RegistryProgram.OpenSubKey("SOFTWARE\Classes\*\OpenWithList")
         Dim RegistryProgram2 As RegistryKey = RegistryProgram.OpenSubKey("SOFTWARE\Classes")
-        Dim Premittee As Integer = 0
+        Dim added As Integer = 0
         'First get the extension, then find it's exe
         fl = My.Computer.FileSystem.GetFileInfo(path).Extension
         Dim RegistryProgramExt As RegistryKey = RegistryProgram2.OpenSubKey(fl & "\OpenWithList")
@@ -255,13 +255,13 @@ Public Class fOpenWith
                     butn.Width = 160
                     butn.Height = 50
                     butn.Font = My.Settings.ItemFont
-                    Dim progra As String
+                    Dim program As String
                     Dim find = False
                     For Each rr As Button In PanelAllApp.Controls
                         ' The comparison ignores case because both sides have already had ".exe"
                         ' or ".EXE" stripped.
                         If rr.Text.ToLower = subkey2.ToLower Then
-                            progra = rr.Tag.ToString
+                            program = rr.Tag.ToString
                             butn.Image = rr.Image
                             find = True
                         End If
@@ -270,7 +270,7 @@ Public Class fOpenWith
                     Else
                         Continue For
                     End If
-                    butn.Tag = progra
+                    butn.Tag = program
                     butn.FlatStyle = Windows.Forms.FlatStyle.Flat
                     butn.FlatAppearance.BorderSize = 0
                     butn.FlatAppearance.BorderColor = Color.Black
@@ -283,7 +283,7 @@ Public Class fOpenWith
                     butn.TextImageRelation = TextImageRelation.ImageBeforeText
                     PanelSpeciApp.Controls.Add(butn)
                     PanelSpeciApp.Refresh()
-                    Premittee += 1
+                    added += 1
                 Catch ex As Exception
 
                 End Try
@@ -301,11 +301,11 @@ Public Class fOpenWith
                 butn.Width = 160
                 butn.Height = 50
                 butn.Font = My.Settings.ItemFont
-                Dim progra As String
+                Dim program As String
                 Dim find = False
                 For Each r As Button In PanelAllApp.Controls
                     If r.Text.ToLower = subkey.ToLower Then
-                        progra = r.Tag.ToString
+                        program = r.Tag.ToString
                         butn.Image = r.Image
                         find = True
                     End If
@@ -314,7 +314,7 @@ Public Class fOpenWith
                 Else
                     Continue For
                 End If
-                butn.Tag = progra
+                butn.Tag = program
                 butn.FlatStyle = Windows.Forms.FlatStyle.Flat
                 butn.FlatAppearance.BorderSize = 0
                 butn.FlatAppearance.BorderColor = Color.Black
@@ -327,7 +327,7 @@ Public Class fOpenWith
                 butn.TextImageRelation = TextImageRelation.ImageBeforeText
                 PanelSpeciApp.Controls.Add(butn)
                 PanelSpeciApp.Refresh()
-                Premittee += 1
+                added += 1
             Catch ex As Exception
 
             End Try

@@ -86,7 +86,7 @@ Partial Class fSettings
         Me.Button20 = New System.Windows.Forms.Button
         Me.Button19 = New System.Windows.Forms.Button
         Me.Button18 = New System.Windows.Forms.Button
-        Me.bfg = New System.Windows.Forms.Button
+        Me.bProgramFeatures = New System.Windows.Forms.Button
         Me.bDefault = New System.Windows.Forms.Button
         Me.bCan = New System.Windows.Forms.Button
         Me.bHelp = New System.Windows.Forms.Button
@@ -701,7 +701,7 @@ Partial Class fSettings
         Me.TabPage6.Controls.Add(Me.Button20)
         Me.TabPage6.Controls.Add(Me.Button19)
         Me.TabPage6.Controls.Add(Me.Button18)
-        Me.TabPage6.Controls.Add(Me.bfg)
+        Me.TabPage6.Controls.Add(Me.bProgramFeatures)
         Me.TabPage6.ImageIndex = 7
         Me.TabPage6.Location = New System.Drawing.Point(4, 28)
         Me.TabPage6.Name = "TabPage6"
@@ -907,18 +907,18 @@ Partial Class fSettings
         Me.ToolTip.SetToolTip(Me.Button18, "Go to control panel item")
         Me.Button18.UseVisualStyleBackColor = True
         '
-        'bfg
+        'bProgramFeatures
         '
-        Me.bfg.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bfg.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.bfg.ImageIndex = 9
-        Me.bfg.Location = New System.Drawing.Point(9, 35)
-        Me.bfg.Name = "bfg"
-        Me.bfg.Size = New System.Drawing.Size(143, 30)
-        Me.bfg.TabIndex = 83
-        Me.bfg.Text = "Program features"
-        Me.ToolTip.SetToolTip(Me.bfg, "Go to control panel item")
-        Me.bfg.UseVisualStyleBackColor = True
+        Me.bProgramFeatures.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bProgramFeatures.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.bProgramFeatures.ImageIndex = 9
+        Me.bProgramFeatures.Location = New System.Drawing.Point(9, 35)
+        Me.bProgramFeatures.Name = "bProgramFeatures"
+        Me.bProgramFeatures.Size = New System.Drawing.Size(143, 30)
+        Me.bProgramFeatures.TabIndex = 83
+        Me.bProgramFeatures.Text = "Program features"
+        Me.ToolTip.SetToolTip(Me.bProgramFeatures, "Go to control panel item")
+        Me.bProgramFeatures.UseVisualStyleBackColor = True
         '
         'bDefault
         '
@@ -1059,7 +1059,7 @@ Partial Class fSettings
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button19 As System.Windows.Forms.Button
     Friend WithEvents Button18 As System.Windows.Forms.Button
-    Friend WithEvents bfg As System.Windows.Forms.Button
+    Friend WithEvents bProgramFeatures As System.Windows.Forms.Button
     Friend WithEvents bDefault As System.Windows.Forms.Button
     Friend WithEvents bCan As System.Windows.Forms.Button
     Friend WithEvents bHelp As System.Windows.Forms.Button

@@ -92,7 +92,7 @@ Public Class fSettings
     End Sub
 
 #Region "Shortcuts-Control panel"
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bfg.Click
+    Private Sub bProgramFeatures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bProgramFeatures.Click
         ' Shell with Wait set to True blocks this dialog until the tool exits. The number after
         ' ",," selects which tab of the applet opens.
         Shell("rundll32.exe shell32.dll,Control_RunDLL Appwiz.cpl,,0", vbNormalFocus, True)
