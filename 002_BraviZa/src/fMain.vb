@@ -17,7 +17,7 @@ Public Class fMain
     Dim count As Integer = 0
     Dim paused As Boolean = False
     Dim ended As Boolean = True
-    Dim values As Integer
+    Dim transfers As Integer
     Dim valuesEarly As Integer
 
     Private Sub fMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -56,22 +56,22 @@ Public Class fMain
         lFileName.Text = ""
         lTotal.Text = ""
 
-        For Each conjunto In My.Application.CommandLineArgs
+        For Each argument In My.Application.CommandLineArgs
             ' Only the first four characters are flags: a second character n starts at once and a
             ' third character m moves instead of copying. The rest is the destination. With
             ' several arguments the last one wins.
-            If conjunto.ToLower.Chars(1) = "n"c Then
+            If argument.ToLower.Chars(1) = "n"c Then
                 fafter = False
             Else
                 fafter = True
             End If
 
-            If conjunto.ToLower.Chars(2) = "m"c Then
+            If argument.ToLower.Chars(2) = "m"c Then
                 fmove = True
             Else
                 fmove = False
             End If
-            path = conjunto.Remove(0, 4)
+            path = argument.Remove(0, 4)
             lDesti.Text = path
         Next
 
@@ -167,9 +167,9 @@ Public Class fMain
             ' FSWait.sni counts the running transfers. Each one adds itself here, once there is
             ' something to transfer, and removes itself in Release; one that waits gives its place
             ' back at once and takes it again in tmrWait_Tick when no other transfer is left.
-            values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
-            values = values + 1
-            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
+            transfers = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
+            transfers = transfers + 1
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(transfers), False)
         Else
             My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", "1", False)
         End If
@@ -191,31 +191,31 @@ Public Class fMain
     End Sub
 
     Private Sub bColours_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bColours.Click
-        Dim aleatorio As New Random
-        Dim numero As Integer = 0
-        ' The upper bound of Next is exclusive, so numero is 1 through 10, one for each swatch
+        Dim RandGen As New Random
+        Dim RandNum As Integer = 0
+        ' The upper bound of Next is exclusive, so RandNum is 1 through 10, one for each swatch
         ' button.
-        numero = aleatorio.Next(1, 11)
+        RandNum = RandGen.Next(1, 11)
 
-        If numero = 1 Then
+        If RandNum = 1 Then
             My.Settings.BackColor = bc1.BackColor
-        ElseIf numero = 2 Then
+        ElseIf RandNum = 2 Then
             My.Settings.BackColor = bc2.BackColor
-        ElseIf numero = 3 Then
+        ElseIf RandNum = 3 Then
             My.Settings.BackColor = bc3.BackColor
-        ElseIf numero = 4 Then
+        ElseIf RandNum = 4 Then
             My.Settings.BackColor = bc4.BackColor
-        ElseIf numero = 5 Then
+        ElseIf RandNum = 5 Then
             My.Settings.BackColor = bc5.BackColor
-        ElseIf numero = 6 Then
+        ElseIf RandNum = 6 Then
             My.Settings.BackColor = bc6.BackColor
-        ElseIf numero = 7 Then
+        ElseIf RandNum = 7 Then
             My.Settings.BackColor = bc7.BackColor
-        ElseIf numero = 8 Then
+        ElseIf RandNum = 8 Then
             My.Settings.BackColor = bc8.BackColor
-        ElseIf numero = 9 Then
+        ElseIf RandNum = 9 Then
             My.Settings.BackColor = bc9.BackColor
-        ElseIf numero = 10 Then
+        ElseIf RandNum = 10 Then
             My.Settings.BackColor = bc10.BackColor
         End If
         Me.BackColor = My.Settings.BackColor
@@ -275,7 +275,7 @@ Public Class fMain
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "BraviZa")
                 End Try
-                val += 1&
+                val += 1
             ElseIf My.Computer.FileSystem.DirectoryExists(file) = True Then
                 ' If this fails, the name from the previous item stays on display.
                 Try
@@ -301,10 +301,10 @@ Public Class fMain
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "BraviZa")
                 End Try
-                val += 1&
+                val += 1
             Else
                 ' An item that is gone by now is passed over.
-                val += 1&
+                val += 1
             End If
         Else
             If My.Computer.FileSystem.FileExists(file) = True Then
@@ -326,7 +326,7 @@ Public Class fMain
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "BraviZa")
                 End Try
-                val += 1&
+                val += 1
             ElseIf My.Computer.FileSystem.DirectoryExists(file) = True Then
                 Try
                     status = My.Computer.FileSystem.GetFileInfo(file).Name
@@ -350,10 +350,10 @@ Public Class fMain
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "BraviZa")
                 End Try
-                val += 1&
+                val += 1
             Else
                 ' An item that is gone by now is passed over.
-                val += 1&
+                val += 1
             End If
         End If
     End Sub
@@ -472,17 +472,17 @@ Public Class fMain
     ''' Gives this instance's place in FSWait.sni back.
     ''' </summary>
     Friend Sub Release()
-        values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
-        values = values - 1
+        transfers = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
+        transfers = transfers - 1
         ' The stored count never goes below zero.
-        If values < 0 Then values = 0
-        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(values), False)
+        If transfers < 0 Then transfers = 0
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", CStr(transfers), False)
     End Sub
 
     Private Sub tmrWait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrWait.Tick
-        values = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
+        transfers = CInt(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni"))
         ' A count of 0 means no other transfer is running, so this one takes its place and begins.
-        If values < 1 Then
+        If transfers < 1 Then
             My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FSWait.sni", "1", False)
             fafter = False
             tmrWait.Stop()
