@@ -40,13 +40,13 @@ Public Class fMain
         For Each i As String In My.Computer.FileSystem.GetFiles(currPath, FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
             ' Both sides are lowercased, so the match ignores case and also hits text inside HTML
             ' markup.
-            Dim Cont As String = My.Computer.FileSystem.ReadAllText(i).ToLower
-            If Cont.Contains(tFind.Text.ToLower) Then
-                Dim x As String = My.Computer.FileSystem.GetFileInfo(i).Name
+            Dim content As String = My.Computer.FileSystem.ReadAllText(i).ToLower
+            If content.Contains(tFind.Text.ToLower) Then
+                Dim page As String = My.Computer.FileSystem.GetFileInfo(i).Name
                 ' Drops the last four characters, e.g. "Clipboard.htm" becomes "Clipboard"; the
                 ' list handler adds ".htm" back.
-                x = x.Remove(x.Length - 4, 4)
-                ListB.Items.Add(x)
+                page = page.Remove(page.Length - 4, 4)
+                ListB.Items.Add(page)
             End If
         Next
         ' The placeholder is added disabled so it cannot be selected and opened as a page.
