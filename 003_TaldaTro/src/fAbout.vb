@@ -13,27 +13,27 @@ Public Class fAbout
         Me.lProduct.Text = ": " & My.Application.Info.ProductName
         Me.lVersion.Text = ": " & My.Application.Info.Version.ToString
         Me.lcopyright.Text = My.Application.Info.Copyright
-        Dim math As Double = Process.GetCurrentProcess.WorkingSet64
-        If math < 1024 Then
-            Me.lSize.Text = math.ToString
+        Dim tmpSize As Double = Process.GetCurrentProcess.WorkingSet64
+        If tmpSize < 1024 Then
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 Me.lSize.Text = ": " & Me.lSize.Text.Remove(5, Me.lSize.Text.Length - 5) & " Bytes"
             End If
-        ElseIf math < 1048576 Then
-            math /= 1024
-            Me.lSize.Text = math.ToString
+        ElseIf tmpSize < 1048576 Then
+            tmpSize /= 1024
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 Me.lSize.Text = ": " & Me.lSize.Text.Remove(5, Me.lSize.Text.Length - 5) & " KB"
             End If
-        ElseIf math < 1073741824 Then
-            math /= 1048576
-            Me.lSize.Text = math.ToString
+        ElseIf tmpSize < 1073741824 Then
+            tmpSize /= 1048576
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 Me.lSize.Text = ": " & Me.lSize.Text.Remove(5, Me.lSize.Text.Length - 5) & " MB"
             End If
         Else
-            math /= 1073741824
-            Me.lSize.Text = math.ToString
+            tmpSize /= 1073741824
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 If Me.lSize.Text.IndexOf(".") < 5 Then
                     Me.lSize.Text = ": " & Me.lSize.Text.Remove(5, Me.lSize.Text.Length - 5) & " GB"
@@ -53,9 +53,9 @@ Public Class fAbout
     ''' </summary>
     Private Sub bSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSize.Click
 
-        Dim math As Double = Process.GetCurrentProcess.WorkingSet64
-        If math < 1024 Then
-            Me.lSize.Text = math.ToString
+        Dim tmpSize As Double = Process.GetCurrentProcess.WorkingSet64
+        If tmpSize < 1024 Then
+            Me.lSize.Text = tmpSize.ToString
             ' Keeps the first five characters, which truncates rather than rounds: 48.234375
             ' becomes "48.23".
             If lSize.Text.Length > 5 Then
@@ -63,25 +63,25 @@ Public Class fAbout
             Else
                 Me.lSize.Text = Me.lSize.Text & " Bytes"
             End If
-        ElseIf math < 1048576 Then
-            math /= 1024
-            Me.lSize.Text = math.ToString
+        ElseIf tmpSize < 1048576 Then
+            tmpSize /= 1024
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 Me.lSize.Text = Me.lSize.Text.Remove(5, Me.lSize.Text.Length - 5) & " KB"
             Else
                 Me.lSize.Text = Me.lSize.Text & " KB"
             End If
-        ElseIf math < 1073741824 Then
-            math /= 1048576
-            Me.lSize.Text = math.ToString
+        ElseIf tmpSize < 1073741824 Then
+            tmpSize /= 1048576
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 Me.lSize.Text = Me.lSize.Text.Remove(5, Me.lSize.Text.Length - 5) & " MB"
             Else
                 Me.lSize.Text = Me.lSize.Text & " MB"
             End If
         Else
-            math /= 1073741824
-            Me.lSize.Text = math.ToString
+            tmpSize /= 1073741824
+            Me.lSize.Text = tmpSize.ToString
             If lSize.Text.Length > 5 Then
                 ' IndexOf returns -1 when there is no ".", and -1 is below 5, so such text takes
                 ' this branch.

@@ -3,7 +3,7 @@ Public Class fManage
     ''' Any value other than 0, 1 or 2 makes the load and save handlers close the form.
     ''' </summary>
     Friend mode As Integer = 0 '0:Clipboard 1:Favorites 2:Recent
-    Dim move As Boolean
+    Dim moveList As Boolean
 
     Private Sub bLoad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bLoad.Click
         If mode = 0 Then
@@ -11,10 +11,10 @@ Public Class fManage
             ' writes this same file.
             If My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Alrotro\FS.sni") = "move" Then
                 Me.Text &= " : Move list "
-                move = True
+                moveList = True
             Else
                 Me.Text &= " : Copy list"
-                move = False
+                moveList = False
             End If
             If My.Computer.Clipboard.ContainsFileDropList Then
                 Dim temp As String
@@ -208,17 +208,17 @@ Public Class fManage
     End Sub
 
     Private Sub bChange_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bChange.Click
-        If move Then
+        If moveList Then
             If MsgBox("Are you sure you want to change these items as copy list", MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, "Change type") = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Alrotro\FS.sni", "copy", False)
                 Me.Text = "Manage clipboard : Copy list"
-                move = False
+                moveList = False
             End If
         Else
             If MsgBox("Are you sure you want to change these items as move list", MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, "Change type") = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Alrotro\FS.sni", "move", False)
                 Me.Text = "Manage clipboard : Move list"
-                move = True
+                moveList = True
             End If
         End If
     End Sub
