@@ -8,10 +8,6 @@ Imports Microsoft.Win32
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
-#Region "form items tree? Context"
-
-#End Region
-
 #Region "Panel hack"
 
 
