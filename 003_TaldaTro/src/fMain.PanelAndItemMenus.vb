@@ -170,9 +170,8 @@ complete:
     End Sub
 
     Private Sub OpenInANewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenInANewWindowToolStripMenuItem.Click
-        Dim target As String = Me.selectedItem
         ' Quoted so a path with spaces stays one argument.
-        System.Diagnostics.Process.Start(Application.ExecutablePath, Chr(34) + target + Chr(34))
+        System.Diagnostics.Process.Start(Application.ExecutablePath, Chr(34) + selectedItem + Chr(34))
     End Sub
 
     Private Sub NewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewWindowToolStripMenuItem.Click
@@ -521,7 +520,6 @@ complete:
     End Sub
 
     Private Sub ToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem22.Click
-        Dim selectedItem As String = Me.selectedItem
         System.Diagnostics.Process.Start(Application.ExecutablePath, Chr(34) + selectedItem + Chr(34))
     End Sub
 
